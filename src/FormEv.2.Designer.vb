@@ -1,0 +1,56 @@
+Partial Class FormEv
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents PanelMenu As System.Windows.Forms.Panel
+    Friend WithEvents ButtonMainMenuEvWriting As System.Windows.Forms.Button
+    Friend WithEvents ButtonMainMenuEvReading As System.Windows.Forms.Button
+    Friend WithEvents ButtonClose As System.Windows.Forms.Button
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents LabelUpload As System.Windows.Forms.Label
+    Friend WithEvents PictureBox4 As System.Windows.Forms.PictureBox
+    Friend WithEvents LabelRegister As System.Windows.Forms.Label
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents ButtonEmgPlay2 As System.Windows.Forms.Button
+    Friend WithEvents ButtonEmgStop2 As System.Windows.Forms.Button
+    Friend WithEvents LabelEmgFile2 As System.Windows.Forms.Label
+    Friend WithEvents ButtonEmgUpload2 As System.Windows.Forms.Button
+    Friend WithEvents ButtonEmgReset2 As System.Windows.Forms.Button
+    Friend WithEvents ButtonEmgReference2 As System.Windows.Forms.Button
+    Friend WithEvents LabelEmgEvSoundSource2 As System.Windows.Forms.Label
+    Friend WithEvents LabelEmergency2 As System.Windows.Forms.Label
+    Friend WithEvents LabelPlayStop As System.Windows.Forms.Label
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents ButtonEmgPlay1 As System.Windows.Forms.Button
+    Friend WithEvents ButtonEmgStop1 As System.Windows.Forms.Button
+    Friend WithEvents LabelEmgFile1 As System.Windows.Forms.Label
+    Friend WithEvents ButtonEmgUpload1 As System.Windows.Forms.Button
+    Friend WithEvents ButtonEmgReset1 As System.Windows.Forms.Button
+    Friend WithEvents ButtonEmgReference1 As System.Windows.Forms.Button
+    Friend WithEvents LabelEmgEvSoundSource1 As System.Windows.Forms.Label
+    Friend WithEvents LabelEmergency1 As System.Windows.Forms.Label
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents ButtonGenPlay6 As System.Windows.Forms.Button
+    Friend WithEvents ButtonGenStop6 As System.Windows.Forms.Button
+    Friend WithEvents LabelGenFile6 As System.Windows.Forms.Label
+    Friend WithEvents ButtonGenUpload6 As System.Windows.Forms.Button
+    Friend WithEvents ButtonGenReset6 As System.Windows.Forms.Button
+    Friend WithEvents ButtonGenReference6 As System.Windows.Forms.Button
+    Friend WithEvents LabelGenEvSoundSource6 As System.Windows.Forms.Label
+    Friend WithEvents LabelGeneral6 As System.Windows.Forms.Label
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+    Friend WithEvents ButtonGenPlay5 As System.Windows.Forms.Button
+    Friend WithEvents ButtonGenStop5 As System.Windows.Forms.Button
+    Friend WithEvents LabelGenFile5 As System.Windows.Forms.Label
+    Friend WithEvents ButtonGenUpload5 As System.Windows.Forms.Button
+    Friend WithEvents ButtonGenReset5 As System.Windows.Forms.Button
+    Friend WithEvents ButtonGenReference5 As System.Windows.Forms.Button
+    Friend WithEvents LabelGenEvSoundSource5 As System.Windows.Forms.Label
+    Friend WithEvents LabelGeneral5 As System.Windows.Forms.Label
+    Friend WithEvents Panel6 As System.Windows.Forms.Panel
+    Friend WithEvents ButtonGenPlay4 As System.Windows.Forms.Button
+    Friend WithEvents ButtonGenStop4 As System.Windows.Forms.Button
+    Friend WithEvents LabelGenFile4 As System.Windows.Forms.Label
+    Friend WithEvents ButtonGenUpload4 As System.Windows.Forms.Button
+End Class

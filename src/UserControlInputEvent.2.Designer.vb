@@ -1,0 +1,50 @@
+Partial Public Class UserControlInputEvent
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents PanelTitle As System.Windows.Forms.Panel
+    Friend WithEvents LabelTitle As System.Windows.Forms.Label
+    Friend WithEvents PanelBody As System.Windows.Forms.Panel
+    Friend WithEvents PanelInput14 As System.Windows.Forms.Panel
+    Friend WithEvents ComboBoxContents2_14 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxContents1_14 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxFunction14 As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBoxName14 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNo14 As System.Windows.Forms.Label
+    Friend WithEvents PanelInput13 As System.Windows.Forms.Panel
+    Friend WithEvents ComboBoxContents2_13 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxContents1_13 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxFunction13 As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBoxName13 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNo13 As System.Windows.Forms.Label
+    Friend WithEvents PanelInput12 As System.Windows.Forms.Panel
+    Friend WithEvents ComboBoxContents2_12 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxContents1_12 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxFunction12 As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBoxName12 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNo12 As System.Windows.Forms.Label
+    Friend WithEvents PanelInput11 As System.Windows.Forms.Panel
+    Friend WithEvents ComboBoxContents2_11 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxContents1_11 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxFunction11 As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBoxName11 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNo11 As System.Windows.Forms.Label
+    Friend WithEvents PanelInput10 As System.Windows.Forms.Panel
+    Friend WithEvents ComboBoxContents2_10 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxContents1_10 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxFunction10 As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBoxName10 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNo10 As System.Windows.Forms.Label
+    Friend WithEvents PanelInput9 As System.Windows.Forms.Panel
+    Friend WithEvents ComboBoxContents2_9 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxContents1_9 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxFunction9 As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBoxName9 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNo9 As System.Windows.Forms.Label
+    Friend WithEvents PanelInput8 As System.Windows.Forms.Panel
+    Friend WithEvents ComboBoxContents2_8 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxContents1_8 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxFunction8 As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBoxName8 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNo8 As System.Windows.Forms.Label
+    Friend WithEvents PanelInput7 As System.Windows.Forms.Panel
+End Class

@@ -1,0 +1,50 @@
+Partial Class UserControlInputEvent
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents ComboBoxContents2_7 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxContents1_7 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxFunction7 As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBoxName7 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNo7 As System.Windows.Forms.Label
+    Friend WithEvents PanelInput6 As System.Windows.Forms.Panel
+    Friend WithEvents ComboBoxContents2_6 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxContents1_6 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxFunction6 As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBoxName6 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNo6 As System.Windows.Forms.Label
+    Friend WithEvents PanelInput5 As System.Windows.Forms.Panel
+    Friend WithEvents ComboBoxContents2_5 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxContents1_5 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxFunction5 As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBoxName5 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNo5 As System.Windows.Forms.Label
+    Friend WithEvents PanelInput4 As System.Windows.Forms.Panel
+    Friend WithEvents ComboBoxContents2_4 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxContents1_4 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxFunction4 As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBoxName4 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNo4 As System.Windows.Forms.Label
+    Friend WithEvents PanelInput3 As System.Windows.Forms.Panel
+    Friend WithEvents ComboBoxContents2_3 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxContents1_3 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxFunction3 As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBoxName3 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNo3 As System.Windows.Forms.Label
+    Friend WithEvents PanelInput2 As System.Windows.Forms.Panel
+    Friend WithEvents ComboBoxContents2_2 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxContents1_2 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxFunction2 As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBoxName2 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNo2 As System.Windows.Forms.Label
+    Friend WithEvents PanelInput1 As System.Windows.Forms.Panel
+    Friend WithEvents ComboBoxContents2_1 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxContents1_1 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxFunction1 As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBoxName1 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNo1 As System.Windows.Forms.Label
+    Friend WithEvents LabelContents2Title As System.Windows.Forms.Label
+    Friend WithEvents PictureBoxPoint5 As PictureBox
+    Friend WithEvents LabelContents1Title As Label
+    Friend WithEvents PictureBoxPoint4 As PictureBox
+    Friend WithEvents LabelFunctionTitle As Label
+End Class

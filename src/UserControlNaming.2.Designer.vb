@@ -1,0 +1,50 @@
+Partial Class UserControlNaming
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents LabelVaAOOutput2 As System.Windows.Forms.Label
+    Friend WithEvents PanelVaAOOutput1 As System.Windows.Forms.Panel
+    Friend WithEvents TextBoxVaAOName1 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelVaAOOutput1 As System.Windows.Forms.Label
+    Friend WithEvents PanelBack As System.Windows.Forms.Panel
+    Friend WithEvents PanelVa As System.Windows.Forms.Panel
+    Friend WithEvents LabelVaAudioOutput As System.Windows.Forms.Label
+    Friend WithEvents LabelVaAudioInput As System.Windows.Forms.Label
+    Friend WithEvents LabelVaControlInput As System.Windows.Forms.Label
+    Friend WithEvents PanelVaCI As System.Windows.Forms.Panel
+    Friend WithEvents PanelVaCIEmg2 As System.Windows.Forms.Panel
+    Friend WithEvents TextBoxVaCIEmgName2 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelVaCIEmergency2 As System.Windows.Forms.Label
+    Friend WithEvents PanelVaCIEmg1 As System.Windows.Forms.Panel
+    Friend WithEvents TextBoxVaCIEmgName1 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelVaCIEmergency As System.Windows.Forms.Label
+    Friend WithEvents PanelVaCIGen8 As System.Windows.Forms.Panel
+    Friend WithEvents TextBoxVaCIGenName8 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelVaCIGeneral8 As System.Windows.Forms.Label
+    Friend WithEvents PanelVaCIGen7 As System.Windows.Forms.Panel
+    Friend WithEvents TextBoxVaCIGenName7 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelVaCIGeneral7 As System.Windows.Forms.Label
+    Friend WithEvents PanelVaCIGen6 As System.Windows.Forms.Panel
+    Friend WithEvents TextBoxVaCIGenName6 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelVaCIGeneral6 As System.Windows.Forms.Label
+    Friend WithEvents PanelVaCIGen5 As System.Windows.Forms.Panel
+    Friend WithEvents TextBoxVaCIGenName5 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelVaCIGeneral5 As System.Windows.Forms.Label
+    Friend WithEvents PanelVaCIGen4 As System.Windows.Forms.Panel
+    Friend WithEvents TextBoxVaCIGenName4 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelVaCIGeneral4 As System.Windows.Forms.Label
+    Friend WithEvents PanelVaCIGen3 As System.Windows.Forms.Panel
+    Friend WithEvents TextBoxVaCIGenName3 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelVaCIGeneral3 As System.Windows.Forms.Label
+    Friend WithEvents PanelVaCIGen2 As System.Windows.Forms.Panel
+    Friend WithEvents TextBoxVaCIGenName2 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelVaCIGeneral2 As System.Windows.Forms.Label
+    Friend WithEvents LabelVaCIName As System.Windows.Forms.Label
+    Friend WithEvents PictureBoxVaCIName As System.Windows.Forms.PictureBox
+    Friend WithEvents PanelVaCIGen1 As System.Windows.Forms.Panel
+    Friend WithEvents TextBoxVaCIGenName1 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelVaCIGeneral As System.Windows.Forms.Label
+    Friend WithEvents PanelVaCIEmg6 As System.Windows.Forms.Panel
+    Friend WithEvents TextBoxVaCIEmgName6 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelVaCIEmergency6 As System.Windows.Forms.Label
+    Friend WithEvents PanelVaCIEmg5 As System.Windows.Forms.Panel
+End Class

@@ -1,0 +1,53 @@
+Partial Public Class UserControlNaming
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents TextBoxVaCIEmgName5 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelVaCIEmergency5 As System.Windows.Forms.Label
+    Friend WithEvents PanelVaCIEmg4 As System.Windows.Forms.Panel
+    Friend WithEvents TextBoxVaCIEmgName4 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelVaCIEmergency4 As System.Windows.Forms.Label
+    Friend WithEvents PanelVaCIEmg3 As System.Windows.Forms.Panel
+    Friend WithEvents TextBoxVaCIEmgName3 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelVaCIEmergency3 As System.Windows.Forms.Label
+    Friend WithEvents LabelVaCIEmgNo4 As System.Windows.Forms.Label
+    Friend WithEvents LabelVaCIEmgNo3 As System.Windows.Forms.Label
+    Friend WithEvents LabelVaCIEmgNo2 As System.Windows.Forms.Label
+    Friend WithEvents LabelVaCIEmgNo1 As System.Windows.Forms.Label
+    Friend WithEvents LabelVaCIGenNo8 As System.Windows.Forms.Label
+    Friend WithEvents LabelVaCIGenNo7 As System.Windows.Forms.Label
+    Friend WithEvents LabelVaCIGenNo6 As System.Windows.Forms.Label
+    Friend WithEvents LabelVaCIGenNo5 As System.Windows.Forms.Label
+    Friend WithEvents LabelVaCIGenNo4 As System.Windows.Forms.Label
+    Friend WithEvents LabelVaCIGenNo3 As System.Windows.Forms.Label
+    Friend WithEvents LabelVaCIGenNo2 As System.Windows.Forms.Label
+    Friend WithEvents LabelVaCIGenNo1 As System.Windows.Forms.Label
+    Friend WithEvents LabelVaCIEmgNo6 As System.Windows.Forms.Label
+    Friend WithEvents LabelVaCIEmgNo5 As System.Windows.Forms.Label
+    Friend WithEvents PanelVaCO As System.Windows.Forms.Panel
+    Friend WithEvents PanelVaCOEmg3 As System.Windows.Forms.Panel
+    Friend WithEvents LabelVaCOEmgNo3 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxVaCOEmgName3 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelVaCOEmergency3 As System.Windows.Forms.Label
+    Friend WithEvents PanelVaCOEmg2 As System.Windows.Forms.Panel
+    Friend WithEvents LabelVaCOEmgNo2 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxVaCOEmgName2 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelVaCOEmergency2 As System.Windows.Forms.Label
+    Friend WithEvents PanelVaCOEmg1 As System.Windows.Forms.Panel
+    Friend WithEvents LabelVaCOEmgNo1 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxVaCOEmgName1 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelVaCOEmergency As System.Windows.Forms.Label
+    Friend WithEvents PanelVaCOGen8 As System.Windows.Forms.Panel
+    Friend WithEvents LabelVaCOGenNo8 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxVaCOGenName8 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelVaCOGeneral8 As System.Windows.Forms.Label
+    Friend WithEvents PanelVaCOGen7 As System.Windows.Forms.Panel
+    Friend WithEvents LabelVaCOGenNo7 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxVaCOGenName7 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelVaCOGeneral7 As System.Windows.Forms.Label
+    Friend WithEvents PanelVaCOGen6 As System.Windows.Forms.Panel
+    Friend WithEvents LabelVaCOGenNo6 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxVaCOGenName6 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelVaCOGeneral6 As System.Windows.Forms.Label
+    Friend WithEvents PanelVaCOGen5 As System.Windows.Forms.Panel
+    Friend WithEvents LabelVaCOGenNo5 As System.Windows.Forms.Label
+End Class

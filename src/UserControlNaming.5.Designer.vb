@@ -1,0 +1,55 @@
+Partial Class UserControlNaming
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents LabelECIEmergency As System.Windows.Forms.Label
+    Friend WithEvents PanelECIGen8 As System.Windows.Forms.Panel
+    Friend WithEvents LabelECIGenNo8 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxECIGenName8 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelECIGeneral8 As System.Windows.Forms.Label
+    Friend WithEvents PanelECIGen7 As System.Windows.Forms.Panel
+    Friend WithEvents LabelECIGenNo7 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxECIGenName7 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelECIGeneral7 As System.Windows.Forms.Label
+    Friend WithEvents PanelECIGen6 As System.Windows.Forms.Panel
+    Friend WithEvents LabelECIGenNo6 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxECIGenName6 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelECIGeneral6 As System.Windows.Forms.Label
+    Friend WithEvents PanelECIGen5 As System.Windows.Forms.Panel
+    Friend WithEvents LabelECIGenNo5 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxECIGenName5 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelECIGeneral5 As System.Windows.Forms.Label
+    Friend WithEvents PanelECIGen4 As System.Windows.Forms.Panel
+    Friend WithEvents LabelECIGenNo4 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxECIGenName4 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelECIGeneral4 As System.Windows.Forms.Label
+    Friend WithEvents PanelECIGen3 As System.Windows.Forms.Panel
+    Friend WithEvents LabelECIGenNo3 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxECIGenName3 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelECIGeneral3 As System.Windows.Forms.Label
+    Friend WithEvents PanelECIGen2 As System.Windows.Forms.Panel
+    Friend WithEvents LabelECIGenNo2 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxECIGenName2 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelECIGeneral2 As System.Windows.Forms.Label
+    Friend WithEvents LabelECIName As System.Windows.Forms.Label
+    Friend WithEvents PictureBoxECIName As System.Windows.Forms.PictureBox
+    Friend WithEvents PanelECIGen1 As System.Windows.Forms.Panel
+    Friend WithEvents LabelECIGenNo1 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxECIGenName1 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelECIGeneral As System.Windows.Forms.Label
+    Friend WithEvents PanelECO As System.Windows.Forms.Panel
+    Friend WithEvents LabelEControlOutput As System.Windows.Forms.Label
+    Friend WithEvents PanelECOEmg3 As System.Windows.Forms.Panel
+    Friend WithEvents LabelECOEmgNo3 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxECOEmgName3 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelECOEmergency3 As System.Windows.Forms.Label
+    Friend WithEvents PanelECOEmg2 As System.Windows.Forms.Panel
+    Friend WithEvents LabelECOEmgNo2 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxECOEmgName2 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelECOEmergency2 As System.Windows.Forms.Label
+    Private WithEvents PanelECOEmg1 As System.Windows.Forms.Panel
+    Friend WithEvents LabelECOEmgNo1 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxECOEmgName1 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelECOEmergency As System.Windows.Forms.Label
+    Friend WithEvents PanelECOGen8 As System.Windows.Forms.Panel
+    Friend WithEvents LabelECOGenNo8 As System.Windows.Forms.Label
+End Class

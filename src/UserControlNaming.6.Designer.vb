@@ -1,0 +1,52 @@
+Partial Class UserControlNaming
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents TextBoxECOGenName8 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelECOGeneral8 As System.Windows.Forms.Label
+    Friend WithEvents PanelECOGen7 As System.Windows.Forms.Panel
+    Friend WithEvents LabelECOGenNo7 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxECOGenName7 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelECOGeneral7 As System.Windows.Forms.Label
+    Friend WithEvents PanelECOGen6 As System.Windows.Forms.Panel
+    Friend WithEvents LabelECOGenNo6 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxECOGenName6 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelECOGeneral6 As System.Windows.Forms.Label
+    Friend WithEvents PanelECOGen5 As System.Windows.Forms.Panel
+    Friend WithEvents LabelECOGenNo5 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxECOGenName5 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelECOGeneral5 As System.Windows.Forms.Label
+    Friend WithEvents PanelECOGen4 As System.Windows.Forms.Panel
+    Friend WithEvents LabelECOGenNo4 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxECOGenName4 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelECOGeneral4 As System.Windows.Forms.Label
+    Friend WithEvents PanelECOGen3 As System.Windows.Forms.Panel
+    Friend WithEvents LabelECOGenNo3 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxECOGenName3 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelECOGeneral3 As System.Windows.Forms.Label
+    Friend WithEvents PanelECOGen2 As System.Windows.Forms.Panel
+    Friend WithEvents LabelECOGenNo2 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxECOGenName2 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelECOGeneral2 As System.Windows.Forms.Label
+    Friend WithEvents LabelECOName As System.Windows.Forms.Label
+    Friend WithEvents PictureBoxECOName As System.Windows.Forms.PictureBox
+    Friend WithEvents PanelECOGen1 As System.Windows.Forms.Panel
+    Friend WithEvents LabelECOGenNo1 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxECOGenName1 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelECOGeneral As System.Windows.Forms.Label
+    Friend WithEvents PanelEAO As System.Windows.Forms.Panel
+    Friend WithEvents PanelEAOOutput6 As System.Windows.Forms.Panel
+    Friend WithEvents TextBoxEAOName6 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelEAOOutput6 As System.Windows.Forms.Label
+    Friend WithEvents LabelEAudioOutput As System.Windows.Forms.Label
+    Friend WithEvents PanelEAOOutput5 As System.Windows.Forms.Panel
+    Friend WithEvents TextBoxEAOName5 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelEAOOutput5 As System.Windows.Forms.Label
+    Friend WithEvents PanelEAOOutput4 As System.Windows.Forms.Panel
+    Friend WithEvents TextBoxEAOName4 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelEAOOutput4 As System.Windows.Forms.Label
+    Friend WithEvents PanelEAOOutput3 As System.Windows.Forms.Panel
+    Friend WithEvents TextBoxEAOName3 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelEAOOutput3 As System.Windows.Forms.Label
+    Friend WithEvents PanelEAOOutput2 As System.Windows.Forms.Panel
+    Friend WithEvents TextBoxEAOName2 As System.Windows.Forms.TextBox
+End Class
