@@ -11,10 +11,8 @@ Partial Public Module ModuleCommon
     '操作対象
 
     'パソコンリソースの共通データの格納場所
-    Public Property Logger As ILog
 
     'システムの文字表示できる位置サイズ---disp
-    Public Property Display As ClassDisplayData
     '選択言語---disp
     Public Property ClsLanguage As ClassLanguage
 

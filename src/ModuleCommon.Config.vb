@@ -299,23 +299,6 @@ Partial Public Module ModuleCommon
     '  Define   *                Main _Menu                           *
     '           *       *       *       *       *       *       *    .。
 
-    Public Enum enumMainMenu
-        SETTING = 0
-        SURV_TEST
-        MONITOR
-        MAINTENANCE
-        HISTORY
-        LOADSAVE
-        EV_TRANSFER
-
-        ''' <summary>
-        ''' MAIN_MENU_MAX is 7, the count of menu entries. ButtonMainMenu and PictureBoxMainMenu are
-        ''' declared with upper bound 6, so they hold exactly 7 entries each. Adding a menu entry
-        ''' needs those bounds raised to match.
-        ''' </summary>
-        MAIN_MENU_MAX
-    End Enum
-
     Public ButtonMainMenu(6) As Button
     ''' <summary>
     ''' pictrueBox List in MainMenu

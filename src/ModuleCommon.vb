@@ -27,8 +27,6 @@ Public Module ModuleCommon
     ''' Private at module level, so only code inside this module can read or set it. The same
     ''' applies to every Private field below.
     ''' </summary>
-    Private ButtonMainMenu() As Button
-    Private PictureBoxMainMenu() As PictureBox
 
     '  ファイル読込/書込
     Public Const EncodeName As String = "utf-8"
@@ -59,19 +57,12 @@ Public Module ModuleCommon
     '       SetData Temp  C:\VM3000Data\SetDataTemp
     '***************************************************************************
     ' 設定データ読込ﾌｫﾙﾀﾞ定義
-    Public m_DirSetDataFileRead As String
     ' 設定データ書込ﾌｫﾙﾀﾞ定義
-    Public m_DirSetDataFileWrite As String
     ' 設定データCSV出力先ﾌｫﾙﾀﾞ定義
-    Public m_DirSetDataFileCsvWrite As String
     ' 操作ログCSV読込ﾌｫﾙﾀﾞ定義
-    Public m_DirLogCsvFileRead As String
     ' 操作ログCSV書込ﾌｫﾙﾀﾞ定義
-    Public m_DirLogCsvFileWrite As String
     ' 周辺機器EV読込ﾌｫﾙﾀﾞ定義
-    Public m_DirEvFileRead As String
     ' 周辺機器EV書込ﾌｫﾙﾀﾞ定義
-    Public m_DirEvFileWrite As String
 
     '  アプリケーションデータ
     Public m_FolderApl As String
@@ -80,37 +71,18 @@ Public Module ModuleCommon
     ''' Public non-constant Strings in a Module start as Nothing. These keys hold no value until
     ''' they are assigned at run time.
     ''' </summary>
-    Public INIT_KEY_LANGUAGE_NUM As String
-    Public INIT_KEY_LANGUAGE_NAME As String
-    Public INIT_KEY_LANGUAGE_FILE As String
-    Public INIT_KEY_LANGUAGE_FONT As String
-    Public INIT_KEY_LANGUAGE_COLNUM As String
-    Public INIT_KEY_LANGUAGE_SELECT_NO As String
-    Public INIT_KEY_DIR_SETDATA_READ As String
 
-    Public INIT_KEY_DIR_SETDATA_WRITE As String
-    Public INIT_KEY_DIR_SETDATA_CSV_WRITE As String
-    Public INIT_KEY_DIR_LOG_CSV_READ As String
-    Public INIT_KEY_DIR_LOG_CSV_WRITE As String
-    Public INIT_KEY_DIR_EV_READ As String
-    Public INIT_KEY_DIR_EV_WRITE As String
-    Public INIT_KEY_EV_UPLOAD_WARNING As String
     'VM3000x
-    Public INIT_KEY_RM300MAX_PER_LINK As String
-    Public INIT_KEY_FILE_UPLOAD_TOOL As String
 
     '  設定データ
     Public Const SETDATAFILE_DEFAULT As String = "SetData_Default.vmd"
     '２００８．１２．１７　Ｖ１．０　Start
-    Public m_FolderTmp As String
     Public Const SETDATAFILE_NOEDIT As String = "SetDataNoEdit.vmd"
     Public Const SETDATAFILE_TMP As String = "SetData_Temporary.vmd"
     Public Const SETDATAFILE_BIN_TMP As String = "SetData_Temporary.bin"
 
     '  操作ﾛｸﾞ
-    Public m_FolderLogTmp As String
     '  EV
-    Public m_FolderEvTmp As String
 
     '  PCｱﾌﾟﾘｹｰｼｮﾝﾃﾞｰﾀ  ファイル名（Cドライブ側）
     Public Const SETDATAFILE_VMD As String = "VM3000.vmd"
@@ -151,7 +123,6 @@ Public Module ModuleCommon
     Public Const EVFILE_SEARCH_PATTERN_EMG As String = "VMEVEMG*.WAV"
 
     ' Web メッセージ
-    Public TB_EVFILE() As String
 
     ' ＷＥＢアプリケーション関連定義
     Public Const WEBAPL_EV_DOWNLOAD1 As String = "downloadEv1.aspx"
