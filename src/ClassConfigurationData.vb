@@ -268,4 +268,32 @@ Public Class ClassConfigurationData
     End Property
 
 
+    ''' <summary>Rows of VaRmKind / VaRmName / VaRmId (2)</summary>
+    Public ReadOnly Property MAX_VA_RM_KIND_NUM() As Integer
+        Get
+            Return m_VaRmKind.GetLength(0)
+        End Get
+    End Property
+
+    ''' <summary>Columns of VaRmKind / VaRmName / VaRmId (4)</summary>
+    Public ReadOnly Property MAX_VA_RM_KIND_COL_NUM() As Integer
+        Get
+            Return m_VaRmKind.GetLength(1)
+        End Get
+    End Property
+
+    ''' <summary>Entries of VaMf (4)</summary>
+    Public ReadOnly Property MAX_VA_MF_NUM() As Integer
+        Get
+            Return m_VaMf.Length
+        End Get
+    End Property
+
+    ''' <summary>Entries of VaRm (4)</summary>
+    Public ReadOnly Property MAX_VA_RM_NUM() As Integer
+        Get
+            Return m_VaRm.Length
+        End Get
+    End Property
+
 End Class

@@ -93,6 +93,20 @@
         End Set
     End Property
 
+    ''' <summary>Entries of Input (6)</summary>
+    Public ReadOnly Property MAX_EVAC_INDEX() As Integer
+        Get
+            Return m_Input.Length
+        End Get
+    End Property
+
+    ''' <summary>Units: the VA (0) and the VE entries of Ve, VE n being n (enumVAVE.MAX = 10)</summary>
+    Public ReadOnly Property MAX_EMG_INDEX() As Integer
+        Get
+            Return m_Ve.Length + 1
+        End Get
+    End Property
+
 #End Region
 
 End Class

@@ -76,6 +76,13 @@
         End Set
     End Property
 
+    ''' <summary>Entries of Priority (16)</summary>
+    Public ReadOnly Property MAX_PRIORITY_COUNT() As Integer
+        Get
+            Return m_Priority.Length
+        End Get
+    End Property
+
 #End Region
 
 End Class

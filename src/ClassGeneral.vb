@@ -103,6 +103,13 @@
         End Set
     End Property
 
+    ''' <summary>Entries of Input (8)</summary>
+    Public ReadOnly Property MAX_GENERAL_INDEX() As Integer
+        Get
+            Return m_Input.Length
+        End Get
+    End Property
+
 #End Region
 
 End Class

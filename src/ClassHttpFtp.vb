@@ -31,6 +31,27 @@ Public Class ClassHttpFtp
         HTTP = 0
         FTP
     End Enum
+    ''' <summary>
+    ''' Results of UploadFile and FtpList as FormFileUpload reads them: 0 normal end, 1 to 5
+    ''' aborts, 11 to 19 FTP failures.
+    ''' </summary>
+    Enum eStatusRet
+        NORMAL = 0
+        ERR_OTHER = 1               ' some error
+        ERR_NO_SET = 2              ' aborted, nothing set (network not available)
+        ERR_HTTP_METHOD = 3
+        ERR_HTTPS_METHOD = 4
+        ERR_VM3000LCD_MODE = 5      ' the device is not in the requested LCD mode
+        ERR_FTP_GET_FILELIST = 11
+        ERR_FTP_UPLOAD_FILE = 12
+        ERR_FTP_DOWNLOAD_FILE = 13
+        ERR_FTP_DELETE_FILE = 14
+        ERR_FILE_DELETE_LCD = 15
+        ERR_CREATE_SDHC_FOLDER = 16
+        ERR_FILE_UPLOAD_VOICE = 17
+        ERR_XML_PARSE_ERR_INI = 18
+        ERR_AIR_MAX_OVER = 19
+    End Enum
 
     Private Const BYTE_RECORD As Int32 = 1024
     Private Const FTP_USERNAME As String = "admin"
@@ -93,7 +114,7 @@ Public Class ClassHttpFtp
     ''' <summary>
     ''' Ports are fixed at 80 for HTTP and 21 for FTP.
     ''' </summary>
-    Private Function GetHttpUrl(ByVal webApl As String) As String
+    Public Function GetHttpUrl(ByVal webApl As String) As String
         Dim url As String = String.Format(HTTP_URI, m_IpAddr, "80", webApl)
         Return url
     End Function

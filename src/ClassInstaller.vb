@@ -134,7 +134,7 @@ Imports System.IO
 
         ' The separator is added only after the directory is saved in the state. The saved backup
         ' file paths include it.
-        TempDir = TempDir & "\"
+        TempDir = TempDir & System.IO.Path.DirectorySeparatorChar
 
         ''インストール先にVM3000.sumがある場合,一時フォルダにバックアップ
         If File.Exists(TargetDir + VM3000SUM) = True Then

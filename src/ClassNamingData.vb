@@ -205,4 +205,11 @@
             End If
         End Set
     End Property
+    ''' <summary>Entries of VaAIRm (8)</summary>
+    Public ReadOnly Property AI_IDX_MAX() As Integer
+        Get
+            Return m_VaAIRm.Length
+        End Get
+    End Property
+
 End Class

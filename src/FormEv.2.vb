@@ -891,7 +891,7 @@ Partial Public Class FormEv
     Private Function UploadGenEvFile(ByVal idx As Integer) As Boolean
         ' With an empty or missing working copy nothing is sent and True is returned, so an empty
         ' slot counts as success.
-        Dim upload_url As String = GetUrl("upload.aspx")
+        Dim upload_url As String = New ClassHttpFtp(m_SetData).GetHttpUrl("upload.aspx")
         Dim bRet As Boolean = True
         If (m_GenFilePath(idx) <> "") AndAlso System.IO.File.Exists(m_GenFilePath(idx)) Then
             Try

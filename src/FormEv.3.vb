@@ -12,7 +12,7 @@ Partial Public Class FormEv
         ' return value at its default.
         If IsNetworkAvailable(Me) = False Then Exit Function
 
-        title = GetUrl("upload.aspx")
+        title = New ClassHttpFtp(m_SetData).GetHttpUrl("upload.aspx")
 
         If m_EmgFilePath(idx) <> "" Then
             If System.IO.File.Exists(m_EmgFilePath(idx)) = True Then
@@ -368,7 +368,7 @@ Partial Public Class FormEv
     Private Function DownloadGenEv(ByVal no As Integer) As Boolean
         Dim ret As Boolean = True
         Dim idx As Integer = no - 1
-        Dim title As String = GetUrl("downloadEv1.aspx")
+        Dim title As String = New ClassHttpFtp(m_SetData).GetHttpUrl("downloadEv1.aspx")
         Dim fpath As String = m_FolderEvTmp & System.IO.Path.DirectorySeparatorChar & String.Format("VMEVMSG{0}.WAV", no)
 
         Try
@@ -393,7 +393,7 @@ Partial Public Class FormEv
     Private Function DownloadEmgEv(ByVal no As Integer) As Boolean
         Dim ret As Boolean = True
         Dim idx As Integer = no - 1
-        Dim title As String = GetUrl("downloadEv2.aspx")
+        Dim title As String = New ClassHttpFtp(m_SetData).GetHttpUrl("downloadEv2.aspx")
         Dim fpath As String = m_FolderEvTmp & System.IO.Path.DirectorySeparatorChar & String.Format("VMEVEMG{0}.WAV", no)
 
         Try

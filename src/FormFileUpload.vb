@@ -81,7 +81,7 @@ Public Class FormFileUpload
   Private Sub FormFileUpload_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
     ' On close, control returns to the Rm Box screen only when that menu is selected, and
     ' m_SetData is handed to it.
-    If Display.SelectMainMenu = ModuleCommon.eSelectMainMenu.Rmbox Then         'メニューRm Box選択
+    If Display.SelectMainMenu = ModuleCommon.enumMAINMENU.SYSTEM Then         'メニューRm Box選択
       SetFormRmBoxLocation()                                                    'Rm Box FormLocation移動
       FormRmBox.SetData = m_SetData
       FormRmBox.Show()

@@ -258,10 +258,10 @@ Partial Public Module ModuleCommon
                 posMax = m_SetData.Configuration.VaMfNumber
                 survUnit = 1
             Case ModuleConst.ACTION_CMN_VE
-                posMax = (1 + m_SetData.CmnConfiguration.VeNumber)
+                posMax = (1 + m_SetData.Configuration.CmnVeNumber)
                 tdMax = ModuleConst.MaxInputTd
             Case ModuleConst.ACTION_CMN
-                posMax = (1 + m_SetData.CmnConfiguration.VeNumber)
+                posMax = (1 + m_SetData.Configuration.CmnVeNumber)
         End Select
 
         Select Case action

@@ -249,10 +249,10 @@ Partial Public Module ModuleCommon
         emptyName(2) = ""
         emptyName(3) = ""
 
-        ' Clears switches 0 to 3 in banks 0 to 3 of Rm. The arrays must be at least that large.
+        ' Clears switches 0 to 3 in banks 0 to 3 of VaRm. The arrays must be at least that large.
         For nBankIdx = 0 To 3
             For nSwNumIdx = 0 To 3
-                m_SetData.Configuration.Rm(nBankIdx).Sw(nSwNumIdx).Name = emptyName(nSwNumIdx)
+                m_SetData.Configuration.VaRm(nBankIdx).LSw(nSwNumIdx).Name = emptyName(nSwNumIdx)
             Next nSwNumIdx
         Next nBankIdx
 
@@ -260,7 +260,7 @@ Partial Public Module ModuleCommon
         For nSwIdx = 1 To 9
             For nBankIdx = 0 To 1
                 For nSwNumIdx = 0 To 3
-                    m_SetData.Configuration.Ve(nSwIdx - 1).Rm(nBankIdx).Sw(nSwNumIdx).Name = emptyName(nSwNumIdx)
+                    m_SetData.Configuration.Ve(nSwIdx - 1).Rm(nBankIdx).LSw(nSwNumIdx).Name = emptyName(nSwNumIdx)
                 Next nSwNumIdx
             Next nBankIdx
         Next nSwIdx
@@ -586,14 +586,14 @@ Partial Public Module ModuleCommon
             n = 4
 
             For idx = 0 To 9
-                isDisEnableCont1 = funcCtrl.IsDisableItemCont1(m_SetData.Configuration.Rm(vaNo).RSw(idx).FuncIdx, m_SetData.Configuration.Rm(vaNo).RSw(idx).ZoneNameIdx, idx)
-                isDisEnableCont2 = funcCtrl.IsDisableItemCont2(m_SetData.Configuration.Rm(vaNo).RSw(idx).FuncIdx, m_SetData.Configuration.Rm(vaNo).RSw(idx).OutputTerminalIdx)
+                isDisEnableCont1 = funcCtrl.IsDisableItemCont1(m_SetData.Configuration.VaRm(vaNo).RSw(idx).FuncIdx, m_SetData.Configuration.VaRm(vaNo).RSw(idx).ZoneNameIdx, idx)
+                isDisEnableCont2 = funcCtrl.IsDisableItemCont2(m_SetData.Configuration.VaRm(vaNo).RSw(idx).FuncIdx, m_SetData.Configuration.VaRm(vaNo).RSw(idx).OutputTerminalIdx)
 
-                funcItem = funcCtrl.GetFuncItem(m_SetData.Configuration.Rm(vaNo).RSw(idx).FuncIdx)
+                funcItem = funcCtrl.GetFuncItem(m_SetData.Configuration.VaRm(vaNo).RSw(idx).FuncIdx)
                 If funcItem Is Nothing Then
                     '無効になったとき初期値にする（１項目しか選択できないやつ）
-                    m_SetData.Configuration.Rm(vaNo).RSw(idx).FuncIdx = 0
-                    funcItem = funcCtrl.GetFuncItem(m_SetData.Configuration.Rm(vaNo).RSw(idx).FuncIdx)
+                    m_SetData.Configuration.VaRm(vaNo).RSw(idx).FuncIdx = 0
+                    funcItem = funcCtrl.GetFuncItem(m_SetData.Configuration.VaRm(vaNo).RSw(idx).FuncIdx)
                 End If
 
                 If isDisEnableCont1 = True Then
@@ -611,7 +611,7 @@ Partial Public Module ModuleCommon
                     If type <> -1 Then
                         err_cnt = err_cnt + 1
                         If bSave = True Then
-                            tmpList.Add(New ClassErrorDataInfo(err_cnt, type, 7, 0, 2, vaNo + 1, 0, n, m_SetData.Configuration.Rm(vaNo).RSw(idx).ZoneNameIdx, 0))
+                            tmpList.Add(New ClassErrorDataInfo(err_cnt, type, 7, 0, 2, vaNo + 1, 0, n, m_SetData.Configuration.VaRm(vaNo).RSw(idx).ZoneNameIdx, 0))
                         Else
                             Return True
                         End If
@@ -621,7 +621,7 @@ Partial Public Module ModuleCommon
                 If isDisEnableCont2 = True Then
                     err_cnt = err_cnt + 1
                     If bSave = True Then
-                        tmpList.Add(New ClassErrorDataInfo(err_cnt, 1, 7, 0, 2, vaNo + 1, 0, n, m_SetData.Configuration.Rm(vaNo).RSw(idx).OutputTerminalIdx, 0))
+                        tmpList.Add(New ClassErrorDataInfo(err_cnt, 1, 7, 0, 2, vaNo + 1, 0, n, m_SetData.Configuration.VaRm(vaNo).RSw(idx).OutputTerminalIdx, 0))
                     Else
                         Return True
                     End If
@@ -629,17 +629,17 @@ Partial Public Module ModuleCommon
                 n = n + 1
             Next
 
-            num = m_SetData.Configuration.Rm(vaNo).Rm210Number
+            num = m_SetData.Configuration.VaRm(vaNo).Rm210Number
             For idx = 0 To num - 1
                 For nSwIdx As Integer = 0 To 9
-                    isDisEnableCont1 = funcCtrl320.IsDisableItemCont1(m_SetData.Configuration.Rm(vaNo).Rm210(idx)(nSwIdx).FuncIdx, m_SetData.Configuration.Rm(vaNo).Rm210(idx)(nSwIdx).ZoneNameIdx, nSwIdx)
-                    isDisEnableCont2 = funcCtrl320.IsDisableItemCont2(m_SetData.Configuration.Rm(vaNo).Rm210(idx)(nSwIdx).FuncIdx, m_SetData.Configuration.Rm(vaNo).Rm210(idx)(nSwIdx).OutputTerminalIdx)
+                    isDisEnableCont1 = funcCtrl320.IsDisableItemCont1(m_SetData.Configuration.VaRm(vaNo).Rm210(idx)(nSwIdx).FuncIdx, m_SetData.Configuration.VaRm(vaNo).Rm210(idx)(nSwIdx).ZoneNameIdx, nSwIdx)
+                    isDisEnableCont2 = funcCtrl320.IsDisableItemCont2(m_SetData.Configuration.VaRm(vaNo).Rm210(idx)(nSwIdx).FuncIdx, m_SetData.Configuration.VaRm(vaNo).Rm210(idx)(nSwIdx).OutputTerminalIdx)
 
-                    funcItem = funcCtrl320.GetFuncItem(m_SetData.Configuration.Rm(vaNo).Rm210(idx)(nSwIdx).FuncIdx)
+                    funcItem = funcCtrl320.GetFuncItem(m_SetData.Configuration.VaRm(vaNo).Rm210(idx)(nSwIdx).FuncIdx)
                     If funcItem Is Nothing Then
                         '無効になったとき初期値にする（１項目しか選択できないやつ）
-                        m_SetData.Configuration.Rm(vaNo).Rm210(idx)(nSwIdx).FuncIdx = 0
-                        funcItem = funcCtrl.GetFuncItem(m_SetData.Configuration.Rm(vaNo).Rm210(idx)(nSwIdx).FuncIdx)
+                        m_SetData.Configuration.VaRm(vaNo).Rm210(idx)(nSwIdx).FuncIdx = 0
+                        funcItem = funcCtrl.GetFuncItem(m_SetData.Configuration.VaRm(vaNo).Rm210(idx)(nSwIdx).FuncIdx)
                     End If
 
                     If isDisEnableCont1 = True Then
@@ -657,7 +657,7 @@ Partial Public Module ModuleCommon
                         If type <> -1 Then
                             err_cnt = err_cnt + 1
                             If bSave = True Then
-                                tmpList.Add(New ClassErrorDataInfo(err_cnt, type, 7, 0, 2, vaNo + 1, idx + 1, n, m_SetData.Configuration.Rm(vaNo).Rm210(idx)(nSwIdx).ZoneNameIdx, 0))
+                                tmpList.Add(New ClassErrorDataInfo(err_cnt, type, 7, 0, 2, vaNo + 1, idx + 1, n, m_SetData.Configuration.VaRm(vaNo).Rm210(idx)(nSwIdx).ZoneNameIdx, 0))
                             Else
                                 Return True
                             End If
@@ -667,7 +667,7 @@ Partial Public Module ModuleCommon
                     If isDisEnableCont2 = True Then
                         err_cnt = err_cnt + 1
                         If bSave = True Then
-                            tmpList.Add(New ClassErrorDataInfo(err_cnt, 1, 7, 0, 2, vaNo + 1, idx + 1, n, m_SetData.Configuration.Rm(vaNo).Rm210(idx)(nSwIdx).OutputTerminalIdx, 0))
+                            tmpList.Add(New ClassErrorDataInfo(err_cnt, 1, 7, 0, 2, vaNo + 1, idx + 1, n, m_SetData.Configuration.VaRm(vaNo).Rm210(idx)(nSwIdx).OutputTerminalIdx, 0))
                         Else
                             Return True
                         End If

@@ -512,7 +512,7 @@ Partial Public Module ModuleCommon
             ' code is not found.
             GetAiRmInfo(aiinfo_arra)
             ' One output line per surveillance group for the VA and for each VE. With 2 VE units
-            ' this is 3 * SURVEILLANCE_GROUP_MAX lines, which is the range of valid GenZone line
+            ' this is 3 * SURVEILLANCE_GROUP_MAX lines, which is the range of valid Zone line
             ' numbers.
             rm_func_num = (m_SetData.Configuration.CmnVeNumber + 1) * SURVEILLANCE_GROUP_MAX
 
@@ -546,7 +546,7 @@ Partial Public Module ModuleCommon
                 ' 回線数分の
                 For pos = 0 To rm_func_num - 1
                     ' ゼロ
-                    m_SetData.GenZone(line)(pos) = 0
+                    m_SetData.Zone(line)(pos) = 0
                 Next
 
                 ' The zone's flags are cleared before the key test, so a zone without a key ends
@@ -581,7 +581,7 @@ Partial Public Module ModuleCommon
                                     Logging(WarningLevel, "警告：設定データファイル（テキスト）：ゾーン名称 不正文字=" & val_str_arra(pos))
                                     ret = 1
                                 Else
-                                    m_SetData.GenZone(line).Name = val_str_arra(pos)
+                                    m_SetData.Zone(line).Name = val_str_arra(pos)
                                 End If
 
                             Case Else
@@ -592,7 +592,7 @@ Partial Public Module ModuleCommon
                                     ' repeated number sets the same flag again.
                                     If val >= 1 AndAlso val <= rm_func_num Then
 
-                                        m_SetData.GenZone(line)(val - 1) = 1
+                                        m_SetData.Zone(line)(val - 1) = 1
                                     Else
 
                                         ' 範囲エラー
@@ -1207,7 +1207,7 @@ Partial Public Module ModuleCommon
                                             Logging(WarningLevel, "警告：設定データファイル（テキスト）：VM-3000VA RM-200M/" & n + 1 & " SW" & line + 1 & " 名称 不正文字=" & val_str_arra(j))
                                             ret = 1
                                         Else
-                                            m_SetData.Configuration(n).Sw(line).Name = val_str_arra(j)
+                                            m_SetData.Configuration(n).LSw(line).Name = val_str_arra(j)
                                         End If
 
                                     Case Else
@@ -1244,19 +1244,19 @@ Partial Public Module ModuleCommon
                             ElseIf val_arra(0) <> 0 AndAlso val_arra(0) <> 1 Then
                                 ' 範囲エラー
                                 ' SNMP設定時対応　5;1使用 1;On固定
-                                m_SetData.Configuration(n).Sw(line).FuncIdx = 0
+                                m_SetData.Configuration(n).LSw(line).FuncIdx = 0
                                 Logging(WarningLevel, "警告：設定データファイル（テキスト）：VM-3000VA RM-200M/" & n + 1 & " SW" & line + 1 & " 機能範囲外=" & val_arra(0))
                                 ret = 1
                             Else
-                                m_SetData.Configuration(n).Sw(line).FuncIdx = val_arra(0)
+                                m_SetData.Configuration(n).LSw(line).FuncIdx = val_arra(0)
                             End If
 
                         End If
 
                         ' The output terminal and zone are cleared for each own switch whatever
                         ' the read result, since these switches carry only a name and a function.
-                        m_SetData.Configuration(n).Sw(line).OutputTerminalIdx = 0
-                        m_SetData.Configuration(n).Sw(line).ZoneNameIdx = 0
+                        m_SetData.Configuration(n).LSw(line).OutputTerminalIdx = 0
+                        m_SetData.Configuration(n).LSw(line).ZoneNameIdx = 0
 
                         line = line + 1
 

@@ -189,9 +189,9 @@ Partial Public Module ModuleCommon
 		'****スピーカー（開放／短絡）系
 		key = String.Format(SDF_KEY_MAINTENANCE_SURVEILLANCE_GRP_SPSHORT, (iSurv + 1))
 		rtn = GetHashIntValueSplit(hash, key, vals)
-		' NO_RW means this key is absent for this model. It is not counted as an error, and the
+		' NO_KEY means this key is absent for this model. It is not counted as an error, and the
 		' group keeps its earlier values.
-		If rtn = enumSetDataText.NO_RW Then
+		If rtn = enumSetDataText.NO_KEY Then
 			'品種差より無し
 		ElseIf rtn <> enumSetDataText.OK Then
 			i = rtn
@@ -290,9 +290,9 @@ Partial Public Module ModuleCommon
 		'非常端子
 		key = String.Format(SDF_KEY_MAINTENANCE_SURVEILLANCE_GRP_EMGCIN, (iSurv + 1))
 		rtn = GetHashIntValueSplit(hash, key, vals)
-		' As with the speaker group, NO_RW is accepted silently and leaves the earlier values in
+		' As with the speaker group, NO_KEY is accepted silently and leaves the earlier values in
 		' place.
-		If rtn = enumSetDataText.NO_RW Then
+		If rtn = enumSetDataText.NO_KEY Then
 		ElseIf rtn <> enumSetDataText.OK Then
 			i = rtn
 		ElseIf vals.Length < 1 Then
@@ -427,7 +427,7 @@ Partial Public Module ModuleCommon
 				int_time = Integer.Parse(arrTime(id))
 			Catch ex As FormatException
 				Logging(TraceEventType.Error, "警告：設定データファイル（テキスト）：値が整数でない")
-				i_rtn = enumSetDataText.ERR_INTEGER
+				i_rtn = enumSetDataText.NO_INT
 				Exit For
 			Catch ex As Exception
 				Logging(TraceEventType.Error, "警告：設定データファイル（テキスト）：例外発生")
@@ -478,9 +478,9 @@ Partial Public Module ModuleCommon
 		Select Case rtn_memory
 			Case enumSetDataText.ERR
 			'     "警告：設定データファイル（テキスト）：異常発生"
-			Case enumSetDataText.ERR_KEY
+			Case enumSetDataText.NO_KEY
 			'     "警告：設定データファイル（テキスト）：キー無し"
-			Case enumSetDataText.ERR_INTEGER
+			Case enumSetDataText.NO_INT
 			'     "警告：設定データファイル（テキスト）：値が整数でない"
 			Case enumSetDataText.ERR_NEC_FAST
 			'     "警告：設定データファイル（テキスト）：設定無し必須項目"
@@ -511,7 +511,7 @@ Partial Public Module ModuleCommon
 			ByVal enc As System.Text.Encoding) As Integer
 		Dim rtn As Integer = 0
 
-		' Defaults must be loaded first. Items the text file skips, such as NO_RW keys, disabled
+		' Defaults must be loaded first. Items the text file skips, such as NO_KEY keys, disabled
 		' RM slots and unlisted speaker cells, then keep the default values.
 		InitSetDataFromDefault()
 		rtn = ReadSetDataFileText(fName, enc)

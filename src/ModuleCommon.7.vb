@@ -859,7 +859,7 @@ Partial Public Module ModuleCommon
             toSetData.General(genIdx).No = fromSetData.General(genIdx).No
             toSetData.General(genIdx).SoundSourceNameIdx = fromSetData.General(genIdx).SoundSourceNameIdx
             toSetData.General(genIdx).OutputTerminalNameIdx = fromSetData.General(genIdx).OutputTerminalNameIdx
-            toSetData.General(genIdx).ZoneNameIdx = toSetData.General(genIdx).ZoneNameIdx
+            toSetData.General(genIdx).ZoneNameIdx = fromSetData.General(genIdx).ZoneNameIdx
 
             Select Case genIdx
                 Case ModuleConstantCommon.GEN_BGM1_INDEX

@@ -361,6 +361,11 @@ Partial Public Module ModuleCommon
         ''' </summary>
         HEADER_NAME_ERR = 11
         FAULT
+        ' ReadSetDataFileText names these four in Case labels only; no reader returns them.
+        ERR_NO_FILE
+        ERR_UNMATCH_CLASS
+        ERR_NEC_FAST
+        ERR_OUT_AV
     End Enum
 
     '（復帰時用）前回にオープン処理をしたことがあるかどうか

@@ -36,6 +36,10 @@ Partial Public Module ModuleCommon
             SetData.SelectLanguageIdx = LANGUAGE_DEFAULT
         End If
         MsgFileRead(LanguageInfo(SetData.SelectLanguageIdx))
+        ' The main unit's address: Init.txt MainUnitIp, else the main unit's factory default.
+        SetData.Network.Ip = If(m_MainUnitIp <> "", m_MainUnitIp, DEFAULT_IP)
+        SetData.Network.PortHttp = DEFAULT_PORT_HTTP
+        SetData.Network.PortFtp = DEFAULT_PORT_FTP
         InitSetData()
     End Sub
 
@@ -56,13 +60,14 @@ Partial Public Module ModuleCommon
     End Sub
 
     Private m_SelectLanguageNo As Integer
+    Private m_MainUnitIp As String
 
     ''' <summary>
     ''' Reads Init.txt ("key = value" lines) into the language list, the folders and the options.
     ''' </summary>
     Private Sub ReadInitFile(ByVal fName As String)
         Dim ht As Hashtable = ReadKeyValueFile(fName)
-        Dim val As String
+        Dim dir As String
 
         m_LanguageNum = CInt(Val(ht(INIT_KEY_LANGUAGE_NUM)))
         ReDim m_LangInfo(Math.Max(m_LanguageNum, 1) - 1)
@@ -77,24 +82,25 @@ Partial Public Module ModuleCommon
         m_LanguageColNum = Math.Max(CInt(Val(ht(INIT_KEY_LANGUAGE_COLNUM))), 1)
         m_SelectLanguageNo = CInt(Val(ht(INIT_KEY_LANGUAGE_SELECT_NO)))
 
-        val = CStr(ht(INIT_KEY_DIR_SETDATA_READ))
-        If val <> "" Then m_DirSetDataFileRead = val
-        val = CStr(ht(INIT_KEY_DIR_SETDATA_WRITE))
-        If val <> "" Then m_DirSetDataFileWrite = val
-        val = CStr(ht(INIT_KEY_DIR_SETDATA_CSV_WRITE))
-        If val <> "" Then m_DirSetDataFileCsvWrite = val
-        val = CStr(ht(INIT_KEY_DIR_LOG_CSV_READ))
-        If val <> "" Then m_DirLogCsvFileRead = val
-        val = CStr(ht(INIT_KEY_DIR_LOG_CSV_WRITE))
-        If val <> "" Then m_DirLogCsvFileWrite = val
-        val = CStr(ht(INIT_KEY_DIR_EV_READ))
-        If val <> "" Then m_DirEvFileRead = val
-        val = CStr(ht(INIT_KEY_DIR_EV_WRITE))
-        If val <> "" Then m_DirEvFileWrite = val
+        dir = CStr(ht(INIT_KEY_DIR_SETDATA_READ))
+        If dir <> "" Then m_DirSetDataFileRead = dir
+        dir = CStr(ht(INIT_KEY_DIR_SETDATA_WRITE))
+        If dir <> "" Then m_DirSetDataFileWrite = dir
+        dir = CStr(ht(INIT_KEY_DIR_SETDATA_CSV_WRITE))
+        If dir <> "" Then m_DirSetDataFileCsvWrite = dir
+        dir = CStr(ht(INIT_KEY_DIR_LOG_CSV_READ))
+        If dir <> "" Then m_DirLogCsvFileRead = dir
+        dir = CStr(ht(INIT_KEY_DIR_LOG_CSV_WRITE))
+        If dir <> "" Then m_DirLogCsvFileWrite = dir
+        dir = CStr(ht(INIT_KEY_DIR_EV_READ))
+        If dir <> "" Then m_DirEvFileRead = dir
+        dir = CStr(ht(INIT_KEY_DIR_EV_WRITE))
+        If dir <> "" Then m_DirEvFileWrite = dir
 
         m_ShowEvTransWarning = CInt(Val(ht(INIT_KEY_EV_UPLOAD_WARNING)))
         m_Rm300MF_RerLink = CInt(Val(ht(INIT_KEY_RM300MAX_PER_LINK)))
         m_FileUploadTool = CStr(ht(INIT_KEY_FILE_UPLOAD_TOOL))
+        m_MainUnitIp = CStr(ht("MainUnitIp"))
     End Sub
 
     ''' <summary>

@@ -48,7 +48,7 @@ Partial Public Class UserControlInputEvent
 
             ' Set Default Function No
             m_Rows(n).Func.SelectedIndex = m_InputItems.IndexOfFuncItems( _
-                                m_SetData.Emergency.Va(n).SoundSourceNameIdx)
+                                m_SetData.Emergency.Input(n).SoundSourceNameIdx)
             ' The function selection has to be in place first, because the Mode, Cont1, Cont2 and
             ' Cont3 lists below are chosen from Func.SelectedItem. With no selection they are
             ' hidden.
@@ -115,7 +115,7 @@ Partial Public Class UserControlInputEvent
 
             ' Set Default Function No
             m_Rows(n).Func.SelectedIndex = m_InputItems.IndexOfFuncItems( _
-                                m_SetData.Emergency.E(m_UnitNo)(n).SoundSourceNameIdx)
+                                m_SetData.Emergency.Ve(m_UnitNo)(n).SoundSourceNameIdx)
             m_Rows(n).Func.EndUpdate()
 
             ' Set Conttion Item1
@@ -372,16 +372,16 @@ Partial Public Class UserControlInputEvent
         ' stays at index -1.
         Select Case m_DispType
             Case UserControlInputEvent.DispType.GeneralVA
-                m_Rows(idx).Cont1.SelectedIndex = m_InputItems.IndexOfCont1Items(item.No, m_SetData.General.Va(idx).ZoneNameIdx)
+                m_Rows(idx).Cont1.SelectedIndex = m_InputItems.IndexOfCont1Items(item.No, m_SetData.General.Input(idx).ZoneNameIdx)
 
             Case UserControlInputEvent.DispType.GeneralE
-                m_Rows(idx).Cont1.SelectedIndex = m_InputItems.IndexOfCont1Items(item.No, m_SetData.General.E(m_UnitNo)(idx).ZoneNameIdx)
+                m_Rows(idx).Cont1.SelectedIndex = m_InputItems.IndexOfCont1Items(item.No, m_SetData.General.Ve(m_UnitNo)(idx).ZoneNameIdx)
 
             Case UserControlInputEvent.DispType.EmergencyVA
-                m_Rows(idx).Cont1.SelectedIndex = m_InputItems.IndexOfCont1Items(item.No, m_SetData.Emergency.Va(idx).ZoneNameIdx)
+                m_Rows(idx).Cont1.SelectedIndex = m_InputItems.IndexOfCont1Items(item.No, m_SetData.Emergency.Input(idx).ZoneNameIdx)
 
             Case UserControlInputEvent.DispType.EmergencyE
-                m_Rows(idx).Cont1.SelectedIndex = m_InputItems.IndexOfCont1Items(item.No, m_SetData.Emergency.E(m_UnitNo)(idx).ZoneNameIdx)
+                m_Rows(idx).Cont1.SelectedIndex = m_InputItems.IndexOfCont1Items(item.No, m_SetData.Emergency.Ve(m_UnitNo)(idx).ZoneNameIdx)
 
             Case UserControlInputEvent.DispType.RM300MF
                 ' 本体モードの場合
@@ -436,24 +436,24 @@ Partial Public Class UserControlInputEvent
         Select Case m_DispType
             Case UserControlInputEvent.DispType.GeneralVA
                 m_Rows(idx).Cont2.SelectedIndex = _
-                        m_InputItems.IndexOfCont2Items(item.No, m_SetData.General.Va(idx).OutputTerminalNameIdx)
+                        m_InputItems.IndexOfCont2Items(item.No, m_SetData.General.Input(idx).OutputTerminalNameIdx)
 
             Case UserControlInputEvent.DispType.GeneralE
                 m_Rows(idx).Cont2.SelectedIndex = _
-                        m_InputItems.IndexOfCont2Items(item.No, m_SetData.General.E(m_UnitNo)(idx).OutputTerminalNameIdx)
+                        m_InputItems.IndexOfCont2Items(item.No, m_SetData.General.Ve(m_UnitNo)(idx).OutputTerminalNameIdx)
 
             Case UserControlInputEvent.DispType.EmergencyVA
                 ' For these sound sources, a zone value of 255 sets the stored output terminal to
                 ' 0 and keeps Cont2 hidden. This writes into m_SetData during display, not only
                 ' when the user edits.
-                Select Case m_SetData.Emergency.Va(idx).SoundSourceNameIdx
+                Select Case m_SetData.Emergency.Input(idx).SoundSourceNameIdx
                     Case 1, 2, 6, 7
                         ' Zone が無設定の場合にText与えない
-                        If m_SetData.Emergency.Va(idx).ZoneNameIdx = 255 Then
+                        If m_SetData.Emergency.Input(idx).ZoneNameIdx = 255 Then
                             ' フラグを倒す
                             enabled = False
                             ' 値を初期化
-                            m_SetData.Emergency.Va(idx).OutputTerminalNameIdx = 0
+                            m_SetData.Emergency.Input(idx).OutputTerminalNameIdx = 0
                             ' Cont2を不可視に設定
                             m_Rows(idx).Cont2.Visible = False
                         End If
@@ -461,19 +461,19 @@ Partial Public Class UserControlInputEvent
 
                 End Select
                 m_Rows(idx).Cont2.SelectedIndex = _
-                        m_InputItems.IndexOfCont2Items(item.No, m_SetData.Emergency.Va(idx).OutputTerminalNameIdx)
+                        m_InputItems.IndexOfCont2Items(item.No, m_SetData.Emergency.Input(idx).OutputTerminalNameIdx)
 
             Case UserControlInputEvent.DispType.EmergencyE
                 ' The source numbers here differ from the EmergencyVA list, but the same 255 rule
                 ' and reset apply.
-                Select Case m_SetData.Emergency.E(m_UnitNo)(idx).SoundSourceNameIdx
+                Select Case m_SetData.Emergency.Ve(m_UnitNo)(idx).SoundSourceNameIdx
                     Case 1, 6, 7, 8
                         ' Zone が無設定の場合にText与えない
-                        If m_SetData.Emergency.E(m_UnitNo)(idx).ZoneNameIdx = 255 Then
+                        If m_SetData.Emergency.Ve(m_UnitNo)(idx).ZoneNameIdx = 255 Then
                             ' フラグを倒す
                             enabled = False
                             ' 値を初期化
-                            m_SetData.Emergency.E(m_UnitNo)(idx).OutputTerminalNameIdx = 0
+                            m_SetData.Emergency.Ve(m_UnitNo)(idx).OutputTerminalNameIdx = 0
                             ' Cont2を不可視に設定
                             m_Rows(idx).Cont2.Visible = False
                         End If
@@ -481,7 +481,7 @@ Partial Public Class UserControlInputEvent
 
                 End Select
                 m_Rows(idx).Cont2.SelectedIndex = _
-                        m_InputItems.IndexOfCont2Items(item.No, m_SetData.Emergency.E(m_UnitNo)(idx).OutputTerminalNameIdx)
+                        m_InputItems.IndexOfCont2Items(item.No, m_SetData.Emergency.Ve(m_UnitNo)(idx).OutputTerminalNameIdx)
 
             Case UserControlInputEvent.DispType.RM300MF
                 ' 本体モードの場合
@@ -535,10 +535,10 @@ Partial Public Class UserControlInputEvent
         Select Case m_DispType
             Case UserControlInputEvent.DispType.EmergencyVA
                 m_Rows(idx).Cont3.SelectedIndex = _
-                    m_InputItems.IndexOfModeItems(item.No, m_SetData.Emergency.Va(idx).BreakFuncIdx)
+                    m_InputItems.IndexOfModeItems(item.No, m_SetData.Emergency.Input(idx).BreakFuncIdx)
             Case UserControlInputEvent.DispType.EmergencyE
                 m_Rows(idx).Cont3.SelectedIndex = _
-                    m_InputItems.IndexOfModeItems(item.No, m_SetData.Emergency.E(m_UnitNo)(idx).BreakFuncIdx)
+                    m_InputItems.IndexOfModeItems(item.No, m_SetData.Emergency.Ve(m_UnitNo)(idx).BreakFuncIdx)
         End Select
 
         m_Rows(idx).Cont3.EndUpdate()
@@ -569,10 +569,10 @@ Partial Public Class UserControlInputEvent
         Select Case m_DispType
             Case UserControlInputEvent.DispType.EmergencyVA
                 m_Rows(idx).Mode.SelectedIndex = _
-                    m_InputItems.IndexOfModeItems(item.No, m_SetData.Emergency.Va(idx).ModeIdx)
+                    m_InputItems.IndexOfModeItems(item.No, m_SetData.Emergency.Input(idx).ModeIdx)
             Case UserControlInputEvent.DispType.EmergencyE
                 m_Rows(idx).Mode.SelectedIndex = _
-                    m_InputItems.IndexOfModeItems(item.No, m_SetData.Emergency.E(m_UnitNo)(idx).ModeIdx)
+                    m_InputItems.IndexOfModeItems(item.No, m_SetData.Emergency.Ve(m_UnitNo)(idx).ModeIdx)
         End Select
 
         m_Rows(idx).Mode.EndUpdate()
@@ -839,10 +839,10 @@ Partial Public Class UserControlInputEvent
             Case UserControlInputEvent.DispType.GeneralVA
                 ' A new function resets zone and output to 0, so no choice made from the old
                 ' function's lists is kept.
-                If m_SetData.General.Va(tag).SoundSourceNameIdx <> item.No Then
-                    m_SetData.General.Va(tag).SoundSourceNameIdx = item.No
-                    m_SetData.General.Va(tag).ZoneNameIdx = 0
-                    m_SetData.General.Va(tag).OutputTerminalNameIdx = 0
+                If m_SetData.General.Input(tag).SoundSourceNameIdx <> item.No Then
+                    m_SetData.General.Input(tag).SoundSourceNameIdx = item.No
+                    m_SetData.General.Input(tag).ZoneNameIdx = 0
+                    m_SetData.General.Input(tag).OutputTerminalNameIdx = 0
                     change = True
                 End If
 
@@ -851,32 +851,32 @@ Partial Public Class UserControlInputEvent
                 ' The function is stored only when LocalInput is 0. Otherwise change stays False,
                 ' the data keeps the old function, and the dependent lists are not refreshed.
                 If m_SetData.Configuration.Ve(m_UnitNo).LocalInput = 0 Then
-                    If m_SetData.General.E(m_UnitNo)(tag).SoundSourceNameIdx <> item.No Then
-                        m_SetData.General.E(m_UnitNo)(tag).SoundSourceNameIdx = item.No
-                        m_SetData.General.E(m_UnitNo)(tag).ZoneNameIdx = 0
-                        m_SetData.General.E(m_UnitNo)(tag).OutputTerminalNameIdx = 0
+                    If m_SetData.General.Ve(m_UnitNo)(tag).SoundSourceNameIdx <> item.No Then
+                        m_SetData.General.Ve(m_UnitNo)(tag).SoundSourceNameIdx = item.No
+                        m_SetData.General.Ve(m_UnitNo)(tag).ZoneNameIdx = 0
+                        m_SetData.General.Ve(m_UnitNo)(tag).OutputTerminalNameIdx = 0
                         change = True
                     End If
                 End If
 
             Case UserControlInputEvent.DispType.EmergencyVA
                 ' Emergency rows also reset mode and break function.
-                If m_SetData.Emergency.Va(tag).SoundSourceNameIdx <> item.No Then
-                    m_SetData.Emergency.Va(tag).SoundSourceNameIdx = item.No
-                    m_SetData.Emergency.Va(tag).ZoneNameIdx = 0
-                    m_SetData.Emergency.Va(tag).OutputTerminalNameIdx = 0
-                    m_SetData.Emergency.Va(tag).ModeIdx = 0
-                    m_SetData.Emergency.Va(tag).BreakFuncIdx = 0
+                If m_SetData.Emergency.Input(tag).SoundSourceNameIdx <> item.No Then
+                    m_SetData.Emergency.Input(tag).SoundSourceNameIdx = item.No
+                    m_SetData.Emergency.Input(tag).ZoneNameIdx = 0
+                    m_SetData.Emergency.Input(tag).OutputTerminalNameIdx = 0
+                    m_SetData.Emergency.Input(tag).ModeIdx = 0
+                    m_SetData.Emergency.Input(tag).BreakFuncIdx = 0
                     change = True
                 End If
 
             Case UserControlInputEvent.DispType.EmergencyE
-                If m_SetData.Emergency.E(m_UnitNo)(tag).SoundSourceNameIdx <> item.No Then
-                    m_SetData.Emergency.E(m_UnitNo)(tag).SoundSourceNameIdx = item.No
-                    m_SetData.Emergency.E(m_UnitNo)(tag).ZoneNameIdx = 0
-                    m_SetData.Emergency.E(m_UnitNo)(tag).OutputTerminalNameIdx = 0
-                    m_SetData.Emergency.E(m_UnitNo)(tag).ModeIdx = 0
-                    m_SetData.Emergency.E(m_UnitNo)(tag).BreakFuncIdx = 0
+                If m_SetData.Emergency.Ve(m_UnitNo)(tag).SoundSourceNameIdx <> item.No Then
+                    m_SetData.Emergency.Ve(m_UnitNo)(tag).SoundSourceNameIdx = item.No
+                    m_SetData.Emergency.Ve(m_UnitNo)(tag).ZoneNameIdx = 0
+                    m_SetData.Emergency.Ve(m_UnitNo)(tag).OutputTerminalNameIdx = 0
+                    m_SetData.Emergency.Ve(m_UnitNo)(tag).ModeIdx = 0
+                    m_SetData.Emergency.Ve(m_UnitNo)(tag).BreakFuncIdx = 0
                     change = True
                 End If
 

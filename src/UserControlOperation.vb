@@ -371,7 +371,7 @@ Public Class UserControlOperation
         If rm < m_SetData.Configuration.VaMfNumber Then
             ext = ext + m_SetData.Configuration.VaMf(GetRmMfIndex()).Rm320Number * 2
         Else
-            ext = ext + m_SetData.Configuration.Rm(GetRmMfIndex()).Rm210Number
+            ext = ext + m_SetData.Configuration.VaRm(GetRmMfIndex()).Rm210Number
         End If
         Return ext
     End Function
@@ -607,7 +607,7 @@ Public Class UserControlOperation
             For i = 0 To 4
                 ComboBoxOperationExtendedRmNumber.Items.Add(i.ToString)
             Next i
-            ComboBoxOperationExtendedRmNumber.SelectedIndex = m_SetData.Configuration.Rm(GetRmMfIndex()).Rm210Number
+            ComboBoxOperationExtendedRmNumber.SelectedIndex = m_SetData.Configuration.VaRm(GetRmMfIndex()).Rm210Number
             m_Page = enumPage.RMSwitch
             m_ExtRMNo = 0
         End If
@@ -631,8 +631,8 @@ Public Class UserControlOperation
                 ChangeDisplayPageData()
             End If
         Else
-            If m_SetData.Configuration.Rm(GetRmMfIndex()).Rm210Number <> cmb.SelectedIndex Then
-                m_SetData.Configuration.Rm(GetRmMfIndex()).Rm210Number = cmb.SelectedIndex
+            If m_SetData.Configuration.VaRm(GetRmMfIndex()).Rm210Number <> cmb.SelectedIndex Then
+                m_SetData.Configuration.VaRm(GetRmMfIndex()).Rm210Number = cmb.SelectedIndex
                 m_ExtRMNo = 0
                 ChangeDisplayPageData()
             End If
@@ -667,15 +667,15 @@ Public Class UserControlOperation
 
     Private Sub PictureBoxDispEmergencySw_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBoxDispEmergencySw.MouseClick
         If e.Button = Windows.Forms.MouseButtons.Left Then
-            ' A left click flips between Emergency and Reset. The on image marks Emergency, as in
+            ' A left click flips between Start and Confirm. The on image marks Start, as in
             ' PanelEmgSwitch_VisibleChanged.
             With m_SetData.Emergency.Sw
                 Select Case .Emergency
-                    Case ClassEmergencySw.enumEmergency.Emergency
-                        .Emergency = ClassEmergencySw.enumEmergency.Reset
+                    Case ClassEmgSwData.EmergencyKind.Start
+                        .Emergency = ClassEmgSwData.EmergencyKind.Confirm
                         PictureBoxDispEmergencySw.Image = My.Resources.radio_button_off
                     Case Else
-                        .Emergency = ClassEmergencySw.enumEmergency.Emergency
+                        .Emergency = ClassEmgSwData.EmergencyKind.Start
                         PictureBoxDispEmergencySw.Image = My.Resources.radio_button_on
                 End Select
             End With
@@ -684,15 +684,15 @@ Public Class UserControlOperation
 
     Private Sub PictureBoxDispEvacuateSw_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBoxDispEvacuateSw.MouseClick
         If e.Button = Windows.Forms.MouseButtons.Left Then
-            ' The on image marks the Reset state of Evacuate, matching
+            ' The on image marks EvacuateEV (TB_SwEvacuate(0), the label's text), matching
             ' PanelEmgSwitch_VisibleChanged. Keep both in step.
             With m_SetData.Emergency.Sw
                 Select Case .Evacuate
-                    Case ClassEmergencySw.enumEvacuate.Reset
-                        .Evacuate = ClassEmergencySw.enumEvacuate.Evacuate
+                    Case ClassEmgSwData.EvacuateKind.EvacuateEV
+                        .Evacuate = ClassEmgSwData.EvacuateKind.Disable
                         PictureBoxDispEvacuateSw.Image = My.Resources.radio_button_off
                     Case Else
-                        .Evacuate = ClassEmergencySw.enumEvacuate.Reset
+                        .Evacuate = ClassEmgSwData.EvacuateKind.EvacuateEV
                         PictureBoxDispEvacuateSw.Image = My.Resources.radio_button_on
                 End Select
             End With
@@ -701,14 +701,14 @@ Public Class UserControlOperation
 
     Private Sub PictureBoxDispAlertSw_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBoxDispAlertSw.MouseClick
         If e.Button = Windows.Forms.MouseButtons.Left Then
-            ' The on image marks Release, matching PanelEmgSwitch_VisibleChanged.
+            ' The on image marks AlertEV (TB_SwAlert(0), the label's text), matching PanelEmgSwitch_VisibleChanged.
             With m_SetData.Emergency.Sw
                 Select Case .Alert
-                    Case ClassEmergencySw.enumAlert.Release
-                        .Alert = ClassEmergencySw.enumAlert.Alert
+                    Case ClassEmgSwData.AlertKind.AlertEV
+                        .Alert = ClassEmgSwData.AlertKind.Disable
                         PictureBoxDispAlertSw.Image = My.Resources.radio_button_off
                     Case Else
-                        .Alert = ClassEmergencySw.enumAlert.Release
+                        .Alert = ClassEmgSwData.AlertKind.AlertEV
                         PictureBoxDispAlertSw.Image = My.Resources.radio_button_on
                 End Select
             End With
@@ -717,14 +717,14 @@ Public Class UserControlOperation
 
     Private Sub PictureBoxDispResetSw_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBoxDispResetSw.MouseClick
         If e.Button = Windows.Forms.MouseButtons.Left Then
-            ' The on image marks Release, matching PanelEmgSwitch_VisibleChanged.
+            ' The on image marks EmergencyReset (TB_SwReset(0), the label's text), matching PanelEmgSwitch_VisibleChanged.
             With m_SetData.Emergency.Sw
                 Select Case .Reset
-                    Case ClassEmergencySw.enumReset.Release
-                        .Reset = ClassEmergencySw.enumReset.Reset
+                    Case ClassEmgSwData.ResetKind.EmergencyReset
+                        .Reset = ClassEmgSwData.ResetKind.Disable
                         PictureBoxDispResetSw.Image = My.Resources.radio_button_off
                     Case Else
-                        .Reset = ClassEmergencySw.enumReset.Release
+                        .Reset = ClassEmgSwData.ResetKind.EmergencyReset
                         PictureBoxDispResetSw.Image = My.Resources.radio_button_on
                 End Select
             End With
@@ -739,25 +739,25 @@ Public Class UserControlOperation
         If PanelEmgSwitch.Visible = True Then
             With m_SetData.Emergency.Sw
                 Select Case .Emergency
-                    Case ClassEmergencySw.enumEmergency.Emergency
+                    Case ClassEmgSwData.EmergencyKind.Start
                         PictureBoxDispEmergencySw.Image = My.Resources.radio_button_on
                     Case Else
                         PictureBoxDispEmergencySw.Image = My.Resources.radio_button_off
                 End Select
                 Select Case .Evacuate
-                    Case ClassEmergencySw.enumEvacuate.Reset
+                    Case ClassEmgSwData.EvacuateKind.EvacuateEV
                         PictureBoxDispEvacuateSw.Image = My.Resources.radio_button_on
                     Case Else
                         PictureBoxDispEvacuateSw.Image = My.Resources.radio_button_off
                 End Select
                 Select Case .Alert
-                    Case ClassEmergencySw.enumAlert.Release
+                    Case ClassEmgSwData.AlertKind.AlertEV
                         PictureBoxDispAlertSw.Image = My.Resources.radio_button_on
                     Case Else
                         PictureBoxDispAlertSw.Image = My.Resources.radio_button_off
                 End Select
                 Select Case .Reset
-                    Case ClassEmergencySw.enumReset.Release
+                    Case ClassEmgSwData.ResetKind.EmergencyReset
                         PictureBoxDispResetSw.Image = My.Resources.radio_button_on
                     Case Else
                         PictureBoxDispResetSw.Image = My.Resources.radio_button_off

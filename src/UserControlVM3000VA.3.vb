@@ -93,10 +93,10 @@ Partial Class UserControlVM3000VA
         '''''' アンプ表示
         Select Case (m_SetData.Configuration.SystemType)
             ' The master role leaves LabelAmp.Text as it was.
-            Case SystemSettingDef.SystemTypeKind.SYS_MASTER    'マスター
-            Case SystemSettingDef.SystemTypeKind.SYS_STANDBY   'スタンバイアンプ
+            Case enumSystemType.ONE_NOT_STANDBY_AMP    'マスター
+            Case enumSystemType.ONE_STANDBY_AMP   'スタンバイアンプ
                 LabelAmp.Text = ClsLanguage.LabelStandbyAmp
-            Case SystemSettingDef.SystemTypeKind.SYS_SUB       'サブアンプ
+            Case enumSystemType.TWO_BGM_PAGE       'サブアンプ
                 LabelAmp.Text = ClsLanguage.LabelSubAmp
         End Select
 
@@ -168,7 +168,7 @@ Partial Class UserControlVM3000VA
                             Case 1, 2, 3, 4      'RM-320MF
                                 iRmNum = m_SetData.Configuration.VaMf(iRmNo).Rm320Number
                             Case 6, 7, 8, 9      'RM-210M
-                                iRmNum = m_SetData.Configuration.Rm(iRmNo).Rm210Number
+                                iRmNum = m_SetData.Configuration.VaRm(iRmNo).Rm210Number
                         End Select
                         ' An extension number of zero or less leaves the label blank instead of
                         ' formatting it.
@@ -255,9 +255,9 @@ Partial Class UserControlVM3000VA
 
         ''''''スピーカバスアンプ
         Select Case m_SetData.Configuration.SystemType
-            Case SystemSettingDef.SystemTypeKind.SYS_MASTER 'マスター
+            Case enumSystemType.ONE_NOT_STANDBY_AMP 'マスター
                 SetVisibleAmp(False)
-            Case SystemSettingDef.SystemTypeKind.SYS_STANDBY, SystemSettingDef.SystemTypeKind.SYS_SUB 'スタンバイアンプ・サブアンプ
+            Case enumSystemType.ONE_STANDBY_AMP, enumSystemType.TWO_BGM_PAGE 'スタンバイアンプ・サブアンプ
                 SetVisibleAmp(True)
         End Select
 

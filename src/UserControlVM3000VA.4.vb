@@ -151,7 +151,7 @@ Partial Public Class UserControlVM3000VA
         onOffValue = e.OnOff
 
         Select Case onOffValue
-            Case OnOff.ON
+            Case enumRmBoxOnOff.ON_DOWN
                 'IPMが予備を含めた場合に最大値以上であれば実行する。
                 If (m_SetData.Configuration.VaMfNumber + m_SetData.Configuration.VaRmNumber >= 8) Then
                     ' Eight units fill both lines of four slots. Clearing the flag makes the
@@ -163,7 +163,7 @@ Partial Public Class UserControlVM3000VA
                 m_RmAddEnabled = True
 
                 Select Case selRmType
-                    Case RmType.Mf '300MF
+                    Case enumRmType.RM300MF '300MF
                         'IPMの"Vacant"になっているラックを選択状態にする処理
                         m_SelRmNum = 0
                         For lineIdx = 0 To 1
@@ -200,7 +200,7 @@ Partial Public Class UserControlVM3000VA
                             Next
                         Next
 
-                    Case RmType.Rm200M ' 200M, 300RAIU, 300LR, MGW
+                    Case enumRmType.RM200M ' 200M, 300RAIU, 300LR, MGW
                         'IPMがVacantになっているラックを選択状態にする処理
                         m_SelRmNum = 0
                         For lineIdx = 0 To 1
@@ -244,7 +244,7 @@ Partial Public Class UserControlVM3000VA
 
                 DrawRmLineCnctSelRm(DrawKind.Select_, m_SelRm, m_SelRmNum, 1)
 
-            Case OnOff.OFF
+            Case enumRmBoxOnOff.OFF_UP
                 ' An OFF with no successful ON has no highlights to clear.
                 If m_RmAddEnabled = False Then
                     Return
@@ -298,13 +298,13 @@ Partial Public Class UserControlVM3000VA
                 ' VaRmId is 1-based and the detail screen takes a 0-based index, so ID 1 opens
                 ' entry 0.
                 cntlRmId = m_SetData.Configuration.VaRmId(rmLine, rmNoIdx) - 1
-                JumpToSelectDisplay(DisplayIndex.RM300MF, 0, selRmId, cntlRmId, 0)
+                JumpToSelectDisplay(enumSETDATA.OPERATION_MF_SW, 0, selRmId, cntlRmId, 0)
             ' List 0 holds MF units and list 1 holds RM-family units. Empty slots and other kinds
             ' open nothing.
             Case 6, 7, 8, 9 'RM200M/RM300mLR/300RAIU/MGW'
                 selRmId = 1
                 cntlRmId = m_SetData.Configuration.VaRmId(rmLine, rmNoIdx) - 1
-                JumpToSelectDisplay(DisplayIndex.RM200M, 0, selRmId, cntlRmId, 0)
+                JumpToSelectDisplay(enumSETDATA.OPERATION_RM_SW, 0, selRmId, cntlRmId, 0)
             Case Else        '上記以外の場合
         End Select
 
@@ -425,7 +425,7 @@ Partial Public Class UserControlVM3000VA
 
             ' An RM unit may not go into a slot whose next slot already holds an MF unit (kind 1
             ' to 4).
-            If eRmKind = RmType.Rm200M Then
+            If eRmKind = enumRmType.RM200M Then
                 otherKind = m_SetData.Configuration.VaRmKind(rmLine, rmNoIdx + 1)
                 If otherKind >= 1 AndAlso otherKind < 5 Then
                     Return
@@ -858,7 +858,7 @@ Partial Public Class UserControlVM3000VA
             Return
         End If
 
-        Call JumpToSelectDisplay(DisplayIndex.Configuration, 0, -1, -1, -1)
+        Call JumpToSelectDisplay(enumSETDATA.SYSTEM, 0, -1, -1, -1)
     End Sub
 
     'ラックの種類を削除する
