@@ -369,6 +369,7 @@ Public Class ClassRmLabelPrint
         ppvSetup.Document = printDoc
         ppvSetup.StartPosition = FormStartPosition.CenterScreen
         ppvSetup.Size = New Size(600, 480)
+        EnablePreviewPrint(ppvSetup)
         ppvSetup.ShowDialog()
         ppvSetup.Dispose()
     End Sub
@@ -528,7 +529,7 @@ Public Class ClassRmLabelPrint
         ' Text is centred both ways and clipped to the cell.
         strFormat.Alignment = StringAlignment.Center
         strFormat.LineAlignment = StringAlignment.Center
-        g.DrawString(printStr, printFont, Brushes.Black, drawRct, strFormat)
+        DrawPrintText(g, printStr, printFont, drawRct, strFormat)
     End Sub
 
     ''' <summary>
@@ -585,7 +586,7 @@ Public Class ClassRmLabelPrint
         Dim maxPageNumber As Integer
 
         '印刷部数設定が行われる
-        If (e.PrintAction <> PrintAction.PrintToPreview) Then
+        If Not IsPrintPreview(sender, e) Then
             ' For a real print, the page range offered is the count found by the last preview run.
             pd = CType(sender, PrintDocument)
 
@@ -629,7 +630,7 @@ Public Class ClassRmLabelPrint
     Private Sub PrintDocumentRmLabel_EndPrint(ByVal sender As Object, _
                                             ByVal e As Printing.PrintEventArgs)
         'ページ数
-        If (e.PrintAction = PrintAction.PrintToPreview) Then
+        If IsPrintPreview(sender, e) Then
             ' Only a preview run sets the page count used by a later print dialog.
             m_PageCount = m_PrintingPage
         End If
@@ -1401,7 +1402,7 @@ Public Class ClassRmLabelPrint
     ''' Selects A4 when the printer lists it, else the default paper stays. landscape 1 selects
     ''' landscape; 0 and any other value select portrait.
     ''' </summary>
-    Public Sub SetPrintPaperA4(ByVal landscape As Integer, ByVal doc As System.Drawing.Printing.PrintDocument)
+    Public Shared Sub SetPrintPaperA4(ByVal landscape As Integer, ByVal doc As System.Drawing.Printing.PrintDocument)
         Dim sz As System.Drawing.Printing.PaperSize
         For Each sz In doc.PrinterSettings.PaperSizes
             If sz.Kind = PaperKind.A4 Then

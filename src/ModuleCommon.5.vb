@@ -2590,7 +2590,10 @@ Partial Public Module ModuleCommon
                 For grp_idx = 0 To SURV_GROUP_IDX_MAX
                     key = String.Format(SDF_KEY_MAINTENANCE_SURVEILLANCE_GRP_VA, grp_idx + 1)
                     If hash.ContainsKey(key) Then
-                        ret = SetMemoryFromSurvGroup(grp_idx, hash)
+                        ret_sub = SetMemoryFromSurvGroup(grp_idx, hash)
+                        If ret_sub <> RTC_NOERR Then
+                            ret = ret_sub
+                        End If
                     End If
                 Next
 
@@ -2598,7 +2601,10 @@ Partial Public Module ModuleCommon
                 ' The old-format loader runs only when the newer COM_TIME key is absent and
                 ' SURVEILLANCE_VA is present. ConvertSurvAckEvent is called after it, so it works
                 ' on the data the old loader just stored.
-                ret = SetMemoryFromSurvOld(hash)
+                ret_sub = SetMemoryFromSurvOld(hash)
+                If ret_sub <> RTC_NOERR Then
+                    ret = ret_sub
+                End If
                 ConvertSurvAckEvent()
             End If
 

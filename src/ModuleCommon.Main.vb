@@ -248,6 +248,8 @@ Partial Public Module ModuleCommon
                 mUserControlMatrix1.Visible = True
                 mUserControlErrorListTool1.Visible = True
         End Select
+        ' The grid ends where the tools end.
+        mUserControlMatrix1.Height = mUserControlZoneTool1.Bottom - mUserControlMatrix1.Top
     End Sub
 
     ''' <summary>

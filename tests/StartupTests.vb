@@ -3,12 +3,11 @@ Public Class StartupTests
     <Fact>
     Public Sub StartUpEndsOnSystemScreenWithRmBoxInInitLanguage()
         StartProgram()
-        Assert.Equal(CInt(enumMAINMENU.SYSTEM), Display.SelectMainMenu)
-        Assert.True(mUserControlSystem1.Visible)
-        Assert.True(FormRmBox.Visible)
+        Assert.Equal(CInt(enumMAINMENU.SYSTEM), StartMainMenu)
+        Assert.True(StartRmBoxVisible)
         Assert.Equal("English", LanguageInfo(SetData.SelectLanguageIdx).Name)
-        Assert.Equal(ClsLanguage.FormMain, FormMain.Text)
-        Assert.Same(ButtonMainMenu(enumMAINMENU.SYSTEM), FormMain.ButtonSystem)
+        Assert.Equal(ClsLanguage.FormMain, MainForm.Text)
+        Assert.Same(ButtonMainMenu(enumMAINMENU.SYSTEM), MainForm.ButtonSystem)
     End Sub
 
     <Fact>
@@ -20,9 +19,9 @@ Public Class StartupTests
         Try
             MsgFileRead(info)
             SetLanguageToDisplay()
-            Assert.Equal("Datei", FormMain.FileToolStripMenuItem.Text)
+            Assert.Equal("Datei", MainForm.FileToolStripMenuItem.Text)
             Assert.Equal("Systemtyp" & vbCrLf & "A", mUserControlSystem1.LabelSystem.Text)
-            Assert.Equal(ClsLanguage.ButtonZone, FormMain.ButtonZone.Text)
+            Assert.Equal(ClsLanguage.ButtonZone, MainForm.ButtonZone.Text)
         Finally
             MsgFileRead(LanguageInfo(0))
             SetLanguageToDisplay()

@@ -6,11 +6,23 @@
 ''' </summary>
 Public Module TestSetup
     Private m_Started As Boolean
+    ' The screen and RM box state right after the start-up, before any test moved on.
+    Public StartMainMenu As Integer
+    Public StartRmBoxVisible As Boolean
+
+    ''' <summary>The program's main window (its default instance).</summary>
+    Public ReadOnly Property MainForm() As FormMain
+        Get
+            Return Global.VM3000.My.MyProject.Forms.FormMain
+        End Get
+    End Property
 
     Public Sub StartProgram()
         If Not m_Started Then
-            FormMain.Show()
+            MainForm.Show()
             Application.DoEvents()
+            StartMainMenu = Display.SelectMainMenu
+            StartRmBoxVisible = Global.VM3000.My.MyProject.Forms.FormRmBox.Visible
             m_Started = True
         End If
     End Sub
