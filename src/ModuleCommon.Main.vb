@@ -14,7 +14,7 @@ Partial Public Module ModuleCommon
         BUTTON_BACK_COLOR = Color.FromArgb(51, 51, 51)
 
         ' Init.txt, the language files and SetData_Default.vmd lie beside the program.
-        m_FolderApl = Path.GetDirectoryName(GetType(ModuleCommon).Assembly.Location)
+        m_FolderApl = AppDomain.CurrentDomain.BaseDirectory
         Directory.CreateDirectory(m_FolderTmp)
 
         Dim appender As New log4net.Appender.FileAppender()

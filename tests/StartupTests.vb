@@ -5,7 +5,7 @@ Public Class StartupTests
         StartProgram()
         Assert.Equal(CInt(enumMAINMENU.SYSTEM), StartMainMenu)
         Assert.True(StartRmBoxVisible)
-        Assert.Equal("English", LanguageInfo(SetData.SelectLanguageIdx).Name)
+        Assert.Equal("English", LanguageInfo(StartLanguageIdx).Name)
         Assert.Equal(ClsLanguage.FormMain, MainForm.Text)
         Assert.Same(ButtonMainMenu(enumMAINMENU.SYSTEM), MainForm.ButtonSystem)
     End Sub
@@ -13,7 +13,7 @@ Public Class StartupTests
     <Fact>
     Public Sub LanguageSwitchRelabelsMenusAndScreens()
         StartProgram()
-        Dim dir As String = Path.GetDirectoryName(GetType(ModuleCommon).Assembly.Location)
+        Dim dir As String = AppDomain.CurrentDomain.BaseDirectory
         File.WriteAllText(Path.Combine(dir, "Test.txt"), "FileToolStripMenuItem = Datei" & vbCrLf & "LabelSystemType = Systemtyp\nA" & vbCrLf)
         Dim info As New ClassLangInfo With {.Name = "Test", .FileName = "Test.txt", .FileExist = True}
         Try

@@ -9,6 +9,7 @@ Public Module TestSetup
     ' The screen and RM box state right after the start-up, before any test moved on.
     Public StartMainMenu As Integer
     Public StartRmBoxVisible As Boolean
+    Public StartLanguageIdx As Integer
 
     ''' <summary>The program's main window (its default instance).</summary>
     Public ReadOnly Property MainForm() As FormMain
@@ -22,6 +23,7 @@ Public Module TestSetup
             MainForm.Show()
             Application.DoEvents()
             StartMainMenu = Display.SelectMainMenu
+            StartLanguageIdx = SetData.SelectLanguageIdx
             StartRmBoxVisible = Global.VM3000.My.MyProject.Forms.FormRmBox.Visible
             m_Started = True
         End If
