@@ -126,6 +126,11 @@ Public Class ClassProgressDialog
             m_Owner.Enabled = False
         End If
         m_Form.Show(owner)
+        ' Opened from a menu item's Click, the window gets no clicks on Mono: the menu keeps the
+        ' pointer grabbed until the handler returns. Taking and releasing the capture ends that
+        ' grab, so Cancel can be clicked.
+        m_Form.Capture = True
+        m_Form.Capture = False
         m_Form.Refresh()
     End Sub
 

@@ -6,8 +6,9 @@ Imports System.IO
 ''' everything runs from the constructor: it builds the pages, then opens a modal print preview,
 ''' and printing starts from the preview. Page 1 is the title page (system figure and the unit
 ''' counts); the pages after it list the naming tables and the surveillance settings as text
-''' tables, the rows the CSV output writes for them. Landscape A4; all layout values are
-''' millimetres, because PrintPage sets the page unit to Millimeter.
+''' tables, the rows the CSV output writes for them. Portrait A4 (Mono's preview draws every page
+''' portrait); all layout values are millimetres, because PrintPage sets the page unit to
+''' Millimeter.
 ''' </summary>
 Public Class ClassSetDataPrint
 
@@ -21,24 +22,25 @@ Public Class ClassSetDataPrint
     Private Const m_FontSize As Integer = 9
     Private Const m_TitleFontSize As Integer = 14
 
-    ' Landscape A4 is 297 x 210 mm.
+    ' Portrait A4 is 210 x 297 mm.
     Private Const PAGE_LEFT As Integer = 15
     Private Const PAGE_TOP As Integer = 15
-    Private Const PAGE_RIGHT As Integer = 282
-    Private Const PAGE_BOTTOM As Integer = 195
+    Private Const PAGE_RIGHT As Integer = 195
+    Private Const PAGE_BOTTOM As Integer = 282
     Private Const LINE_H As Integer = 5
     Private Const TITLE_H As Integer = 10
     ''' <summary>
     ''' Width of one text table column; five fit across the page.
     ''' </summary>
-    Private Const CELL_W As Integer = 50
+    Private Const CELL_W As Integer = 36
 
-    ' Title page: the figure on the left, the unit counts on the right, both under a heading at Y 30.
+    ' Title page: the figure under a heading at Y 30, the unit counts under a heading at Y 195.
     Private Const HEADING_Y As Integer = 30
     Private Const FIGURE_Y As Integer = 37
-    Private Const FIGURE_W As Integer = 185
-    Private Const FIGURE_H As Integer = 158
-    Private Const SYSTEM_X As Integer = 210
+    Private Const FIGURE_W As Integer = 180
+    Private Const FIGURE_H As Integer = 150
+    Private Const SYSTEM_HEADING_Y As Integer = 195
+    Private Const SYSTEM_Y As Integer = 202
     Private Const SYSTEM_LABEL_W As Integer = 55
     Private Const SYSTEM_NUMBER_W As Integer = 15
 
@@ -83,7 +85,7 @@ Public Class ClassSetDataPrint
         AddHandler printDoc.PrintPage, AddressOf PrintDocumentSetData_PrintPage
 
         Dim ppvSetup As New PrintPreviewDialog
-        ClassRmLabelPrint.SetPrintPaperA4(enumPaperLandscape.YOKO, printDoc)
+        ClassRmLabelPrint.SetPrintPaperA4(enumPaperLandscape.TATE, printDoc)
         ppvSetup.Document = printDoc
         ppvSetup.StartPosition = FormStartPosition.CenterScreen
         ppvSetup.Size = New Size(600, 480)
@@ -268,7 +270,8 @@ Public Class ClassSetDataPrint
     End Sub
 
     ''' <summary>
-    ''' Title, then the system figure scaled into its area (aspect kept) and the unit counts.
+    ''' Title, then the system figure scaled into its area (aspect kept) and below it the unit
+    ''' counts.
     ''' RM-320 and RM-210 are counted over the placed RM-300MF (kinds 1-4) and RM-200M (kinds 6-9).
     ''' </summary>
     Private Sub PrintTitlePage(ByVal g As Graphics, ByVal printFont As Font, ByVal boldFont As Font)
@@ -298,10 +301,10 @@ Public Class ClassSetDataPrint
                                   ClsLanguage.PrintNumberOfRM200M, ClsLanguage.PrintNumberOfRM210}
         Dim numbers() As Integer = {cnf.CmnVeNumber, cnf.VaMfNumber, rm320Num, cnf.VaRmNumber, rm210Num}
 
-        DrawString(g, boldFont, ClsLanguage.PrintTitleSystem, SYSTEM_X, HEADING_Y, SYSTEM_LABEL_W + SYSTEM_NUMBER_W, LINE_H, enumSTRALIGN.LEFT)
+        DrawString(g, boldFont, ClsLanguage.PrintTitleSystem, PAGE_LEFT, SYSTEM_HEADING_Y, SYSTEM_LABEL_W + SYSTEM_NUMBER_W, LINE_H, enumSTRALIGN.LEFT)
         For i As Integer = 0 To labels.Length - 1
-            DrawString(g, printFont, labels(i), SYSTEM_X, FIGURE_Y + (i * LINE_H), SYSTEM_LABEL_W, LINE_H, enumSTRALIGN.LEFT)
-            DrawString(g, printFont, numbers(i).ToString(), SYSTEM_X + SYSTEM_LABEL_W, FIGURE_Y + (i * LINE_H), SYSTEM_NUMBER_W, LINE_H, enumSTRALIGN.RIGHT)
+            DrawString(g, printFont, labels(i), PAGE_LEFT, SYSTEM_Y + (i * LINE_H), SYSTEM_LABEL_W, LINE_H, enumSTRALIGN.LEFT)
+            DrawString(g, printFont, numbers(i).ToString(), PAGE_LEFT + SYSTEM_LABEL_W, SYSTEM_Y + (i * LINE_H), SYSTEM_NUMBER_W, LINE_H, enumSTRALIGN.RIGHT)
         Next
     End Sub
 #End Region

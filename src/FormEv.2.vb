@@ -431,6 +431,11 @@ Partial Public Class FormEv
                 CloseWavFaile(fs, True)
                 Return False
             End If
+            ' A PCM fmt chunk may be longer than the 16 bytes read above (18 with the cbSize
+            ' field); its rest is skipped so the next chunk header is read in step.
+            If first_chank_size > 16 Then
+                ret_val = fs.Read(b, 0, first_chank_size - 16)
+            End If
 
 
             'ヘッダチャンク終了

@@ -89,9 +89,11 @@ Public Class FormRmBox
             Dim dragBoxFromMouseDown As Rectangle = New Rectangle(CInt(mouseDownPoint.X - (SystemInformation.DragSize.Width / 2)), CInt(mouseDownPoint.Y - (SystemInformation.DragSize.Height / 2)), SystemInformation.DragSize.Width, SystemInformation.DragSize.Height)
             If Not dragBoxFromMouseDown.Contains(e.X, e.Y) Then
                 Dim bmp As Image = My.Resources.Resources.RM_300MF
-                Dim dgcopy As New DataObject(DataFormats.Bitmap, bmp)
-                ' The drop target reads the module type from the string format; the bitmap only
-                ' supplies the drag image.
+                ' Stored under its type, which is what the VA/VE drop targets ask for
+                ' (GetType(Bitmap)); Mono does not map the "Bitmap" format name to that type.
+                Dim dgcopy As New DataObject(bmp)
+                ' The drop target reads the module type from the string format; the bitmap is
+                ' the picture the slot then shows.
                 dgcopy.SetData(DataFormats.StringFormat, enumRmType.RM300MF)
                 ' DoDragDrop blocks until the drop or cancel, so the next call runs only after the
                 ' drag has ended.
@@ -121,7 +123,9 @@ Public Class FormRmBox
             Dim dragBoxFromMouseDown As Rectangle = New Rectangle(CInt(mouseDownPoint.X - (SystemInformation.DragSize.Width / 2)), CInt(mouseDownPoint.Y - (SystemInformation.DragSize.Height / 2)), SystemInformation.DragSize.Width, SystemInformation.DragSize.Height)
             If Not dragBoxFromMouseDown.Contains(e.X, e.Y) Then
                 Dim bmp As Image = My.Resources.Resources.RM_200M
-                Dim dgcopy As New DataObject(DataFormats.Bitmap, bmp)
+                ' Stored under its type, which is what the VA/VE drop targets ask for
+                ' (GetType(Bitmap)); Mono does not map the "Bitmap" format name to that type.
+                Dim dgcopy As New DataObject(bmp)
                 dgcopy.SetData(DataFormats.StringFormat, enumRmType.RM200M)
                 PanelRM200M.DoDragDrop(dgcopy, DragDropEffects.All)
                 m_EventHandler.InvokeEventRmBox(enumRmBoxID.ID_RM200M, 0)

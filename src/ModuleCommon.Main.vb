@@ -121,6 +121,21 @@ Partial Public Module ModuleCommon
     End Function
 
     ''' <summary>
+    ''' Replaces the value of key in Init.txt, so that the setting holds at the next start.
+    ''' </summary>
+    Private Sub WriteInitValue(ByVal key As String, ByVal value As String)
+        Dim fName As String = Path.Combine(m_FolderApl, DEFINE_FILE)
+        Dim lines As New List(Of String)(File.ReadAllLines(fName, System.Text.Encoding.UTF8))
+        Dim idx As Integer = lines.FindIndex(Function(l) l.Split("="c)(0).Trim() = key)
+        If idx < 0 Then
+            lines.Add(key & " = " & value)
+        Else
+            lines(idx) = key & " = " & value
+        End If
+        File.WriteAllLines(fName, lines.ToArray())
+    End Sub
+
+    ''' <summary>
     ''' Loads the language file of info into the message table; "\n" in a text is a line break.
     ''' </summary>
     Public Sub MsgFileRead(ByVal info As ClassLangInfo)
@@ -189,6 +204,7 @@ Partial Public Module ModuleCommon
         End Get
         Set(ByVal value As Boolean)
             m_ShowEvTransWarning = If(value, 1, 0)
+            WriteInitValue(INIT_KEY_EV_UPLOAD_WARNING, CStr(m_ShowEvTransWarning))
         End Set
     End Property
 

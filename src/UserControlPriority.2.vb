@@ -513,8 +513,14 @@ Partial Public Class UserControlPriority
 								InputCtrls(nDispNum).Priority.Items.Add(New ClassItemDataList(TB_GenPriority(nLoop, 1), CInt(TB_GenPriority(nLoop, 2))))
 							End If
 						Next
-						' LocalInputPriority is also 1-based, like General.Priority.
-						InputCtrls(nDispNum).Priority.SelectedIndex = m_PriorityItemIdx(m_SetData.General.Priority.LocalInputPriority(nDispNum) - 1)
+						' LocalInputPriority is also 1-based, like General.Priority. This list leaves out 7,
+						' which the setting file reader accepts (the bounds of row 0), so a stored 7 selects
+						' nothing, as a value the general list does not offer does.
+						If m_SetData.General.Priority.LocalInputPriority(nDispNum) = 7 Then
+							InputCtrls(nDispNum).Priority.SelectedIndex = -1
+						Else
+							InputCtrls(nDispNum).Priority.SelectedIndex = m_PriorityItemIdx(m_SetData.General.Priority.LocalInputPriority(nDispNum) - 1)
+						End If
 						SetLocalInputPriorityInfo(InputCtrls(nDispNum))
 						' Rows are stacked with a 3 px gap. Hidden rows take no space, so the
 						' visible ones close up.

@@ -858,7 +858,7 @@ Partial Public Class UserControlVM3000VA
             Return
         End If
 
-        Call JumpToSelectDisplay(enumSETDATA.SYSTEM, 0, -1, -1, -1)
+        Call JumpToSelectDisplay(enumSETDATA.NAMING, 0, -1, -1, -1)
     End Sub
 
     'ラックの種類を削除する

@@ -131,6 +131,51 @@ Public Class PriorityTests
                          End Sub)
     End Sub
 
+    ''' <summary>
+    ''' The setting file reader bounds a local input priority by INPUT1's range, which allows 7 (MIX);
+    ''' the local-input list does not offer 7, so such a file shows the row with no entry chosen.
+    ''' </summary>
+    <Fact>
+    Public Sub LocalInputPriorityOfSevenFromAFileSelectsNothing()
+        StartProgram()
+
+        Dim enc As System.Text.Encoding = System.Text.Encoding.GetEncoding(EncodeName)
+        Dim f As String = Path.Combine(Path.GetTempPath(), "vm3000-priority-localinput7.vmd")
+        Dim oldData As ClassSetData = SetData
+        Dim data As ClassSetData
+        Try
+            SetData = New ClassSetData
+            SetData.Configuration.CmnVeNumber = 1
+            SetData.Configuration.Ve(0).LocalInput = 1
+            SetData.General.Priority.LocalInputPriority(0) = 5
+            WriteSetDataFileText(f, enc)
+            Dim text As String = File.ReadAllText(f, enc)
+            Assert.Contains("-E1 = 5", text)
+            File.WriteAllText(f, text.Replace("-E1 = 5", "-E1 = 7"), enc)
+
+            SetData = New ClassSetData
+            Assert.Equal(CInt(enumSetDataText.OK), ReadSetDataFileText(f, enc))
+            data = SetData
+        Finally
+            SetData = oldData
+        End Try
+        Assert.Equal(7, data.General.Priority.LocalInputPriority(0))
+
+        WithScreen(data, Sub(ctl)
+                             ShowMenu(ctl, 7)
+                             Assert.True(ctl.PanelLocalInputnRow1.Visible)
+                             Assert.Equal(-1, ctl.ComboBoxLocalInputPriority1.SelectedIndex)
+                             Assert.Equal(7, data.General.Priority.LocalInputPriority(0))
+                             Dim expected As String() = Info(7)
+                             Assert.Equal(expected(0), ctl.LabelLocalInputAtt1.Text)
+                             Assert.Equal(expected(2), ctl.LabelLocalInputMstVol1.Text)
+
+                             ' Choosing an entry replaces the 7.
+                             ctl.ComboBoxLocalInputPriority1.SelectedIndex = 1
+                             Assert.Equal(2, data.General.Priority.LocalInputPriority(0))
+                         End Sub)
+    End Sub
+
     <Fact>
     Public Sub RowsFollowPlacedModules()
         StartProgram()

@@ -1,0 +1,250 @@
+Imports System.Reflection
+
+''' <summary>
+''' System screen, RM box and the zone / surveillance validity (issue 13). Each test starts the
+''' program (TestSetup.StartProgram) and works on the program's own set data and controls; the
+''' validity tests put a fresh ClassSetData in place and restore the program's afterwards.
+''' </summary>
+Public Class SystemTests
+
+    Private Shared ReadOnly Property RmBox() As FormRmBox
+        Get
+            Return Global.VM3000.My.MyProject.Forms.FormRmBox
+        End Get
+    End Property
+
+    ' Raises a control's protected On... event method, so its handlers (the program's own code) run.
+    Private Shared Sub Raise(ByVal ctl As Control, ByVal method As String, ByVal e As EventArgs)
+        GetType(Control).GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(ctl, New Object() {e})
+    End Sub
+
+    ' The slot's right-click menu, shown on the slot, and its (only) item clicked.
+    Private Shared Sub RemoveByContextMenu(ByVal va As UserControlVM3000VA, ByVal slot As Panel)
+        Dim menu As ContextMenuStrip = va.ContextMenuStrip1
+        menu.Show(slot, New Point(2, 2))
+        ' Mono records the slot as the menu's SourceControl only on a real right-click, not on Show
+        ' (its field is source_control; .NET sets it in Show).
+        Dim source As FieldInfo = GetType(ContextMenuStrip).GetField("source_control", BindingFlags.Instance Or BindingFlags.NonPublic)
+        If source IsNot Nothing Then
+            source.SetValue(menu, slot)
+        End If
+        GetType(ToolStrip).GetMethod("OnItemClicked", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(menu, New Object() {New ToolStripItemClickedEventArgs(menu.Items(0))})
+        menu.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Rm300MFDraggedFromRmBoxIsPlacedOnVaSlotAndRemovedByContextMenu()
+        StartProgram()
+        Dim va As UserControlVM3000VA = mUserControlSystem1.UserControlVM3000VA1
+        Assert.Equal(0, SetData.Configuration.VaRmKind(0, 0))
+        Dim mfBefore As Integer = SetData.Configuration.VaMfNumber
+
+        ' Press on the RM box tile: FormRmBox's MouseDown tells the VA to offer its free slots.
+        Raise(RmBox.PanelRM300MF, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 10, 10, 0))
+        ' Drop the data the RM box drags (bitmap + module type) on the first slot.
+        Dim dobj As New DataObject(New Bitmap(8, 8))
+        dobj.SetData(DataFormats.StringFormat, enumRmType.RM300MF)
+        Raise(va.PanelRm11, "OnDragDrop", New DragEventArgs(dobj, 0, 0, 0, DragDropEffects.All, DragDropEffects.Copy))
+        Raise(RmBox.PanelRM300MF, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 10, 10, 0))
+
+        Assert.Equal(1, SetData.Configuration.VaRmKind(0, 0))
+        Assert.Equal(1, SetData.Configuration.VaRmId(0, 0))
+        Assert.Equal(mfBefore + 1, SetData.Configuration.VaMfNumber)
+        Assert.NotNull(va.PanelRm11.BackgroundImage)
+        Assert.Same(va.ContextMenuStrip1, va.PanelRm11.ContextMenuStrip)
+
+        ' Right-click menu on the slot: its item removes the module again.
+        RemoveByContextMenu(va, va.PanelRm11)
+        Assert.Equal(0, SetData.Configuration.VaRmKind(0, 0))
+        Assert.Equal(mfBefore, SetData.Configuration.VaMfNumber)
+        Assert.Null(va.PanelRm11.BackgroundImage)
+    End Sub
+
+    <Fact>
+    Public Sub Rm200MDraggedFromRmBoxIsPlacedOnFreeSlotOfTheSecondLine()
+        StartProgram()
+        Dim va As UserControlVM3000VA = mUserControlSystem1.UserControlVM3000VA1
+        Assert.Equal(0, SetData.Configuration.VaRmKind(1, 0))
+        Dim rmBefore As Integer = SetData.Configuration.VaRmNumber
+
+        Raise(RmBox.PictureBoxRM200M, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+        Dim dobj As New DataObject(New Bitmap(8, 8))
+        dobj.SetData(DataFormats.StringFormat, enumRmType.RM200M)
+        Raise(va.PanelRm21, "OnDragDrop", New DragEventArgs(dobj, 0, 0, 0, DragDropEffects.All, DragDropEffects.Copy))
+        Raise(RmBox.PictureBoxRM200M, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+        Try
+            Assert.Equal(CInt(enumRmKind.RM200M_1), SetData.Configuration.VaRmKind(1, 0))
+            Assert.Equal(rmBefore + 1, SetData.Configuration.VaRmNumber)
+            Assert.NotNull(va.PanelRm21.BackgroundImage)
+        Finally
+            RemoveByContextMenu(va, va.PanelRm21)
+        End Try
+        Assert.Equal(0, SetData.Configuration.VaRmKind(1, 0))
+        Assert.Equal(rmBefore, SetData.Configuration.VaRmNumber)
+    End Sub
+
+    <Fact>
+    Public Sub SystemTypeWithStandbyAmplifierRemovesAmplifierCutInputs()
+        StartProgram()
+        Dim sd As ClassSetData = SetData
+        Dim cb As ComboBox = mUserControlSystem1.ComboBoxSystem
+        Assert.Equal(0, sd.Configuration.SystemType)
+        sd.Emergency(2).SoundSourceNameIdx = ClassCtrlInputItems.FuncNo.AmplifierCut_Level
+        sd.Emergency(2).ModeIdx = 1
+        sd.Emergency.Ve(0)(1).SoundSourceNameIdx = ClassCtrlInputItems.FuncNo.AmplifierCut_Pulse
+        sd.Emergency(3).SoundSourceNameIdx = ClassCtrlInputItems.FuncNo.EvacuationEV_Pulse
+        sd.Emergency(3).ZoneNameIdx = 5
+        Try
+            cb.SelectedIndex = enumSystemType.ONE_STANDBY_AMP
+
+            Assert.Equal(1, sd.Configuration.SystemType)
+            Assert.Equal(1, sd.Configuration.CmnStanbyAmpNumber)
+            Assert.Equal(0, sd.Emergency(2).SoundSourceNameIdx)
+            Assert.Equal(0, sd.Emergency(2).ModeIdx)
+            Assert.Equal(0, sd.Emergency.Ve(0)(1).SoundSourceNameIdx)
+            Assert.Equal(CInt(ClassCtrlInputItems.FuncNo.EvacuationEV_Pulse), sd.Emergency(3).SoundSourceNameIdx)
+            Assert.Equal(5, sd.Emergency(3).ZoneNameIdx)
+        Finally
+            cb.SelectedIndex = 0
+            sd.Emergency(3).SoundSourceNameIdx = 0
+            sd.Emergency(3).ZoneNameIdx = 0
+        End Try
+        Assert.Equal(0, sd.Configuration.CmnStanbyAmpNumber)
+    End Sub
+
+    <Fact>
+    Public Sub BackToSystemTypeZeroKeepsAmplifierCut()
+        StartProgram()
+        Dim sd As ClassSetData = SetData
+        mUserControlSystem1.ComboBoxSystem.SelectedIndex = enumSystemType.TWO_BGM_PAGE
+        Try
+            sd.Emergency(4).SoundSourceNameIdx = ClassCtrlInputItems.FuncNo.AmplifierCut_Pulse
+            mUserControlSystem1.ComboBoxSystem.SelectedIndex = 0
+            Assert.Equal(CInt(ClassCtrlInputItems.FuncNo.AmplifierCut_Pulse), sd.Emergency(4).SoundSourceNameIdx)
+        Finally
+            mUserControlSystem1.ComboBoxSystem.SelectedIndex = 0
+            sd.Emergency(4).SoundSourceNameIdx = 0
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub RemoveEventEOLClearsOnlyEndOfLineInputs()
+        StartProgram()
+        Dim saved As ClassSetData = mUserControlSystem1.SetData
+        Dim sd As New ClassSetData
+        sd.Configuration.CmnEOL = 1
+        sd.General(0).SoundSourceNameIdx = ClassCtrlInputItems.FuncNo.EOL
+        sd.General(0).ZoneNameIdx = 2
+        sd.General(1).SoundSourceNameIdx = ClassCtrlInputItems.FuncNo.Input1
+        sd.General(1).ZoneNameIdx = 3
+        sd.General(1).OutputTerminalNameIdx = 2
+        sd.General.Ve(0)(7).SoundSourceNameIdx = ClassCtrlInputItems.FuncNo.EOL
+        sd.General.Ve(0)(7).ZoneNameIdx = 6
+        sd.Emergency(0).SoundSourceNameIdx = ClassCtrlInputItems.FuncNo.EmgEOL
+        sd.Emergency(0).ZoneNameIdx = 1
+        sd.Emergency(1).SoundSourceNameIdx = ClassCtrlInputItems.FuncNo.EvacuationEV_Level
+        sd.Emergency(1).ZoneNameIdx = 4
+        sd.Emergency(1).ModeIdx = 1
+        sd.Emergency.Ve(8)(5).SoundSourceNameIdx = ClassCtrlInputItems.FuncNo.EmgEOL
+        ' EmgEOL's number (5) is EV2 on a general input: not an end-of-line input there.
+        sd.General(2).SoundSourceNameIdx = ClassCtrlInputItems.FuncNo.EmgEOL
+        Try
+            mUserControlSystem1.SetData = sd
+            mUserControlSystem1.RemoveEventEOL()
+        Finally
+            mUserControlSystem1.SetData = saved
+        End Try
+
+        Assert.Equal(0, sd.General(0).SoundSourceNameIdx)
+        Assert.Equal(0, sd.General(0).ZoneNameIdx)
+        Assert.Equal(0, sd.General.Ve(0)(7).SoundSourceNameIdx)
+        Assert.Equal(0, sd.General.Ve(0)(7).ZoneNameIdx)
+        Assert.Equal(0, sd.Emergency(0).SoundSourceNameIdx)
+        Assert.Equal(0, sd.Emergency(0).ZoneNameIdx)
+        Assert.Equal(0, sd.Emergency.Ve(8)(5).SoundSourceNameIdx)
+        Assert.Equal(CInt(ClassCtrlInputItems.FuncNo.Input1), sd.General(1).SoundSourceNameIdx)
+        Assert.Equal(3, sd.General(1).ZoneNameIdx)
+        Assert.Equal(2, sd.General(1).OutputTerminalNameIdx)
+        Assert.Equal(CInt(ClassCtrlInputItems.FuncNo.EvacuationEV_Level), sd.Emergency(1).SoundSourceNameIdx)
+        Assert.Equal(4, sd.Emergency(1).ZoneNameIdx)
+        Assert.Equal(1, sd.Emergency(1).ModeIdx)
+        Assert.Equal(5, sd.General(2).SoundSourceNameIdx)
+    End Sub
+
+    <Fact>
+    Public Sub ZoneIsValidWithAnOutputLineOfAConfiguredUnit()
+        StartProgram()
+        Dim saved As ClassSetData = SetData
+        Dim sd As New ClassSetData
+        sd.Configuration.CmnVeNumber = 1
+        sd(0)(3) = 1      ' VA output 4
+        sd(1)(8) = 1      ' VE1 output 3
+        sd(2)(20) = 1     ' VE3 output 3: VE3 is not configured
+        Try
+            SetData = sd
+            Assert.True(IsValidZone(0))
+            Assert.True(IsValidZone(1))
+            Assert.False(IsValidZone(2))
+            Assert.False(IsValidZone(3))
+            Assert.False(IsValidZone(90))
+
+            ' The event screen offers only valid zones (the zone combo's item No is zone index + 1).
+            Dim items As New ClassCtrlInputItems
+            items.CreateItems(sd, ClassCtrlInputItems.FunctionType.GeneralVA)
+            Assert.False(items.IsDisableItemCont1(ClassCtrlInputItems.FuncNo.EV1, 1, 0))
+            Assert.True(items.IsDisableItemCont1(ClassCtrlInputItems.FuncNo.EV1, 3, 0))
+            Assert.False(items.IsDisableItemCont1(ClassCtrlInputItems.FuncNo.EV1, 0, 0))
+
+            sd.Configuration.CmnVeNumber = 3
+            Assert.True(IsValidZone(2))
+        Finally
+            SetData = saved
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub SurveillanceGroupIsValidWithAnItemOnForTheConfiguration()
+        StartProgram()
+        Dim saved As ClassSetData = SetData
+        Dim sd As New ClassSetData
+        sd.SurvGroup(0)(enumSurvItem.VM3000VA).OnOff(0, 0) = 1
+        sd.SurvGroup(2)(enumSurvItem.STANDBY_AMP).OnOff(0, 0) = 1
+        sd.SurvGroup(3)(enumSurvItem.EMG_RM).OnOff(0, 0) = 1       ' RM-300MF 1
+        sd.SurvGroup(4)(enumSurvItem.VM3000E).OnOff(0, 0) = 1      ' VE1
+        sd.SurvGroup(5)(enumSurvItem.SP1).OnOff(5, 2) = 1          ' VE2 line 6
+        Try
+            SetData = sd
+            Assert.True(IsValidSurv(0))
+            Assert.False(IsValidSurv(1))
+            Assert.False(IsValidSurv(2))
+            Assert.False(IsValidSurv(3))
+            Assert.False(IsValidSurv(4))
+            Assert.False(IsValidSurv(5))
+            Assert.False(IsValidSurv(64))
+
+            sd.Configuration.SystemType = enumSystemType.ONE_STANDBY_AMP
+            sd.Configuration.VaRmKind(0, 0) = 1
+            sd.Configuration.CmnVeNumber = 2
+            Assert.True(IsValidSurv(2))
+            Assert.True(IsValidSurv(3))
+            Assert.True(IsValidSurv(4))
+            Assert.True(IsValidSurv(5))
+
+            ' The program's users of the check: the set data's own test and the event screen's
+            ' surveillance group choice (item No is group index + 1).
+            Assert.True(sd.IsSurvValid())
+            Dim items As New ClassCtrlInputItems
+            items.CreateItems(sd, ClassCtrlInputItems.FunctionType.RM320F)
+            Assert.False(items.IsDisableItemCont1(ClassCtrlInputItems.FuncNo.FailureReceipt, 1, 0))
+            Assert.True(items.IsDisableItemCont1(ClassCtrlInputItems.FuncNo.FailureReceipt, 2, 0))
+            Assert.False(items.IsDisableItemCont1(ClassCtrlInputItems.FuncNo.FailureReceipt, ClassCtrlInputItems.RM_ExternalFailure, 0))
+
+            Dim empty As New ClassSetData
+            SetData = empty
+            Assert.False(empty.IsSurvValid())
+        Finally
+            SetData = saved
+        End Try
+    End Sub
+
+End Class
