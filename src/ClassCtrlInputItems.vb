@@ -164,6 +164,7 @@ Public Class ClassCtrlInputItems
             New FuncItem(8, Contents1Type.Zone, Contents2Type.CtrlOut),
             New FuncItem(9, Contents1Type.Zone, Contents2Type.CtrlOut),
             New FuncItem(10, Contents1Type.Zone, Contents2Type.CtrlOut),
+            New FuncItem(FuncNo.EOL, Contents1Type.AudOut, Contents2Type.None),
             New FuncItem(12, Contents1Type.None, Contents2Type.None),
             New FuncItem(13, Contents1Type.None, Contents2Type.None),
             New FuncItem(14, Contents1Type.None, Contents2Type.None),

@@ -40,6 +40,7 @@ Public Class FormMain
         SetLanguage()
         mUserControlSystem1.SetLanguage()
         mUserControlNaming1.SetLanguage()
+        mUserControlLogMenu1.SetLanguage()
         mUserControlSystem1.InitSystem()
         ShowSystem()
         UpdateErrorListButton()
@@ -65,6 +66,8 @@ Public Class FormMain
     ''' </summary>
     Private Sub ShowSystem()
         JumpToSelectDisplay(enumSETDATA.SYSTEM, 0, 0, 0, 0)
+        mUserControlSystem1.SetVisibleRm(True)
+        mUserControlSystem1.SetVisibleRm()
         SetFormRmBoxLocation()
         FormRmBox.SetData = SetData
         FormRmBox.Show()
@@ -149,6 +152,16 @@ Public Class FormMain
             setData.SelectLanguageIdx = oldData.SelectLanguageIdx
             setData.Network = oldData.Network
         End If
+        For i As Integer = 0 To GEN_INPUT_IDX_MAX
+            setData.General(i).No = i + 1
+            For e As Integer = 0 To VE_NUMBER_MAX - 1
+                setData.General.Ve(e)(i).No = i + 1
+                setData.Emergency.Ve(e)(i).No = i + 1
+            Next
+        Next
+        For i As Integer = 0 To EMG_INPUT_IDX_MAX
+            setData.Emergency(i).No = i + 1
+        Next
     End Sub
 
     ''' <summary>
@@ -158,6 +171,11 @@ Public Class FormMain
         If SetData.Configuration.VaName = "" Then
             SetData.Configuration.VaName = ClsLanguage.LabelVa
         End If
+        For g As Integer = 0 To SURV_GROUP_IDX_MAX
+            For n As Integer = 0 To SURV_ITEM_IDX_MAX
+                SetData.SurvGroup(g)(n).Item = TB_SurvItemInfo(n, 0)
+            Next
+        Next
     End Sub
 
     ''' <summary>

@@ -114,7 +114,6 @@ Partial Public Module ModuleCommon
         dgv.SelectionMode = DataGridViewSelectionMode.FullRowSelect
         dgv.MultiSelect = False
         dgv.RowHeadersVisible = False
-        dgv.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.DisplayedCells
 
         For Each header As String In New String() {ClsLanguage.ItemsLog_1, ClsLanguage.ItemsLog_2, ClsLanguage.ItemsLog_3, _
                                                     ClsLanguage.ItemsLog_4, ClsLanguage.ItemsLog_5, ClsLanguage.ItemsLog_6, _
@@ -125,20 +124,22 @@ Partial Public Module ModuleCommon
         Next
 
         logInfo = CType(m_LogInfo, ClassLogInfo)
-        If logInfo Is Nothing Then
-            Exit Sub
+        If logInfo IsNot Nothing Then
+            For i = 0 To logInfo.LogBinArray.Count - 1
+                If TypeOf logInfo.LogBinArray(i) Is ClassLogBinData Then
+                    logData = New ClassLogData
+                    ConvToDispMsg(i + 1, CType(logInfo.LogBinArray(i), ClassLogBinData), logData)
+                Else
+                    logData = CType(logInfo.LogBinArray(i), ClassLogData)
+                End If
+                dgv.Rows.Add(logData.No, logData.Dat, logData.Tim, logData.Mode, logData.Kind, logData.Equipment, _
+                             logData.Address, logData.Factor, logData.Content1, logData.Content2, logData.Content3, logData.Action)
+            Next
         End If
 
-        For i = 0 To logInfo.LogBinArray.Count - 1
-            If TypeOf logInfo.LogBinArray(i) Is ClassLogBinData Then
-                logData = New ClassLogData
-                ConvToDispMsg(i + 1, CType(logInfo.LogBinArray(i), ClassLogBinData), logData)
-            Else
-                logData = CType(logInfo.LogBinArray(i), ClassLogData)
-            End If
-            dgv.Rows.Add(logData.No, logData.Dat, logData.Tim, logData.Mode, logData.Kind, logData.Equipment, _
-                         logData.Address, logData.Factor, logData.Content1, logData.Content2, logData.Content3, logData.Action)
-        Next
+        ' Set once the rows are in: Mono sizes the columns for the rows present when the mode is
+        ' set and leaves out a row added after it.
+        dgv.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.DisplayedCells
 
         If selRow >= 0 AndAlso selRow < dgv.RowCount Then
             dgv.CurrentCell = dgv(0, selRow)
@@ -156,11 +157,11 @@ Partial Public Module ModuleCommon
         Dim unit As String
         Dim rm As String
         Dim expandedRm As String
+        Dim position As Integer
 
         dgv.SelectionMode = DataGridViewSelectionMode.FullRowSelect
         dgv.MultiSelect = False
         dgv.RowHeadersVisible = False
-        dgv.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.DisplayedCells
 
         For Each header As String In New String() {ClsLanguage.ItemsErrorList_1, ClsLanguage.ItemsErrorList_2, ClsLanguage.ItemsErrorList_3, _
                                                     ClsLanguage.ItemsErrorList_4, ClsLanguage.ItemsErrorList_5, ClsLanguage.ItemsErrorList_6, _
@@ -202,23 +203,32 @@ Partial Public Module ModuleCommon
             End If
 
             ' RmMf: 1 RM-300MF (extensions RM-320), 2 RM-200M (extensions RM-210); 0 none.
+            ' PositionIdx numbers the module's own switches from 0 and runs on through its
+            ' extensions (as ResetErrorZoneInfo reads it); an extension's switch is shown with its
+            ' number on that extension.
             rm = ""
             expandedRm = ""
+            position = info.PositionIdx + 1
             Select Case info.RmMf
                 Case 1
                     rm = ClsLanguage.LabelRM300MF & " " & info.RmMfNo
                     If info.ExpandedRmNo <> 0 Then
                         expandedRm = ClsLanguage.LabelRM320 & " " & info.ExpandedRmNo
+                        position = (info.PositionIdx - 4) Mod RM320_SW_MAX + 1
                     End If
                 Case 2
                     rm = ClsLanguage.LabelRM200M & " " & info.RmMfNo
                     If info.ExpandedRmNo <> 0 Then
                         expandedRm = ClsLanguage.LabelRM210 & " " & info.ExpandedRmNo
+                        position = (info.PositionIdx - RM200_SW_MAX) Mod 10 + 1
                     End If
             End Select
 
-            dgv.Rows.Add(info.No, message, ClsLanguage.ButtonOperation, menu2, unit, rm, expandedRm, info.PositionIdx + 1, info.Data)
+            dgv.Rows.Add(info.No, message, ClsLanguage.ButtonOperation, menu2, unit, rm, expandedRm, position, info.Data)
         Next
+
+        ' As for the log: set after the rows, so the last row is measured too.
+        dgv.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.DisplayedCells
     End Sub
 
 #End Region

@@ -85,4 +85,31 @@ Public Class NamingTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' A click on the VA panel of the System screen opens the Naming screen on the VA page.
+    ''' </summary>
+    <Fact>
+    Public Sub VaPanelClickOpensNamingOnTheVaPage()
+        StartProgram()
+
+        Try
+            MainForm.ButtonSystem.PerformClick()
+            Application.DoEvents()
+            Assert.True(mUserControlSystem1.Visible)
+
+            GetType(Control).GetMethod("OnMouseClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke( _
+                mUserControlSystem1.UserControlVM3000VA1.PanelVM3000VA, New Object() {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
+            Application.DoEvents()
+
+            Assert.False(mUserControlSystem1.Visible)
+            Assert.True(mUserControlNaming1.Visible)
+            Assert.True(mUserControlNaming1.PanelVa.Visible)
+            Assert.False(mUserControlNaming1.PanelE.Visible)
+            Assert.Equal(0, mUserControlNaming1.ComboBoxVaVe.SelectedIndex)
+        Finally
+            MainForm.ButtonSystem.PerformClick()
+            Application.DoEvents()
+        End Try
+    End Sub
+
 End Class

@@ -48,15 +48,6 @@ Public Class PrintTests
     End Sub
 
     ''' <summary>
-    ''' Takes a placed module off its VA slot through the slot's right-click menu.
-    ''' </summary>
-    Private Shared Sub RemoveRm(ByVal va As UserControlVM3000VA, ByVal slot As Panel)
-        va.ContextMenuStrip1.Show(slot, New Point(2, 2))
-        va.ContextMenuStrip1.Items(0).PerformClick()
-        va.ContextMenuStrip1.Close()
-    End Sub
-
-    ''' <summary>
     ''' Runs open, which shows a modal form of type T. Once that form is up, inspect runs on it and
     ''' the form is closed, so open returns. Fails when no such form was shown; a modal form of
     ''' another type that stays up for 10 s is closed, so the test cannot hang.
@@ -152,6 +143,7 @@ Public Class PrintTests
         Application.DoEvents()
         Dim va As UserControlVM3000VA = mUserControlSystem1.UserControlVM3000VA1
         Dim cnf As ClassConfigurationData = SetData.Configuration
+        Dim saved As ClassSetData = ProgramSetData.Save()
         Try
             ' RM-300MF on the first slot of both lines, RM-200M second on line 1.
             PlaceRm(RmBox.PanelRM300MF, enumRmType.RM300MF, va.PanelRm11)
@@ -217,22 +209,7 @@ Public Class PrintTests
             ' Nothing in a fifth column.
             Assert.True(Ink(page, 142, 40, 28, 140) = 0, "no fifth strip")
         Finally
-            For Each slot As Panel In New Panel() {va.PanelRm11, va.PanelRm21, va.PanelRm12}
-                If slot.BackgroundImage IsNot Nothing Then
-                    RemoveRm(va, slot)
-                End If
-            Next
-            For unit As Integer = 0 To 1
-                For sw As Integer = 0 To 3
-                    cnf.VaMf(unit)(sw).Name = ""
-                Next
-            Next
-            For sw As Integer = 0 To 3
-                cnf(0)(sw).Name = ""
-            Next
-            For sw As Integer = 0 To 9
-                cnf(0).RSw(sw).Name = ""
-            Next
+            ProgramSetData.Restore(saved)
         End Try
     End Sub
 

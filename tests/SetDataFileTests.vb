@@ -1,7 +1,3 @@
-' For tests/SetDataFileTests.vb. Uses StartProgram() of tests/TestSetup.vb (set data, logger, ClsLanguage, tables).
-' Checked privately: 7/7 pass once ModuleCommon.5.vb:2593/2601 keep an earlier error code
-' (ret_sub = SetMemoryFromSurvGroup(...) / SetMemoryFromSurvOld(...); If ret_sub <> RTC_NOERR Then ret = ret_sub);
-' without that mend BrokenValue... and MissingKey... get 0, because the group loop overwrites ret.
 ''' <summary>
 ''' Set data files: the writer (OutputSetDataFileText through WriteSetDataFileText) against the
 ''' program's own reader (ReadSetDataFileText = SaveSetDataFileText + SetMemoryFromSetDataFileText),
@@ -404,6 +400,50 @@ Public Class SetDataFileTests
                 SetData = New ClassSetData
                 Assert.Equal(SURV_ITEM_IDX_MAX, ReadSetDataFileText(f, Utf8))
                 Assert.Equal(0, SetData.Configuration.CmnVeNumber)
+            End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' A file in the old surveillance format (one setting straight under SURVEILLANCE, with TIME,
+    ''' and no COM_TIME or groups) is read as surveillance group 1 and the first surveillance time,
+    ''' and an RM-320F Fault ACK switch without a group is pointed at group 1.
+    ''' </summary>
+    <Fact>
+    Public Sub OldFormatSurveillanceIsReadAsGroupOne()
+        WithSetData(
+            Sub()
+                Dim f As String = TempFile("old.vmd")
+                SetData.Configuration.CmnVeNumber = 1
+                SetData.Configuration.VaMfNumber = 1
+                SetData.Configuration.VaRmKind(0, 0) = 1
+                SetData.Configuration.VaMf(0).Rm320Number = 1
+                SetData.Configuration.VaMf(0).Rm320(0).Sw(2).FuncIdx = 2
+                SetData.Configuration.VaMf(0).Rm320(0).Sw(2).ZoneNameIdx = 0
+                WriteSetDataFileText(f, Utf8)
+                ' The MAINTENANCE block in the old format.
+                Dim lines As New List(Of String)(File.ReadAllLines(f, Utf8))
+                Dim i As Integer = lines.IndexOf("[MAINTENANCE]")
+                lines.RemoveRange(i, lines.Count - i)
+                lines.AddRange({"[MAINTENANCE]", "SURVEILLANCE", "-VA = 1", "-EVDATA = 0", "-E1 = 1", "-EMG_RM1 = 1", "-BATTERY0 = 1", "-BATTERY1 = 0",
+                                "-SPSHORT = 3,8", "-EARTH0 = 0", "-EARTH1 = 1", "-DS0 = 0", "-DS1 = 0", "-EMGCIN = 2", "-EXTAMP0 = 0", "-EXTAMP1 = 0", "-STANDBY = 1", "-TIME = 05:00,2"})
+                File.WriteAllLines(f, lines.ToArray(), Utf8)
+
+                SetData = New ClassSetData
+                Assert.Equal(CInt(enumSetDataText.OK), ReadSetDataFileText(f, Utf8))
+                With SetData.SurvGroup(0)
+                    Assert.Equal(1, .Surv(0).OnOff(0, 0))
+                    Assert.Equal(1, .Surv(2).OnOff(0, 0))
+                    Assert.Equal(1, .Surv(3).OnOff(0, 0))
+                    Assert.Equal(1, .Surv(4).OnOff(0, 0))
+                    Assert.Equal(1, .Surv(5).OnOff(2, 0))
+                    Assert.Equal(1, .Surv(5).OnOff(1, 1))
+                    Assert.Equal(1, .Surv(6).OnOff(0, 1))
+                    Assert.Equal(1, .Surv(8).OnOff(1, 0))
+                    Assert.Equal(1, .Surv(11).OnOff(0, 0))
+                End With
+                Assert.Equal(5, SetData.SurvTime(0).Hour)
+                Assert.Equal(2, SetData.SurvTime(0).Interval)
+                Assert.Equal(1, SetData.Configuration.VaMf(0).Rm320(0).Sw(2).ZoneNameIdx)
             End Sub)
     End Sub
 
