@@ -95,14 +95,16 @@ Public Class FormRmBox
                 ' The drop target reads the module type from the string format; the bitmap is
                 ' the picture the slot then shows.
                 dgcopy.SetData(DataFormats.StringFormat, enumRmType.RM300MF)
+                ' Clearing the point stops further moves from starting a second drag until the
+                ' next press. It is cleared before the drag, not after: Mono ends its drag loop with
+                ' Application.DoEvents, which can deliver a queued move here before DoDragDrop
+                ' returns, and a second drag started then swallows the drop.
+                mouseDownPoint = Point.Empty
                 ' DoDragDrop blocks until the drop or cancel, so the next call runs only after the
                 ' drag has ended.
                 PanelRM300MF.DoDragDrop(dgcopy, DragDropEffects.All)
 
                 m_EventHandler.InvokeEventRmBox(enumRmBoxID.ID_RM300MF, 0)
-                ' Clearing the point stops further moves from starting a second drag until the
-                ' next press.
-                mouseDownPoint = Point.Empty
             End If
         End If
     End Sub
@@ -127,9 +129,9 @@ Public Class FormRmBox
                 ' (GetType(Bitmap)); Mono does not map the "Bitmap" format name to that type.
                 Dim dgcopy As New DataObject(bmp)
                 dgcopy.SetData(DataFormats.StringFormat, enumRmType.RM200M)
+                mouseDownPoint = Point.Empty
                 PanelRM200M.DoDragDrop(dgcopy, DragDropEffects.All)
                 m_EventHandler.InvokeEventRmBox(enumRmBoxID.ID_RM200M, 0)
-                mouseDownPoint = Point.Empty
             End If
         End If
     End Sub

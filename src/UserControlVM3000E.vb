@@ -1386,6 +1386,12 @@ Public Class UserControlVM3000E
             SetRmId(rmNoIdx, numData)
         End If
 
+        ' The RM box ends the add (OnOff 0) when DoDragDrop returns. On Mono the drop can arrive
+        ' after that end, which has then hidden this slot as still empty, so the end is raised
+        ' again for the placed unit. On Windows the drop comes first and the slot is still shown.
+        If rmBox.Visible = False Then
+            m_EventHandler.InvokeEventRmBox(numData, enumRmBoxOnOff.OFF_UP)
+        End If
     End Sub
 
     ''' <summary>

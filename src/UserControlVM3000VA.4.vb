@@ -446,6 +446,12 @@ Partial Public Class UserControlVM3000VA
         'エラー一覧ボタンの背景色を変更する
         UpdateErrorListButton()
 
+        ' The RM box ends the add (OnOff 0) when DoDragDrop returns. On Mono the drop can arrive
+        ' after that end, which has then hidden this slot as still empty, so the end is raised
+        ' again for the placed unit. On Windows the drop comes first and the slot is still shown.
+        If rm.Visible = False Then
+            m_EventHandler.InvokeEventRmBox(eRmKind, enumRmBoxOnOff.OFF_UP)
+        End If
     End Sub
 
     Private Sub PanelRm1_DragLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles _
