@@ -67,11 +67,6 @@ Public Module ModuleCommon
     '  アプリケーションデータ
     Public m_FolderApl As String
     Public Const DEFINE_FILE As String = "Init.txt"
-    ''' <summary>
-    ''' Public non-constant Strings in a Module start as Nothing. These keys hold no value until
-    ''' they are assigned at run time.
-    ''' </summary>
-
     'VM3000x
 
     '  設定データ
