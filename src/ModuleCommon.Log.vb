@@ -114,20 +114,10 @@ Partial Public Module ModuleCommon
 
         Try
             Using sw As New StreamWriter(path, False, Encoding.UTF8)
-                sw.WriteLine(JoinLogCsvRow(New String() {ClsLanguage.ItemsLog_1, ClsLanguage.ItemsLog_2, ClsLanguage.ItemsLog_3,
-                    ClsLanguage.ItemsLog_4, ClsLanguage.ItemsLog_5, ClsLanguage.ItemsLog_6, ClsLanguage.ItemsLog_7,
-                    ClsLanguage.ItemsLog_8, ClsLanguage.ItemsLog_9, ClsLanguage.ItemsLog_10, ClsLanguage.ItemsLog_11,
-                    ClsLanguage.ItemsLog_12}))
+                sw.WriteLine(JoinLogCsvRow(LogItemTitles()))
                 If logInfo IsNot Nothing Then
-                    ' Same items as the log grid: a ClassLogBinData through ConvToDispMsg, a
-                    ' ClassLogData (from LogCsvInput) as it is.
                     For i As Integer = 0 To logInfo.LogBinArray.Count - 1
-                        If TypeOf logInfo.LogBinArray(i) Is ClassLogBinData Then
-                            logData = New ClassLogData
-                            ConvToDispMsg(i + 1, CType(logInfo.LogBinArray(i), ClassLogBinData), logData)
-                        Else
-                            logData = CType(logInfo.LogBinArray(i), ClassLogData)
-                        End If
+                        logData = GetLogDispData(logInfo, i)
                         sw.WriteLine(JoinLogCsvRow(New String() {CStr(logData.No), logData.Dat, logData.Tim, logData.Mode,
                             logData.Kind, logData.Equipment, logData.Address, logData.Factor, logData.Content1,
                             logData.Content2, logData.Content3, logData.Action}))
@@ -185,6 +175,31 @@ Partial Public Module ModuleCommon
         CType(m_LogInfo, ClassLogInfo).LogBinArray = rows
 
         Return 0
+    End Function
+
+    ''' <summary>
+    ''' The log's column titles (ClsLanguage.ItemsLog_1..12), for the log grid and the log CSV.
+    ''' </summary>
+    Public Function LogItemTitles() As String()
+        Return New String() {ClsLanguage.ItemsLog_1, ClsLanguage.ItemsLog_2, ClsLanguage.ItemsLog_3,
+            ClsLanguage.ItemsLog_4, ClsLanguage.ItemsLog_5, ClsLanguage.ItemsLog_6, ClsLanguage.ItemsLog_7,
+            ClsLanguage.ItemsLog_8, ClsLanguage.ItemsLog_9, ClsLanguage.ItemsLog_10, ClsLanguage.ItemsLog_11,
+            ClsLanguage.ItemsLog_12}
+    End Function
+
+    ''' <summary>
+    ''' Record i of the displayed log as the log grid and the log CSV show it: a ClassLogBinData
+    ''' (ReadLogFile) through ConvToDispMsg, numbered from 1; a ClassLogData (LogCsvInput) as it is.
+    ''' </summary>
+    Public Function GetLogDispData(ByVal logInfo As ClassLogInfo, ByVal i As Integer) As ClassLogData
+        Dim logData As ClassLogData
+
+        If TypeOf logInfo.LogBinArray(i) Is ClassLogBinData Then
+            logData = New ClassLogData
+            ConvToDispMsg(i + 1, CType(logInfo.LogBinArray(i), ClassLogBinData), logData)
+            Return logData
+        End If
+        Return CType(logInfo.LogBinArray(i), ClassLogData)
     End Function
 
     ''' <summary>

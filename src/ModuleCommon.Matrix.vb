@@ -99,9 +99,8 @@ Partial Public Module ModuleCommon
     End Sub
 
     ''' <summary>
-    ''' Log: the records held in m_LogInfo (a ClassLogInfo, filled by ReadLogFile / LogCsvInput).
-    ''' Each LogBinArray item is either a ClassLogBinData record, shown through ConvToDispMsg and
-    ''' numbered from 1, or a ClassLogData row shown as it is.
+    ''' Log: the records held in m_LogInfo (a ClassLogInfo, filled by ReadLogFile / LogCsvInput),
+    ''' each shown as GetLogDispData gives it.
     ''' </summary>
     Private Sub CreateDataGridViewLog(ByVal dgv As DataGridView)
         Dim logInfo As ClassLogInfo
@@ -115,10 +114,7 @@ Partial Public Module ModuleCommon
         dgv.MultiSelect = False
         dgv.RowHeadersVisible = False
 
-        For Each header As String In New String() {ClsLanguage.ItemsLog_1, ClsLanguage.ItemsLog_2, ClsLanguage.ItemsLog_3, _
-                                                    ClsLanguage.ItemsLog_4, ClsLanguage.ItemsLog_5, ClsLanguage.ItemsLog_6, _
-                                                    ClsLanguage.ItemsLog_7, ClsLanguage.ItemsLog_8, ClsLanguage.ItemsLog_9, _
-                                                    ClsLanguage.ItemsLog_10, ClsLanguage.ItemsLog_11, ClsLanguage.ItemsLog_12}
+        For Each header As String In LogItemTitles()
             dgv.Columns.Add(New DataGridViewTextBoxColumn)
             dgv.Columns(dgv.ColumnCount - 1).HeaderText = header
         Next
@@ -126,12 +122,7 @@ Partial Public Module ModuleCommon
         logInfo = CType(m_LogInfo, ClassLogInfo)
         If logInfo IsNot Nothing Then
             For i = 0 To logInfo.LogBinArray.Count - 1
-                If TypeOf logInfo.LogBinArray(i) Is ClassLogBinData Then
-                    logData = New ClassLogData
-                    ConvToDispMsg(i + 1, CType(logInfo.LogBinArray(i), ClassLogBinData), logData)
-                Else
-                    logData = CType(logInfo.LogBinArray(i), ClassLogData)
-                End If
+                logData = GetLogDispData(logInfo, i)
                 dgv.Rows.Add(logData.No, logData.Dat, logData.Tim, logData.Mode, logData.Kind, logData.Equipment, _
                              logData.Address, logData.Factor, logData.Content1, logData.Content2, logData.Content3, logData.Action)
             Next

@@ -177,9 +177,7 @@ Partial Public Class UserControlPriority
 
     Private Sub ClearCIInput(ByVal data As ClassInputData, ByVal funcNo As Integer)
         If data.SoundSourceNameIdx = funcNo Then
-            data.SoundSourceNameIdx = 0
-            data.ZoneNameIdx = 0
-            data.OutputTerminalNameIdx = 0
+            UserControlSystem.ResetGenInput(data)
         End If
     End Sub
 

@@ -83,7 +83,7 @@ Partial Class UserControlSystem
     End Function
 
     ' 汎用入力を機能なしに戻す（イベント画面で機能を変えたときと同じ項目）
-    Private Sub ResetGenInput(ByVal input As ClassInputData)
+    Friend Shared Sub ResetGenInput(ByVal input As ClassInputData)
         input.SoundSourceNameIdx = 0
         input.ZoneNameIdx = 0
         input.OutputTerminalNameIdx = 0
