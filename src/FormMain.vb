@@ -189,6 +189,10 @@ Public Class FormMain
         ElseIf ret <> enumSetDataText.OK Then
             ShowWarning(ClsLanguage.ErrorMessageSetFileBroken, Me)
         End If
+        If ret <> enumSetDataText.OK Then
+            ' Only part of a file was read: Save goes through Save As, as after New.
+            m_SetDataFilePath = ""
+        End If
         If isErrorListInfo() Then
             SaveErrorSummaryInfo()
             ResetErrorInfo()

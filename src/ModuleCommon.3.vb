@@ -469,10 +469,19 @@ Partial Public Module ModuleCommon
     'Function name: CheckInputName
     '
     'Description  : 入力項目の必須チェック
+    '               0:OK（未入力を含む）、1:空白のみ、INPUTNAME_ERROR:文字数オーバーまたは
+    '               設定データファイルの値に書けない文字（値の区切り文字、改行）
+    '               The reader takes any result but 0 of a switch name as a broken line, and
+    '               files hold empty names, so an empty name is 0.
     '*********************************************************************
     Public Function CheckInputName(ByVal KeyCode As String) As Integer
         Dim ret As Integer = 0
 
+        If KeyCode.Length > STRING_LENGTH_MAX OrElse KeyCode.IndexOfAny((SDF_VAL_DELIMITATION & vbCrLf).ToCharArray()) >= 0 Then
+            ret = INPUTNAME_ERROR
+        ElseIf KeyCode <> "" AndAlso KeyCode.Trim() = "" Then
+            ret = 1
+        End If
 
         Return ret
     End Function
@@ -788,7 +797,9 @@ Partial Public Module ModuleCommon
 
                 Select Case Unit
                     Case 0
+                        m_SetData.Emergency(PositionIdx).OutputTerminalNameIdx = ModuleConst.ZERO
                     Case Else
+                        m_SetData.Emergency.Ve(Unit - 1)(PositionIdx).OutputTerminalNameIdx = ModuleConst.ZERO
                 End Select
 
 

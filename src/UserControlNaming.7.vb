@@ -302,17 +302,11 @@ Partial Public Class UserControlNaming
     '名称チェック
     '----------------------------------------------------------------------------
     ''' <summary>
-    ''' The same check as the setting file reader: at most STRING_LENGTH_MAX characters and no
-    ''' INPUTNAME_ERROR from CheckInputName.
+    ''' The same check as the setting file reader and the Event screen's name boxes: no
+    ''' INPUTNAME_ERROR from CheckInputName (too long, or a character a set data value can't hold).
     ''' </summary>
     Private Function IsValidName(ByVal name As String) As Boolean
-        If name.Length > STRING_LENGTH_MAX Then
-            Return False
-        End If
-        If CheckInputName(name) = INPUTNAME_ERROR Then
-            Return False
-        End If
-        Return True
+        Return CheckInputName(name) <> INPUTNAME_ERROR
     End Function
 
     ''' <summary>
@@ -491,7 +485,7 @@ Partial Public Class UserControlNaming
         End If
 
         If Not IsValidName(box.Text) Then
-            ErrorProvider1.SetError(box, ClsLanguage.ErrorMessageInputOutOfRange)
+            ShowWarning(ClsLanguage.ErrorMessageInputOutOfRange, Me)
             e.Cancel = True
         End If
     End Sub

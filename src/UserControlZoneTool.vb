@@ -104,13 +104,23 @@ Public Class UserControlZoneTool
     End Sub
 #End Region
 
+    ''' <summary>
+    ''' A name that CheckInputName refuses is not stored; Validating warns and keeps the focus.
+    ''' </summary>
     Private Sub TextBoxZoneName_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBoxZoneName.TextChanged
-        If m_ZoneIdx < 0 Then
+        If m_ZoneIdx < 0 OrElse CheckInputName(TextBoxZoneName.Text) = INPUTNAME_ERROR Then
             Exit Sub
         End If
 
         m_SetData(m_ZoneIdx).Name = TextBoxZoneName.Text
         mUserControlMatrix1.DataGridView1(0, m_ZoneIdx).Value = TextBoxZoneName.Text
+    End Sub
+
+    Private Sub TextBoxZoneName_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles TextBoxZoneName.Validating
+        If TextBoxZoneName.Enabled AndAlso CheckInputName(TextBoxZoneName.Text) = INPUTNAME_ERROR Then
+            ShowWarning(ClsLanguage.ErrorMessageInputOutOfRange, Me)
+            e.Cancel = True
+        End If
     End Sub
 
     ''' <summary>

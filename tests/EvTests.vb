@@ -1,4 +1,5 @@
 Imports System.Linq
+Imports System.Reflection
 Imports System.Text
 
 ''' <summary>
@@ -11,6 +12,9 @@ Friend Class DialogAnswers
 
     Public ReadOnly Messages As New List(Of String)
     Public Answer As DialogResult
+    ' A file dialog (Open / Save) takes this path and its Open / Save button, or is cancelled
+    ' while it is empty; its title is recorded.
+    Public FileName As String = ""
     Private ReadOnly m_Timer As New Windows.Forms.Timer With {.Interval = 50}
 
     Public Sub New(ByVal answer As DialogResult)
@@ -34,8 +38,23 @@ Friend Class DialogAnswers
             ElseIf TypeOf f Is FormEvWarning Then
                 Messages.Add(DirectCast(f, FormEvWarning).LabelMsg.Text)
                 f.DialogResult = DialogResult.OK
+            ElseIf f.GetType().Name = "DialogForm" Then
+                AnswerFileDialog(f)
             End If
         Next
+    End Sub
+
+    ' Mono's file dialog is a form of its own that holds the dialog ("owner") and its controls.
+    Private Sub AnswerFileDialog(ByVal f As Form)
+        Const flags As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic
+        Dim dlg As FileDialog = CType(f.GetType().GetField("owner", flags).GetValue(f), FileDialog)
+        Messages.Add(dlg.Title)
+        If FileName = "" Then
+            CType(GetType(FileDialog).GetField("cancelButton", flags).GetValue(dlg), Button).PerformClick()
+        Else
+            CType(GetType(FileDialog).GetField("fileNameComboBox", flags).GetValue(dlg), ComboBox).Text = FileName
+            CType(GetType(FileDialog).GetField("openSaveButton", flags).GetValue(dlg), Button).PerformClick()
+        End If
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose

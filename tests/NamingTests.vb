@@ -50,10 +50,14 @@ Public Class NamingTests
             ctl.ComboBoxVaAIInputTone2.SelectedIndex = 2
             Assert.Equal(2, data.Naming.VaAIInput(1).PreAnnounceTone)
 
-            ' A name longer than STRING_LENGTH_MAX is marked, keeps the focus and is not stored.
+            ' A name longer than STRING_LENGTH_MAX is marked, keeps the focus with a warning and is
+            ' not stored.
             ctl.TextBoxVaAIInputName1.Text = New String("A"c, STRING_LENGTH_MAX + 1)
             Assert.NotEqual("", ctl.ErrorProvider1.GetError(ctl.TextBoxVaAIInputName1))
-            Assert.False(LeaveBox(ctl.TextBoxVaAIInputName1))
+            Using answers As New DialogAnswers(DialogResult.OK)
+                Assert.False(LeaveBox(ctl.TextBoxVaAIInputName1))
+                Assert.Equal(New String() {ClsLanguage.ErrorMessageInputOutOfRange}, answers.Messages.ToArray())
+            End Using
             Assert.Equal("Lobby Mic", data.Naming.VaAIInput(0).Name)
 
             ' STRING_LENGTH_MAX characters are accepted and the mark goes.

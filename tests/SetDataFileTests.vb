@@ -368,6 +368,99 @@ Public Class SetDataFileTests
             End Sub)
     End Sub
 
+    ''' <summary>
+    ''' File > Open of a good file, then of a broken one: File > Save then asks for a file name, as
+    ''' after New, and the good file stays as it was.
+    ''' </summary>
+    <Fact>
+    Public Sub SaveAfterAFailedOpenDoesNotWriteTheEarlierFile()
+        StartProgram()
+        Dim saved As ClassSetData = ProgramSetData.Save()
+        Dim good As String = TempFile("good.vmd")
+        Dim broken As String = TempFile("broken-open.vmd")
+        Try
+            StartFromNew()
+            SetData.Configuration.CmnVeNumber = 2
+            WriteSetDataFileText(good, Utf8)
+            Dim goodText As String = File.ReadAllText(good, Utf8)
+            File.WriteAllText(broken, goodText.Replace("VM3000E = 2", "VM3000E = two"), Utf8)
+            StartFromNew()
+            Using answers As New DialogAnswers(DialogResult.No)
+                answers.FileName = good
+                MainForm.OpenToolStripMenuItem.PerformClick()
+                Assert.Equal(2, SetData.Configuration.CmnVeNumber)
+                answers.FileName = broken
+                MainForm.OpenToolStripMenuItem.PerformClick()
+                Assert.Contains(ClsLanguage.ErrorMessageSetFileBroken, answers.Messages)
+
+                answers.Messages.Clear()
+                answers.FileName = ""
+                MainForm.SaveToolStripMenuItem.PerformClick()
+                Assert.Equal(New String() {ClsLanguage.MessageSaveFileDialogTitle}, answers.Messages.ToArray())
+            End Using
+            Assert.Equal(goodText, File.ReadAllText(good, Utf8))
+        Finally
+            ProgramSetData.Restore(saved)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' A name that a set data value can't hold (the value delimiter, a line break) or that is too
+    ''' long is refused by CheckInputName (an empty name, as files hold, is not); the Zone, Naming and Event screens' name boxes don't
+    ''' store it and warn, and the reader reports a file that holds one.
+    ''' </summary>
+    <Fact>
+    Public Sub NameThatASetDataValueCannotHoldIsRefused()
+        StartProgram()
+        Assert.Equal(0, CheckInputName(""))
+        Assert.Equal(1, CheckInputName("  "))
+        Assert.Equal(0, CheckInputName("Room 5 = Hall"))
+        Assert.Equal(0, CheckInputName(New String("x"c, STRING_LENGTH_MAX)))
+        Assert.Equal(INPUTNAME_ERROR, CheckInputName(New String("x"c, STRING_LENGTH_MAX + 1)))
+        Assert.Equal(INPUTNAME_ERROR, CheckInputName("Room" & vbLf & "5"))
+
+        Dim saved As ClassSetData = ProgramSetData.Save()
+        Try
+            StartFromNew()
+            Using answers As New DialogAnswers(DialogResult.OK)
+                JumpToSelectDisplay(enumSETDATA.ZONE_ZONE, 0, 0, 0, 0)
+                mUserControlMatrix1.DataGridView1.CurrentCell = mUserControlMatrix1.DataGridView1(0, 8)
+                mUserControlZoneTool1.TextBoxZoneName.Text = "Room"
+                mUserControlZoneTool1.TextBoxZoneName.Text = "Room,5"
+                Assert.Equal("Room", SetData(8).Name)
+                Assert.True(Validate(mUserControlZoneTool1.TextBoxZoneName))
+
+                mUserControlNaming1.TextBoxVaAOName1.Text = "Room,5"
+                Assert.Equal("", SetData.Naming.VaAOName(0).Name)
+                Assert.True(Validate(mUserControlNaming1.TextBoxVaAOName1))
+
+                JumpToSelectDisplay(enumSETDATA.OPERATION_GN_TERMINAL, 0, 0, 0, 0)
+                mUserControlOperation1.UserControlInputEvent1.TextBoxName1.Text = "Fire,Alarm"
+                Assert.True(Validate(mUserControlOperation1.UserControlInputEvent1.TextBoxName1))
+                Assert.Equal(Enumerable.Repeat(ClsLanguage.ErrorMessageInputOutOfRange, 3), answers.Messages)
+                mUserControlOperation1.UserControlInputEvent1.TextBoxName1.Text = ""
+            End Using
+        Finally
+            ProgramSetData.Restore(saved)
+        End Try
+
+        WithSetData(
+            Sub()
+                Dim f As String = WriteSample("name.vmd")
+                File.WriteAllText(f, File.ReadAllText(f, Utf8).Replace("OUTPUT3 = Out3", "OUTPUT3 = Room,5"), Utf8)
+                SetData = New ClassSetData
+                Assert.Equal(CInt(enumSetDataText.ERR), ReadSetDataFileText(f, Utf8))
+                Assert.Equal("", SetData.Naming.VaAOName(2).Name)
+            End Sub)
+    End Sub
+
+    ''' <summary>The box's Validating as on leaving it; True when it keeps the focus.</summary>
+    Private Shared Function Validate(ByVal box As TextBox) As Boolean
+        Dim e As New System.ComponentModel.CancelEventArgs
+        Raise(box, "OnValidating", e)
+        Return e.Cancel
+    End Function
+
     <Fact>
     Public Sub MissingKeyIsReportedWithTheReadersCode()
         WithSetData(

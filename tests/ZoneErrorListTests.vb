@@ -281,4 +281,37 @@ Public Class ZoneErrorListTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' An emergency input's output on a VM-3000E that was removed is listed; Auto Repair (its
+    ''' button, answered Yes) clears it, and the list and the marker are empty again.
+    ''' </summary>
+    <Fact>
+    Public Sub AutoRepairClearsTheEmergencyOutputOfARemovedUnit()
+        StartProgram()
+        Dim saved As ClassSetData = ProgramSetData.Save()
+        Try
+            StartFromNew()
+            mUserControlSystem1.ComboBoxENum.SelectedIndex = 2
+            SetData.Emergency(0).SoundSourceNameIdx = ClassCtrlInputItems.FuncNo.EvacuationEV_Pulse
+            SetData.Emergency(0).OutputTerminalNameIdx = 3
+            mUserControlSystem1.ComboBoxENum.SelectedIndex = 1
+            Assert.Equal(1, m_ErrorListStatus)
+
+            JumpToSelectDisplay(enumSETDATA.ERROR_LIST, 0, 0, 0, 0)
+            Application.DoEvents()
+            Dim err As ClassErrorDataInfo = CType(ErrorSummaryInfo.ErrorSummaryArray(0), ClassErrorDataInfo)
+            Assert.Equal(New Integer() {1, enumSETDATA.OPERATION_EM_TERMINAL, 0, 0, 3}, _
+                         New Integer() {err.MessageIdx, err.SetDataKind, err.Unit, err.PositionIdx, err.Data})
+            Using answers As New DialogAnswers(DialogResult.Yes)
+                mUserControlErrorListTool1.ButtonAutoRepair.PerformClick()
+            End Using
+            Assert.Equal(0, SetData.Emergency(0).OutputTerminalNameIdx)
+            Assert.Equal(CInt(ClassCtrlInputItems.FuncNo.EvacuationEV_Pulse), SetData.Emergency(0).SoundSourceNameIdx)
+            Assert.Equal(0, mUserControlMatrix1.DataGridView1.RowCount)
+            Assert.Equal(0, m_ErrorListStatus)
+        Finally
+            ProgramSetData.Restore(saved)
+        End Try
+    End Sub
+
 End Class
