@@ -171,6 +171,11 @@ Public Class FormMain
         If SetData.Configuration.VaName = "" Then
             SetData.Configuration.VaName = ClsLanguage.LabelVa
         End If
+        For n As Integer = 0 To VE_IDX_MAX
+            If SetData.Configuration.Ve(n).EName = "" Then
+                SetData.Configuration.Ve(n).EName = ClsLanguage.LabelVe & "(" & (n + 1) & ")"
+            End If
+        Next
         For g As Integer = 0 To SURV_GROUP_IDX_MAX
             For n As Integer = 0 To SURV_ITEM_IDX_MAX
                 SetData.SurvGroup(g)(n).Item = TB_SurvItemInfo(n, 0)

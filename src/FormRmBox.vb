@@ -53,9 +53,9 @@ Public Class FormRmBox
         ' This must run before the loop below, which reads the table.
         SetControlToTable()
         mUserControlSystem1.UserControlVM3000VA1.EventHandler = Me.m_EventHandler
-        ' m_SetData must be set before the form loads, and CmnVeNumber must not exceed 9 or the
-        ' index runs past the table.
-        For i = 0 To m_SetData.Configuration.CmnVeNumber - 1
+        ' All nine panels are hooked, hidden ones included, so a unit shown later through the
+        ' Number of VM-3000Es combo takes an RM-200M without the RM BOX being opened again.
+        For i = 0 To UBound(m_VM3000EUserControl)
             m_VM3000EUserControl(i).EventHandler = Me.m_EventHandler
         Next
 

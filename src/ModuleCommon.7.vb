@@ -49,9 +49,9 @@ Partial Public Module ModuleCommon
         ' RM: RMx00モジュール数
         If (m_SetData.Configuration.VaMfNumber + m_SetData.Configuration.VaRmNumber >= 8) OrElse
             (m_SetData.Configuration.VaRmNumber = 4) Then
-            ' ユニットに一つでもRM200Mを設定しているか
+            ' RM200Mをまだ追加できるユニットがあるか
             For ii = 0 To m_SetData.Configuration.CmnVeNumber - 1
-                If m_SetData.Configuration.Ve(ii).RmNumber < 0 Then
+                If m_SetData.Configuration.Ve(ii).RmNumber < LOCAL_RM_NUMBER_MAX Then
                     isEnabled = False
                     Exit For
                 End If
@@ -61,7 +61,7 @@ Partial Public Module ModuleCommon
         End If
 
         If isEnabled Then
-            ' ユニットに一つでもRM200Mを設定しているので、RM200Mを無効にする。
+            ' RM200Mを追加できるところがないので、RM200Mを無効にする。
             FormRmBox.PanelRM200M.Enabled = False
         Else
             FormRmBox.PanelRM200M.Enabled = True

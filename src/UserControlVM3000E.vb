@@ -845,13 +845,13 @@ Public Class UserControlVM3000E
             End If
         Next
 
-        'ラックナンバーが0以上の時、処理を行わない
-        If Me.m_SetData.Configuration.Ve(Me.m_EIdx).RmNumber >= 0 Then Exit Sub
+        'ラックナンバーが最大数以上の時、処理を行わない
+        If Me.m_SetData.Configuration.Ve(Me.m_EIdx).RmNumber >= LOCAL_RM_NUMBER_MAX Then Exit Sub
 
-        ' This point is reached only while RmNumber is negative, the same state in which
-        ' EventHandlerRmBox allows an add. Kind 6 is tried, then 7, and the first kind neither
-        ' slot holds is written to rmIdx: if slot 0 already holds 6, slot rmIdx gets 7. RmNumber
-        ' goes up by one per kind written, and DeleteRmKind takes it down again.
+        ' This point is reached only while RmNumber is below LOCAL_RM_NUMBER_MAX, the same state
+        ' in which EventHandlerRmBox allows an add. Kind 6 is tried, then 7, and the first kind
+        ' neither slot holds is written to rmIdx: if slot 0 already holds 6, slot rmIdx gets 7.
+        ' RmNumber goes up by one per kind written, and DeleteRmKind takes it down again.
         For listCnt = 0 To 1
             rmKindSetIdx = (6 + listCnt).ToString
             allKey = False
@@ -1210,7 +1210,7 @@ Public Class UserControlVM3000E
             Select Case Me.m_SetData.Configuration.CmnExternalAtt
                 ' NOT_USED hides the panel and drops its menu. EACH_OUTPUT always shows the plain
                 ' ATT image. EACH_DEVICE picks ATT or ATT_None from the stored per-line flag, so
-                ' it must be redrawn after Att.E changes.
+                ' it must be redrawn after Att.E changes, and gives the panel the cmsATT menu.
                 Case enumExternalATT.NOT_USED               'Not Used
                     Me.m_PanelAtt(i).Visible = False
                     Me.m_PanelAtt(i).ContextMenuStrip = Nothing
@@ -1225,6 +1225,7 @@ Public Class UserControlVM3000E
                         Me.m_PanelAtt(i).BackgroundImage = My.Resources.ATT_None
                     End If
                     Me.m_PanelAtt(i).Visible = True
+                    Me.m_PanelAtt(i).ContextMenuStrip = cmsATT
             End Select
         Next
     End Sub
@@ -1288,9 +1289,9 @@ Public Class UserControlVM3000E
             ' OnOff 1 starts an add and OnOff 0 ends it. m_RmAddEnabled carries the outcome of the
             ' start to the end, so an end without an allowed start does nothing.
             Case 1
-                ' An add is allowed only while RmNumber is negative. Otherwise adding is marked
-                ' disabled and the routine returns before SetRmBoxEnabled.
-                If m_SetData.Configuration.Ve(m_EIdx).RmNumber >= 0 Then
+                ' An add is allowed only while RmNumber is below LOCAL_RM_NUMBER_MAX. Otherwise
+                ' adding is marked disabled and the routine returns before SetRmBoxEnabled.
+                If m_SetData.Configuration.Ve(m_EIdx).RmNumber >= LOCAL_RM_NUMBER_MAX Then
                     Me.m_RmAddEnabled = False
                     Exit Sub
                 End If
@@ -1304,7 +1305,7 @@ Public Class UserControlVM3000E
                         '追加処理該当RMのみ表示
                         For loopCnt = LBound(Me.m_Rm) To UBound(Me.m_Rm)
                             If Me.m_SetData.Configuration.Ve(Me.m_EIdx).RmKind(loopCnt) = enumDeviceKind.NONE Then
-                                If Me.m_SetData.Configuration.Ve(Me.m_EIdx).RmNumber < 0 Then
+                                If Me.m_SetData.Configuration.Ve(Me.m_EIdx).RmNumber < LOCAL_RM_NUMBER_MAX Then
                                     Me.m_Rm(loopCnt).BringToFront()
                                     Me.m_Rm(loopCnt).Visible = True
                                     Me.DrawRmRect(Me.m_Rm(loopCnt), 1)
@@ -1382,7 +1383,8 @@ Public Class UserControlVM3000E
             '変数にRmKindを設定
             SetRmKind(rmNoIdx)
             ' The string payload must parse as an integer and is passed as rmType. SetRmKind runs
-            ' first and, while RmNumber is negative, records the kind and raises RmNumber.
+            ' first and, while RmNumber is below LOCAL_RM_NUMBER_MAX, records the kind and raises
+            ' RmNumber.
             SetRmId(rmNoIdx, numData)
         End If
 

@@ -763,7 +763,7 @@ Partial Public Class UserControlVM3000VA
 
         For tmpIdx = idxFrom To idxTo
             ' NoUsed hides panels and drops their menu. Used shows every panel as attached.
-            ' Setting shows each panel from its own flag and leaves its menu as it is.
+            ' Setting shows each panel from its own flag and gives it the cmsATT menu.
             Select Case m_SetData.Configuration.CmnExternalAtt
                 Case ExternalAtt.NoUsed
                     m_PanelAtt(tmpIdx).Visible = False
@@ -780,6 +780,7 @@ Partial Public Class UserControlVM3000VA
                             m_PanelAtt(tmpIdx).BackgroundImage = My.Resources.ATT_None
                         End If
                         m_PanelAtt(tmpIdx).Visible = True
+                        m_PanelAtt(tmpIdx).ContextMenuStrip = cmsATT
                     End If
                 Case Else
             End Select

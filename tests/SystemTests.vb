@@ -1,9 +1,10 @@
 Imports System.Reflection
 
 ''' <summary>
-''' System screen, RM box and the zone / surveillance validity (issue 13). Each test starts the
-''' program (TestSetup.StartProgram) and works on the program's own set data and controls; the
-''' validity tests put a fresh ClassSetData in place and restore the program's afterwards.
+''' System screen, RM box (VA and VM-3000E), ATT menu and the zone / surveillance validity (issues
+''' 13, 20). Each test starts the program (TestSetup.StartProgram) and works on the program's own
+''' set data and controls; the validity tests put a fresh ClassSetData in place and restore the
+''' program's afterwards.
 ''' </summary>
 Public Class SystemTests
 
@@ -19,8 +20,7 @@ Public Class SystemTests
     End Sub
 
     ' The slot's right-click menu, shown on the slot, and its (only) item clicked.
-    Private Shared Sub RemoveByContextMenu(ByVal va As UserControlVM3000VA, ByVal slot As Panel)
-        Dim menu As ContextMenuStrip = va.ContextMenuStrip1
+    Private Shared Sub RemoveByContextMenu(ByVal menu As ContextMenuStrip, ByVal slot As Panel)
         menu.Show(slot, New Point(2, 2))
         ' Mono records the slot as the menu's SourceControl only on a real right-click, not on Show
         ' (its field is source_control; .NET sets it in Show).
@@ -54,7 +54,7 @@ Public Class SystemTests
         Assert.Same(va.ContextMenuStrip1, va.PanelRm11.ContextMenuStrip)
 
         ' Right-click menu on the slot: its item removes the module again.
-        RemoveByContextMenu(va, va.PanelRm11)
+        RemoveByContextMenu(va.ContextMenuStrip1, va.PanelRm11)
         Assert.Equal(0, SetData.Configuration.VaRmKind(0, 0))
         Assert.Equal(mfBefore, SetData.Configuration.VaMfNumber)
         Assert.Null(va.PanelRm11.BackgroundImage)
@@ -77,10 +77,87 @@ Public Class SystemTests
             Assert.Equal(rmBefore + 1, SetData.Configuration.VaRmNumber)
             Assert.NotNull(va.PanelRm21.BackgroundImage)
         Finally
-            RemoveByContextMenu(va, va.PanelRm21)
+            RemoveByContextMenu(va.ContextMenuStrip1, va.PanelRm21)
         End Try
         Assert.Equal(0, SetData.Configuration.VaRmKind(1, 0))
         Assert.Equal(rmBefore, SetData.Configuration.VaRmNumber)
+    End Sub
+
+    <Fact>
+    Public Sub Rm200MDraggedFromRmBoxIsPlacedOnVm3000ESavedAndRemovedByContextMenu()
+        StartProgram()
+        Dim cnf As ClassConfigurationData = SetData.Configuration
+        Dim veBefore As Integer = cnf.CmnVeNumber
+        Dim e1 As UserControlVM3000E = mUserControlSystem1.UserControlVM3000E1
+        Dim f As String = Path.Combine(Path.GetTempPath(), "vm3000-system-localrm.vmd")
+        Dim enc As System.Text.Encoding = System.Text.Encoding.GetEncoding(EncodeName)
+        ' One VM-3000E, chosen on the System screen while the RM box is open.
+        mUserControlSystem1.ComboBoxENum.SelectedIndex = 1
+        Try
+            Assert.Equal(ClsLanguage.LabelVe & "(1)", e1.LabelVM3000E.Text)
+            Assert.Equal(0, cnf.Ve(0).RmNumber)
+
+            Raise(RmBox.PictureBoxRM200M, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+            Dim dobj As New DataObject(New Bitmap(8, 8))
+            dobj.SetData(DataFormats.StringFormat, enumRmType.RM200M)
+            Raise(e1.PanelRm1, "OnDragDrop", New DragEventArgs(dobj, 0, 0, 0, DragDropEffects.All, DragDropEffects.Copy))
+            Raise(RmBox.PictureBoxRM200M, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+
+            Assert.Equal(CInt(enumRmKind.RM200M_1), cnf.Ve(0).RmKind(0))
+            Assert.Equal(1, cnf.Ve(0).RmId(0))
+            Assert.Equal(1, cnf.Ve(0).RmNumber)
+            Assert.Equal(ClsLanguage.LabelRM200M & "1", e1.LabelRm1.Text)
+            WriteSetDataFileText(f, enc)
+            Assert.Contains("-VM1 = 1", File.ReadAllText(f, enc))
+
+            ' Right-click menu on the slot: Delete, confirmed with Yes.
+            Using New DialogAnswers(DialogResult.Yes)
+                RemoveByContextMenu(e1.ContextMenuStrip1, e1.PanelRm1)
+            End Using
+            Assert.Equal(0, cnf.Ve(0).RmKind(0))
+            Assert.Equal(0, cnf.Ve(0).RmNumber)
+            Assert.Equal("", e1.LabelRm1.Text)
+        Finally
+            mUserControlSystem1.ComboBoxENum.SelectedIndex = veBefore
+            File.Delete(f)
+        End Try
+    End Sub
+
+    ' The panel's right-click menu, shown on the panel, and the given item clicked.
+    Private Shared Sub ClickPanelMenu(ByVal panel As Panel, ByVal item As ToolStripMenuItem)
+        panel.ContextMenuStrip.Show(panel, New Point(2, 2))
+        item.PerformClick()
+        panel.ContextMenuStrip.Close()
+    End Sub
+
+    <Fact>
+    Public Sub AttMenuOfEachOutputSetsAndClearsEveryLineOfTheUnit()
+        StartProgram()
+        Dim va As UserControlVM3000VA = mUserControlSystem1.UserControlVM3000VA1
+        Dim e1 As UserControlVM3000E = mUserControlSystem1.UserControlVM3000E1
+        Dim veBefore As Integer = SetData.Configuration.CmnVeNumber
+        mUserControlSystem1.ComboBoxENum.SelectedIndex = 1
+        mUserControlSystem1.ComboBoxAtt.SelectedIndex = enumExternalATT.EACH_DEVICE
+        Try
+            Assert.Same(va.cmsATT, va.PanelAtt1.ContextMenuStrip)
+            Assert.Same(e1.cmsATT, e1.PanelAtt6.ContextMenuStrip)
+
+            ClickPanelMenu(e1.PanelAtt6, e1.tsmiATTUnused)
+            ClickPanelMenu(va.PanelAtt1, va.tsmiATTUnused)
+            For line As Integer = 0 To 5
+                Assert.False(SetData.Att.E(0, line))
+                Assert.False(SetData.Att(line))
+            Next
+            ClickPanelMenu(e1.PanelAtt1, e1.tsmiAllUsed)
+            For line As Integer = 0 To 5
+                Assert.True(SetData.Att.E(0, line))
+                Assert.False(SetData.Att(line))
+            Next
+        Finally
+            ' Back to "not used", which also resets every line (Att.Clear).
+            mUserControlSystem1.ComboBoxAtt.SelectedIndex = 0
+            mUserControlSystem1.ComboBoxENum.SelectedIndex = veBefore
+        End Try
     End Sub
 
     <Fact>
