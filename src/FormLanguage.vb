@@ -88,6 +88,8 @@ Public Class FormLanguage
     End If
 
     m_SetData.SelectLanguageIdx = selectLanguageIdx
+    ' The chosen language is also the language of the next start.
+    WriteInitValue(INIT_KEY_LANGUAGE_SELECT_NO, CStr(selectLanguageIdx))
 
     For idx = 0 To m_BtnLanguage.Length - 1
       If m_BtnLanguage(idx).Tag = selectLanguageIdx Then

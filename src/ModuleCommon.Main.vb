@@ -123,7 +123,7 @@ Partial Public Module ModuleCommon
     ''' <summary>
     ''' Replaces the value of key in Init.txt, so that the setting holds at the next start.
     ''' </summary>
-    Private Sub WriteInitValue(ByVal key As String, ByVal value As String)
+    Friend Sub WriteInitValue(ByVal key As String, ByVal value As String)
         Dim fName As String = Path.Combine(m_FolderApl, DEFINE_FILE)
         Dim lines As New List(Of String)(File.ReadAllLines(fName, System.Text.Encoding.UTF8))
         Dim idx As Integer = lines.FindIndex(Function(l) l.Split("="c)(0).Trim() = key)
@@ -144,6 +144,14 @@ Partial Public Module ModuleCommon
             Dim ht As Hashtable = ReadKeyValueFile(Path.Combine(m_FolderApl, info.FileName))
             For Each key As String In ht.Keys
                 m_HashMsg(key) = CStr(ht(key)).Replace("\n", vbCrLf)
+            Next
+        End If
+        ' Init.txt LanguageFont_n: the screens' fonts in that family, in the default sizes and styles.
+        If info IsNot Nothing AndAlso info.FontString <> "" Then
+            Dim def As New ClassLanguage
+            For Each key As String In New String() {"Font9", "Font9Bold", "Font10", "Font10Bold", "Font11Bold", "Font12Bold"}
+                Dim fnt As Font = CType(CallByName(def, key, CallType.Get), Font)
+                m_HashMsg(key) = New Font(info.FontString, fnt.Size, fnt.Style)
             Next
         End If
         ClsLanguage = New ClassLanguage(m_HashMsg)

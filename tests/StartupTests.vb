@@ -1,3 +1,5 @@
+Imports System.Reflection
+
 Public Class StartupTests
 
     <Fact>
@@ -24,6 +26,36 @@ Public Class StartupTests
             Assert.Equal(ClsLanguage.ButtonZone, MainForm.ButtonZone.Text)
         Finally
             MsgFileRead(LanguageInfo(0))
+            SetLanguageToDisplay()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ChoosingSecondLanguageTakesItsFontAndKeepsItInInit()
+        StartProgram()
+        Dim dir As String = AppDomain.CurrentDomain.BaseDirectory
+        Dim initFile As String = Path.Combine(dir, "Init.txt")
+        Dim initText As String = File.ReadAllText(initFile)
+        Dim readInit As MethodInfo = GetType(ModuleCommon).GetMethod("ReadInitFile", BindingFlags.NonPublic Or BindingFlags.Static)
+        File.WriteAllText(Path.Combine(dir, "Serif.txt"), "ButtonClose = Schliessen" & vbCrLf)
+        File.WriteAllText(initFile, initText.Replace("NumberOfLanguages = 1", "NumberOfLanguages = 2") & vbCrLf &
+                          "LanguageName_2 = Serif" & vbCrLf & "LanguageFile_2 = Serif.txt" & vbCrLf & "LanguageFont_2 = DejaVu Serif" & vbCrLf)
+        readInit.Invoke(Nothing, New Object() {initFile})
+        Dim f As New FormLanguage
+        Try
+            f.SetData = SetData
+            f.Show()
+            Application.DoEvents()
+            CType(f.Controls("ButtonLanguage2"), Button).PerformClick()
+            Assert.Equal("DejaVu Serif", ClsLanguage.Font9.FontFamily.Name)
+            Assert.Contains("SelectLanguageNo = 1", File.ReadAllLines(initFile))
+        Finally
+            f.Close()
+            File.WriteAllText(initFile, initText)
+            File.Delete(Path.Combine(dir, "Serif.txt"))
+            readInit.Invoke(Nothing, New Object() {initFile})
+            SetData.SelectLanguageIdx = StartLanguageIdx
+            MsgFileRead(LanguageInfo(StartLanguageIdx))
             SetLanguageToDisplay()
         End Try
     End Sub
