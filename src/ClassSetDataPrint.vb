@@ -30,9 +30,10 @@ Public Class ClassSetDataPrint
     Private Const LINE_H As Integer = 5
     Private Const TITLE_H As Integer = 10
     ''' <summary>
-    ''' Width of one text table column; five fit across the page.
+    ''' Width of one text table column; five (CELLS_PER_LINE) fit across the page.
     ''' </summary>
     Private Const CELL_W As Integer = 36
+    Private Const CELLS_PER_LINE As Integer = (PAGE_RIGHT - PAGE_LEFT) \ CELL_W
 
     ' Title page: the figure under a heading at Y 30, the unit counts under a heading at Y 195.
     Private Const HEADING_Y As Integer = 30
@@ -96,9 +97,10 @@ Public Class ClassSetDataPrint
 
     '--- システム構成図を作成する
     ''' <summary>
-    ''' Each unit control of the System screen is drawn into a bitmap of its own size; then its
-    ''' DrawAudioOutputUnit draws the attenuator, speaker and EL panels, which lie at their
-    ''' Bounds inside the unit, over it. The VA comes first, then VE 1 to CmnVeNumber.
+    ''' Each unit control of the System screen is drawn into a bitmap of its own size, with its
+    ''' child controls at their places (DrawControl); then its DrawAudioOutputUnit draws the
+    ''' attenuator, speaker and EL panels, which lie at their Bounds inside the unit, over it.
+    ''' The VA comes first, then VE 1 to CmnVeNumber.
     ''' </summary>
     Private Sub SetSystemFigure()
         Dim va As UserControlVM3000VA = mUserControlSystem1.UserControlVM3000VA1
@@ -111,7 +113,7 @@ Public Class ClassSetDataPrint
         g.Clear(Color.White)
 
         unitBmp = New Bitmap(va.Width, va.Height)
-        va.DrawToBitmap(unitBmp, New Rectangle(0, 0, va.Width, va.Height))
+        DrawControl(va, unitBmp, 0, 0)
         va.DrawAudioOutputUnit(unitBmp)
         g.DrawImage(unitBmp, 0, 0)
         unitBmp.Dispose()
@@ -119,13 +121,27 @@ Public Class ClassSetDataPrint
         For veIdx As Integer = 0 To veNum - 1
             ve = mUserControlSystem1(veIdx)
             unitBmp = New Bitmap(ve.Width, ve.Height)
-            ve.DrawToBitmap(unitBmp, New Rectangle(0, 0, ve.Width, ve.Height))
+            DrawControl(ve, unitBmp, 0, 0)
             ve.DrawAudioOutputUnit(unitBmp)
             g.DrawImage(unitBmp, 0, va.Height * (1 + veIdx))
             unitBmp.Dispose()
         Next
 
         g.Dispose()
+    End Sub
+
+    ''' <summary>
+    ''' Draws ctl at x, y of bmp, then its visible child controls at their places over it, the
+    ''' lowest of the z-order (the last in Controls) first. Mono's DrawToBitmap draws the control
+    ''' itself and none of its children.
+    ''' </summary>
+    Private Sub DrawControl(ByVal ctl As Control, ByVal bmp As Bitmap, ByVal x As Integer, ByVal y As Integer)
+        ctl.DrawToBitmap(bmp, New Rectangle(x, y, ctl.Width, ctl.Height))
+        For idx As Integer = ctl.Controls.Count - 1 To 0 Step -1
+            If ctl.Controls(idx).Visible Then
+                DrawControl(ctl.Controls(idx), bmp, x + ctl.Controls(idx).Left, y + ctl.Controls(idx).Top)
+            End If
+        Next
     End Sub
 
     '--- 名称設定・監視設定の印字行を設定する
@@ -240,6 +256,7 @@ Public Class ClassSetDataPrint
         Dim boldFont As New Font(m_FontName, m_FontSize, FontStyle.Bold)
         Dim y As Integer = PAGE_TOP
         Dim cells() As String
+        Dim lines As Integer
 
         g.PageUnit = GraphicsUnit.Millimeter
 
@@ -247,20 +264,22 @@ Public Class ClassSetDataPrint
             PrintTitlePage(g, printFont, boldFont)
         Else
             ' Rows are printed until the page is full; a row that does not fit opens the next page.
-            Do While (m_PrintingRow < m_Rows.Count) AndAlso (y + LINE_H <= PAGE_BOTTOM)
+            Do While (m_PrintingRow < m_Rows.Count)
                 cells = m_Rows(m_PrintingRow)
+                ' A row of more cells than fit across the page goes on in the lines under it, at
+                ' the same columns.
+                lines = Math.Max(1, (cells.Length + CELLS_PER_LINE - 1) \ CELLS_PER_LINE)
+                If (y + (lines * LINE_H) > PAGE_BOTTOM) Then
+                    Exit Do
+                End If
                 If (cells.Length > 0) AndAlso cells(0).StartsWith(HEADER_FLAG) Then
                     DrawString(g, boldFont, cells(0).Substring(HEADER_FLAG.Length), PAGE_LEFT, y, PAGE_RIGHT - PAGE_LEFT, LINE_H, enumSTRALIGN.LEFT)
                 Else
-                    ' Cells beyond the right margin are not printed.
                     For col As Integer = 0 To cells.Length - 1
-                        If (PAGE_LEFT + ((col + 1) * CELL_W) > PAGE_RIGHT) Then
-                            Exit For
-                        End If
-                        DrawString(g, printFont, cells(col), PAGE_LEFT + (col * CELL_W), y, CELL_W, LINE_H, enumSTRALIGN.LEFT)
+                        DrawString(g, printFont, cells(col), PAGE_LEFT + ((col Mod CELLS_PER_LINE) * CELL_W), y + ((col \ CELLS_PER_LINE) * LINE_H), CELL_W, LINE_H, enumSTRALIGN.LEFT)
                     Next
                 End If
-                y = y + LINE_H
+                y = y + (lines * LINE_H)
                 m_PrintingRow = m_PrintingRow + 1
             Loop
         End If

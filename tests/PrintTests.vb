@@ -216,20 +216,35 @@ Public Class PrintTests
     <Fact>
     Public Sub SetDataPrintPreviewsTitlePageThenNamingAndSurveillanceTables()
         StartProgram()
+        ' The figure is drawn from the units of the System screen.
+        MainForm.ButtonSystem.PerformClick()
+        Application.DoEvents()
         Dim pages As PreviewPageInfo() = Nothing
         Dim rows As List(Of String()) = Nothing
+        Dim wideRow As String() = Nothing
+        Dim widePage As PreviewPageInfo = Nothing
+        Dim speaker As ClassSurvData = SetData.SurvGroup(0)(5)
+        Dim savedOnOff As Integer = speaker.OnOff(0, 0)
         SetData.Naming.VaAOName(0).Name = "Lobby"
+        ' A speaker line of the VA on makes group 1 valid, so its tables are output.
+        speaker.OnOff(0, 0) = 1
         Try
             WhileModalOpen(Of PrintPreviewDialog)(
                 Sub() MainForm.PrintSetDataMenuItem.PerformClick(),
                 Sub(dlg)
                     Dim owner As Object = PrintPageOwner(dlg.Document)
                     Assert.IsType(Of ClassSetDataPrint)(owner)
-                    rows = CType(GetType(ClassSetDataPrint).GetField("m_Rows", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(owner), List(Of String()))
+                    Dim printRows As List(Of String()) = CType(GetType(ClassSetDataPrint).GetField("m_Rows", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(owner), List(Of String()))
+                    rows = New List(Of String())(printRows)
                     pages = RenderPages(dlg.Document)
+                    ' The VA's speaker row (item, unit, six lines, an empty cell) first on the text pages.
+                    wideRow = printRows.Find(Function(r) r.Length > 5 AndAlso r(0) = speaker.Item)
+                    printRows.RemoveRange(0, printRows.IndexOf(wideRow))
+                    widePage = RenderPages(dlg.Document)(1)
                 End Sub)
         Finally
             SetData.Naming.VaAOName(0).Name = ""
+            speaker.OnOff(0, 0) = savedOnOff
         End Try
 
         ' The text rows are the CSV output's from the naming title to the surveillance groups.
@@ -244,7 +259,19 @@ Public Class PrintTests
         Assert.True(Ink(pages(0), 60, 15, 90, 10) > 0.005, "title printed")
         Assert.True(Ink(pages(0), 15, 37, 180, 30) > 0.005, "system figure printed")
         Assert.True(Ink(pages(0), 15, 202, 70, 25) > 0.005, "unit counts printed")
+        ' The VA (970 px wide) fills the figure's 180 mm width. Around its name label (140 x 16 px
+        ' at 540, 38) the unit's dark ground holds the label's white text, not one flat colour.
+        Dim mmPerPx As Single = 180.0F / 970
+        Assert.True(Ink(pages(0), 15 + 500 * mmPerPx, 37 + 30 * mmPerPx, 200 * mmPerPx, 30 * mmPerPx) < 0.99, "VA name printed in the figure")
         Assert.True(Ink(pages(1), 15, 15, 100, 10) > 0.005, "first text page starts at the top")
+
+        ' Every cell of the wide row is printed (the last is empty): five 36 mm cells a line, the
+        ' rest in the next line. Mono draws the preview pages about 4 % small, so each cell's text
+        ' is looked for from 7 mm before its place.
+        Assert.Equal(9, wideRow.Length)
+        For col As Integer = 0 To wideRow.Length - 2
+            Assert.True(Ink(widePage, 8 + (col Mod 5) * 36, 15 + (col \ 5) * 5, 30, 5) > 0.005, "cell " & col & " printed")
+        Next
     End Sub
 
     <Fact>
