@@ -88,6 +88,11 @@ Partial Public Module ModuleCommon
     Public ReadOnly INIT_KEY_FILE_UPLOAD_TOOL As String = "FileUploadTool"
 
     ''' <summary>
+    ''' key : Main Unit IP Address
+    ''' </summary>
+    Public ReadOnly INIT_KEY_MAIN_UNIT_IP As String = "MainUnitIp"
+
+    ''' <summary>
     ''' Tmp Upload Set Data File Dir
     ''' </summary>
     Public m_FolderTmp As String = My.Computer.FileSystem.SpecialDirectories.AllUsersApplicationData

@@ -100,7 +100,7 @@ Partial Public Module ModuleCommon
         m_ShowEvTransWarning = CInt(Val(ht(INIT_KEY_EV_UPLOAD_WARNING)))
         m_Rm300MF_RerLink = CInt(Val(ht(INIT_KEY_RM300MAX_PER_LINK)))
         m_FileUploadTool = CStr(ht(INIT_KEY_FILE_UPLOAD_TOOL))
-        m_MainUnitIp = CStr(ht("MainUnitIp"))
+        m_MainUnitIp = CStr(ht(INIT_KEY_MAIN_UNIT_IP))
     End Sub
 
     ''' <summary>

@@ -7,9 +7,8 @@ Partial Public Module ModuleCommon
     ''' True when the main unit at ip answers within m_PingTimeout. Spaces are removed first, as
     ''' ClassHttpFtp does, so a space-padded address such as DEFAULT_IP works.
     ''' An ICMP echo is used where it can be sent. Where it cannot (Mono without root rights has
-    ''' to run a ping program, which may not exist), and for a loopback address (the PC itself
-    ''' answers ICMP there, so it tells nothing of a stand-in unit on this PC), the unit's HTTP
-    ''' port is connected to instead. Nothing but ip is ever contacted.
+    ''' to run a ping program, which may not exist), the unit's HTTP port is connected to instead.
+    ''' Nothing but ip is ever contacted.
     ''' </summary>
     Public Function isPing(ByVal ip As String) As Boolean
         Dim addr As String = ip.Replace(" ", "")
@@ -19,15 +18,13 @@ Partial Public Module ModuleCommon
             Return False
         End If
 
-        If Not System.Net.IPAddress.IsLoopback(ipAddr) Then
-            Try
-                Using p As New Ping
-                    Return p.Send(ipAddr, m_PingTimeout).Status = IPStatus.Success
-                End Using
-            Catch ex As Exception
-                Logger.Debug(ex.Message)
-            End Try
-        End If
+        Try
+            Using p As New Ping
+                Return p.Send(ipAddr, m_PingTimeout).Status = IPStatus.Success
+            End Using
+        Catch ex As Exception
+            Logger.Debug(ex.Message)
+        End Try
 
         Try
             Using client As New TcpClient
@@ -40,12 +37,23 @@ Partial Public Module ModuleCommon
     End Function
 
     ''' <summary>
-    ''' Meant to drop the PC's ARP entry for ip before the ping, so that a replaced unit with the
-    ''' same address is found. Deleting ARP entries needs administrator rights, and a stale entry
-    ''' ages out by itself, so nothing is done here. The caller ignores the result.
+    ''' Drops the PC's ARP entry for ip before the ping, so that a replaced unit with the same
+    ''' address is found, with the system's own "arp -d". True when the command succeeded; it
+    ''' fails without an entry or without administrator rights. The caller ignores the result.
     ''' </summary>
     Public Function isArpDelete(ByVal ip As String) As Boolean
-        Return True
+        Dim addr As String = ip.Replace(" ", "")
+
+        Try
+            Using p As Process = Process.Start(New ProcessStartInfo("arp", "-d " & addr) With {.UseShellExecute = False, .CreateNoWindow = True})
+                p.WaitForExit()
+                Logger.Debug("arp -d " & addr & " : " & p.ExitCode)
+                Return p.ExitCode = 0
+            End Using
+        Catch ex As Exception
+            Logger.Debug(ex.Message)
+            Return False
+        End Try
     End Function
 
     ''' <summary>

@@ -53,6 +53,19 @@ Public Class TransferTests
         Return New ClassHttpFtp(SetData)
     End Function
 
+    ''' <summary>
+    ''' With no stand-in on 127.0.0.1 the ping is still answered (by the PC itself), so
+    ''' Communication > Setting Data: PC->VA fails at its first HTTP call with the upload failure.
+    ''' </summary>
+    <Fact>
+    Public Sub UploadWithTheUnitStoppedShowsTheUploadFailure()
+        Client()
+        Using answers As New DialogAnswers(DialogResult.OK)
+            MainForm.UploadToolStripMenuItem.PerformClick()
+            Assert.Equal(New String() {ClsLanguage.ErrorMessageSeDataUpload}, answers.Messages.ToArray())
+        End Using
+    End Sub
+
     <Fact>
     Public Sub ScreenMismatchOnOldFirmwareGives5()
         Using New StandIn("--fw-version", "2.00", "--lcd-mode", "NORMAL")
