@@ -52,7 +52,7 @@ Public Class PrintTests
     ''' the form is closed, so open returns. Fails when no such form was shown; a modal form of
     ''' another type that stays up for 10 s is closed, so the test cannot hang.
     ''' </summary>
-    Private Shared Sub WhileModalOpen(Of T As Form)(ByVal open As Action, ByVal inspect As Action(Of T))
+    Friend Shared Sub WhileModalOpen(Of T As Form)(ByVal open As Action, ByVal inspect As Action(Of T))
         Dim seen As Boolean = False
         Dim failure As ExceptionDispatchInfo = Nothing
         Dim ticks As Integer = 0
