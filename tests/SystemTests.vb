@@ -14,11 +14,6 @@ Public Class SystemTests
         End Get
     End Property
 
-    ' Raises a control's protected On... event method, so its handlers (the program's own code) run.
-    Private Shared Sub Raise(ByVal ctl As Control, ByVal method As String, ByVal e As EventArgs)
-        GetType(Control).GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(ctl, New Object() {e})
-    End Sub
-
     ' The slot's right-click menu, shown on the slot, and its (only) item clicked.
     Private Shared Sub RemoveByContextMenu(ByVal menu As ContextMenuStrip, ByVal slot As Panel)
         menu.Show(slot, New Point(2, 2))
@@ -39,13 +34,9 @@ Public Class SystemTests
         Assert.Equal(0, SetData.Configuration.VaRmKind(0, 0))
         Dim mfBefore As Integer = SetData.Configuration.VaMfNumber
 
-        ' Press on the RM box tile: FormRmBox's MouseDown tells the VA to offer its free slots.
-        Raise(RmBox.PanelRM300MF, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 10, 10, 0))
-        ' Drop the data the RM box drags (bitmap + module type) on the first slot.
-        Dim dobj As New DataObject(New Bitmap(8, 8))
-        dobj.SetData(DataFormats.StringFormat, enumRmType.RM300MF)
-        Raise(va.PanelRm11, "OnDragDrop", New DragEventArgs(dobj, 0, 0, 0, DragDropEffects.All, DragDropEffects.Copy))
-        Raise(RmBox.PanelRM300MF, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 10, 10, 0))
+        ' Press on the RM box tile (FormRmBox's MouseDown tells the VA to offer its free slots),
+        ' drop on the first slot.
+        DropFromRmBox(RmBox.PanelRM300MF, enumRmType.RM300MF, va.PanelRm11)
 
         Assert.Equal(1, SetData.Configuration.VaRmKind(0, 0))
         Assert.Equal(1, SetData.Configuration.VaRmId(0, 0))
@@ -67,11 +58,7 @@ Public Class SystemTests
         Assert.Equal(0, SetData.Configuration.VaRmKind(1, 0))
         Dim rmBefore As Integer = SetData.Configuration.VaRmNumber
 
-        Raise(RmBox.PictureBoxRM200M, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
-        Dim dobj As New DataObject(New Bitmap(8, 8))
-        dobj.SetData(DataFormats.StringFormat, enumRmType.RM200M)
-        Raise(va.PanelRm21, "OnDragDrop", New DragEventArgs(dobj, 0, 0, 0, DragDropEffects.All, DragDropEffects.Copy))
-        Raise(RmBox.PictureBoxRM200M, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+        DropFromRmBox(RmBox.PictureBoxRM200M, enumRmType.RM200M, va.PanelRm21)
         Try
             Assert.Equal(CInt(enumRmKind.RM200M_1), SetData.Configuration.VaRmKind(1, 0))
             Assert.Equal(rmBefore + 1, SetData.Configuration.VaRmNumber)
@@ -97,11 +84,7 @@ Public Class SystemTests
             Assert.Equal(ClsLanguage.LabelVe & "(1)", e1.LabelVM3000E.Text)
             Assert.Equal(0, cnf.Ve(0).RmNumber)
 
-            Raise(RmBox.PictureBoxRM200M, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
-            Dim dobj As New DataObject(New Bitmap(8, 8))
-            dobj.SetData(DataFormats.StringFormat, enumRmType.RM200M)
-            Raise(e1.PanelRm1, "OnDragDrop", New DragEventArgs(dobj, 0, 0, 0, DragDropEffects.All, DragDropEffects.Copy))
-            Raise(RmBox.PictureBoxRM200M, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+            DropFromRmBox(RmBox.PictureBoxRM200M, enumRmType.RM200M, e1.PanelRm1)
 
             Assert.Equal(CInt(enumRmKind.RM200M_1), cnf.Ve(0).RmKind(0))
             Assert.Equal(1, cnf.Ve(0).RmId(0))

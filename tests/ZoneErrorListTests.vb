@@ -90,17 +90,23 @@ Friend Module ProgramSetData
     End Sub
 
     ''' <summary>
-    ''' An RM-300MF dragged from the RM box onto the VA's first slot: the box's MouseDown offers the
-    ''' free slots, the slot's DragDrop places the module, the box's MouseUp ends the drag.
+    ''' An RM-300MF dragged from the RM box onto the VA's first slot.
     ''' </summary>
     Public Sub DropRm300MF()
-        Dim rmBox As FormRmBox = Global.VM3000.My.MyProject.Forms.FormRmBox
-        Dim slot As Panel = mUserControlSystem1.UserControlVM3000VA1.PanelRm11
+        DropFromRmBox(Global.VM3000.My.MyProject.Forms.FormRmBox.PanelRM300MF, enumRmType.RM300MF, mUserControlSystem1.UserControlVM3000VA1.PanelRm11)
+    End Sub
+
+    ''' <summary>
+    ''' A module dragged from the RM box's tile onto a slot: the tile's MouseDown offers the free
+    ''' slots, the slot's DragDrop places the module (the data the RM box drags: bitmap + module
+    ''' type), the tile's MouseUp ends the drag.
+    ''' </summary>
+    Public Sub DropFromRmBox(ByVal tile As Control, ByVal type As enumRmType, ByVal slot As Panel)
         Dim dobj As New DataObject(New Bitmap(8, 8))
-        dobj.SetData(DataFormats.StringFormat, enumRmType.RM300MF)
-        Raise(rmBox.PanelRM300MF, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 10, 10, 0))
-        Raise(slot, "OnDragDrop", New DragEventArgs(dobj, 0, 0, 0, DragDropEffects.All, DragDropEffects.Move))
-        Raise(rmBox.PanelRM300MF, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 10, 10, 0))
+        dobj.SetData(DataFormats.StringFormat, type)
+        Raise(tile, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+        Raise(slot, "OnDragDrop", New DragEventArgs(dobj, 0, 0, 0, DragDropEffects.All, DragDropEffects.Copy))
+        Raise(tile, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
     End Sub
 
     ''' <summary>Raises a control's protected On... method, so its handlers run.</summary>
