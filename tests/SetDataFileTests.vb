@@ -438,9 +438,12 @@ Public Class SetDataFileTests
                 mUserControlOperation1.UserControlInputEvent1.TextBoxName1.Text = "Fire,Alarm"
                 Assert.True(Validate(mUserControlOperation1.UserControlInputEvent1.TextBoxName1))
                 Assert.Equal(Enumerable.Repeat(ClsLanguage.ErrorMessageInputOutOfRange, 3), answers.Messages)
-                mUserControlOperation1.UserControlInputEvent1.TextBoxName1.Text = ""
             End Using
         Finally
+            ' No refused text is left in a box, where a later Validating would warn again.
+            mUserControlZoneTool1.TextBoxZoneName.Text = ""
+            mUserControlNaming1.TextBoxVaAOName1.Text = ""
+            mUserControlOperation1.UserControlInputEvent1.TextBoxName1.Text = ""
             ProgramSetData.Restore(saved)
         End Try
 
