@@ -462,6 +462,13 @@ Partial Public Module ModuleCommon
                             ret = 1
                         Else
                             m_SetData.Configuration.Ve(n).RmNumber = val
+                            ' The file holds only the count: the first val slots are filled as a
+                            ' drop from the RM BOX fills them (RM200M1, then RM200M2; IDs from 1).
+                            For i = 0 To val - 1
+                                m_SetData.Configuration.Ve(n).RmKind(i) = enumDeviceKind.RM200M1 + i
+                                m_SetData.Configuration.Ve(n).RmId(i) = i + 1
+                                m_SetData.Configuration.Ve(n).RmName(i) = ClsLanguage.LabelRM200M & (i + 1)
+                            Next
                         End If
                     End If
 

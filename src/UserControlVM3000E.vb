@@ -981,6 +981,7 @@ Public Class UserControlVM3000E
                         'Rm200M時
                         Me.m_RmId(loopCnt).Text = String.Format(RM_ID, m_SetData.Configuration.Ve(m_EIdx).RmId(loopCnt))
                         Me.m_RmName(loopCnt).Text = ClsLanguage.LabelRM200M & m_SetData.Configuration.Ve(m_EIdx).RmId(loopCnt)
+                        m_SetData.Configuration.Ve(m_EIdx).RmName(loopCnt) = Me.m_RmName(loopCnt).Text
                         Exit For
                     End If
                 Next
@@ -1028,7 +1029,9 @@ Public Class UserControlVM3000E
         If Not rmBox.BackgroundImage Is Nothing Then
 
             ' Nothing is removed from an empty slot. A confirmed delete clears the data, image,
-            ' name and ID, then redraws all rack lines.
+            ' name and ID, then redraws all rack lines. The menu is closed before the question,
+            ' which Mono would otherwise show under a menu left open.
+            sender2.Close()
             If ShowQuestion(exitMsg, Me) = Windows.Forms.DialogResult.Yes Then
                 '消し処理（背景画像消去･消去カウント更新（廃止）･ラックの設定消去）
                 DeleteRmKind(rmIdx)
@@ -1070,7 +1073,7 @@ Public Class UserControlVM3000E
     Private Sub DeleteRm(ByVal rmNoIdx As Integer)
         ' A slot counts as filled here by its panel having a background image, not by RmKind.
         ' DispRm calls this for every slot whose kind is NONE, so a panel still showing an image
-        ' is cleared.
+        ' is cleared; the count, already that of the data, is lowered only for a set kind.
         Dim deleteKey As Integer = GetStringNumber(Me.m_Rm(rmNoIdx).Name)
         Dim miniumRmNumber As Integer = 0
         Select Case Me.m_SetData.Configuration.Ve(Me.m_EIdx).RmKind(rmNoIdx)
@@ -1085,7 +1088,7 @@ Public Class UserControlVM3000E
         If Me.m_Rm(rmNoIdx).BackgroundImage Is Nothing Then
         Else
             '消し処理（背景画像消去･消去カウント更新（廃止）･ラックの設定消去）
-            Me.DeleteRmKind(rmNoIdx)
+            If Me.m_SetData.Configuration.Ve(Me.m_EIdx).RmKind(rmNoIdx) <> enumDeviceKind.NONE Then Me.DeleteRmKind(rmNoIdx)
             '背景削除（消去）
             Me.m_Rm(rmNoIdx).BackgroundImage = Nothing
             '名前削除（消去）

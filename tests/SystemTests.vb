@@ -106,6 +106,44 @@ Public Class SystemTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Two RM-200M on VM-3000E(1), saved: after File > New the unit holds none, and File > Open of
+    ''' the file shows both again with their names and IDs, so that Delete works on them.
+    ''' </summary>
+    <Fact>
+    Public Sub Rm200MOnVm3000EAreShownAgainWhenTheFileIsOpened()
+        StartProgram()
+        Dim saved As ClassSetData = ProgramSetData.Save()
+        Dim e1 As UserControlVM3000E = mUserControlSystem1.UserControlVM3000E1
+        Dim f As String = Path.Combine(Path.GetTempPath(), "vm3000-system-localrm-open.vmd")
+        Try
+            StartFromNew()
+            mUserControlSystem1.ComboBoxENum.SelectedIndex = 1
+            DropFromRmBox(RmBox.PictureBoxRM200M, enumRmType.RM200M, e1.PanelRm1)
+            DropFromRmBox(RmBox.PictureBoxRM200M, enumRmType.RM200M, e1.PanelRm2)
+            WriteSetDataFileText(f, System.Text.Encoding.GetEncoding(EncodeName))
+            Using answers As New DialogAnswers(DialogResult.Yes)
+                MainForm.NewToolStripMenuItem.PerformClick()
+                mUserControlSystem1.ComboBoxENum.SelectedIndex = 1
+                Assert.Equal(0, SetData.Configuration.Ve(0).RmNumber)
+                answers.Answer = DialogResult.No
+                answers.FileName = f
+                MainForm.OpenToolStripMenuItem.PerformClick()
+            End Using
+            Assert.Equal(2, SetData.Configuration.Ve(0).RmNumber)
+            Assert.Equal(ClsLanguage.LabelRM200M & "2", e1.LabelRm2.Text)
+            Assert.Equal(String.Format(RM_ID, 1), e1.LabelRmId1.Text)
+            Assert.Equal(String.Format(RM_ID, 2), e1.LabelRmId2.Text)
+            Using New DialogAnswers(DialogResult.Yes)
+                RemoveByContextMenu(e1.ContextMenuStrip1, e1.PanelRm2)
+            End Using
+            Assert.Equal(1, SetData.Configuration.Ve(0).RmNumber)
+        Finally
+            ProgramSetData.Restore(saved)
+            File.Delete(f)
+        End Try
+    End Sub
+
     ' The panel's right-click menu, shown on the panel, and the given item clicked.
     Private Shared Sub ClickPanelMenu(ByVal panel As Panel, ByVal item As ToolStripMenuItem)
         panel.ContextMenuStrip.Show(panel, New Point(2, 2))
