@@ -100,13 +100,17 @@ Public Class ClassSetDataPrint
     ''' Each unit control of the System screen is drawn into a bitmap of its own size, with its
     ''' child controls at their places (DrawControl); then its DrawAudioOutputUnit draws the
     ''' attenuator, speaker and EL panels, which lie at their Bounds inside the unit, over it.
-    ''' The VA comes first, then VE 1 to CmnVeNumber.
+    ''' The VA comes first, then VE 1 to CmnVeNumber. Under a hidden System screen every child
+    ''' reports itself hidden, so the screen is shown while the figure is drawn.
     ''' </summary>
     Private Sub SetSystemFigure()
         Dim va As UserControlVM3000VA = mUserControlSystem1.UserControlVM3000VA1
         Dim ve As UserControlVM3000E
         Dim unitBmp As Bitmap
         Dim veNum As Integer = m_SetData.Configuration.CmnVeNumber
+        Dim systemShown As Boolean = mUserControlSystem1.Visible
+
+        mUserControlSystem1.Visible = True
 
         m_SystemFigure = New Bitmap(va.Width, va.Height * (1 + veNum))
         Dim g As Graphics = Graphics.FromImage(m_SystemFigure)
@@ -128,6 +132,7 @@ Public Class ClassSetDataPrint
         Next
 
         g.Dispose()
+        mUserControlSystem1.Visible = systemShown
     End Sub
 
     ''' <summary>

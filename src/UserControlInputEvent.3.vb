@@ -692,6 +692,9 @@ Partial Public Class UserControlInputEvent
         ' Get Type
         Dim tag As Integer = Integer.Parse(box.Tag)
 
+        ' A name that CheckInputName refuses is not stored; Validating warns and keeps the focus.
+        If CheckInputName(box.Text) = INPUTNAME_ERROR Then Exit Sub
+
         ' Setting Main or Sub No
         extNo = m_ExtNo
 

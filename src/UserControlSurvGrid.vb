@@ -1269,13 +1269,14 @@ Public Class UserControlSurvGrid
     ''' <summary>
     ''' A checkbox cell stays in edit mode after a click and raises CellValueChanged only when the
     ''' edit is committed. Committing at once keeps the stored OnOff value from lagging until the
-    ''' cell loses focus. Column 0 holds the read-only row names and is skipped.
+    ''' cell loses focus. Column 0 holds the read-only row names and is skipped. Mono toggles the
+    ''' cell without marking it dirty, so the click (CellContentClick) commits a cell in edit mode.
     ''' </summary>
-    Private Sub DataGridView1_CurrentCellDirtyStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridView1.CurrentCellDirtyStateChanged
+    Private Sub DataGridView1_CurrentCellDirtyStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridView1.CurrentCellDirtyStateChanged, DataGridView1.CellContentClick
 
         If DataGridView1.CurrentCellAddress.X >= 1 Then
 
-            If DataGridView1.IsCurrentCellDirty Then
+            If DataGridView1.IsCurrentCellDirty OrElse DataGridView1.IsCurrentCellInEditMode Then
 
                 DataGridView1.CommitEdit(DataGridViewDataErrorContexts.Commit)
 

@@ -216,8 +216,8 @@ Public Class PrintTests
     <Fact>
     Public Sub SetDataPrintPreviewsTitlePageThenNamingAndSurveillanceTables()
         StartProgram()
-        ' The figure is drawn from the units of the System screen.
-        MainForm.ButtonSystem.PerformClick()
+        ' The figure is drawn from the units of the System screen, also while another one is shown.
+        MainForm.ButtonZone.PerformClick()
         Application.DoEvents()
         Dim pages As PreviewPageInfo() = Nothing
         Dim rows As List(Of String()) = Nothing
@@ -246,6 +246,7 @@ Public Class PrintTests
             SetData.Naming.VaAOName(0).Name = ""
             speaker.OnOff(0, 0) = savedOnOff
         End Try
+        Assert.False(mUserControlSystem1.Visible)
 
         ' The text rows are the CSV output's from the naming title to the surveillance groups.
         Assert.Equal("# " & ClsLanguage.LabelNamingSet, rows(0)(0))

@@ -436,6 +436,7 @@ Public Class SetDataFileTests
 
                 JumpToSelectDisplay(enumSETDATA.OPERATION_GN_TERMINAL, 0, 0, 0, 0)
                 mUserControlOperation1.UserControlInputEvent1.TextBoxName1.Text = "Fire,Alarm"
+                Assert.Equal("", SetData.Naming.VaCIGenName(0).Name)
                 Assert.True(Validate(mUserControlOperation1.UserControlInputEvent1.TextBoxName1))
                 Assert.Equal(Enumerable.Repeat(ClsLanguage.ErrorMessageInputOutOfRange, 3), answers.Messages)
             End Using

@@ -23,10 +23,11 @@ Public Class SurveillanceTests
             surv.ComboBoxSurvGroup.SelectedIndex = 1
             surv.TextBoxGrpName.Text = "Hall"
             surv.ComboBoxStatusOutput.SelectedIndex = 1
-            ' The VA item's only cell (column 0 is the name).
+            ' A click on the VA item's only checkbox (column 0 is the name): Mono's grid toggles the
+            ' cell, then raises CellContentClick.
             Dim grid As DataGridView = surv.UserControlSurvGrid1.DataGridView1
             grid.CurrentCell = grid(1, 0)
-            grid(1, 0).Value = True
+            GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(grid, New Object() {New DataGridViewCellEventArgs(1, 0)})
             Dim grp As ClassSurvGroup = SetData.SurvGroup(1)
             Assert.Equal("Hall", grp.GroupName)
             Assert.Equal(255, grp.StatusOutput)
