@@ -363,15 +363,9 @@ Public Class ClassRmLabelPrint
         AddHandler printDoc.EndPrint, AddressOf PrintDocumentRmLabel_EndPrint
         AddHandler printDoc.PrintPage, AddressOf PrintDocumentRmLabel_PrintPage
 
-        Dim ppvSetup As New PrintPreviewDialog
         ' 0 selects portrait A4.
         SetPrintPaperA4(0, printDoc)
-        ppvSetup.Document = printDoc
-        ppvSetup.StartPosition = FormStartPosition.CenterScreen
-        ppvSetup.Size = New Size(600, 480)
-        EnablePreviewPrint(ppvSetup)
-        ppvSetup.ShowDialog()
-        ppvSetup.Dispose()
+        ShowPrintPreview(printDoc)
     End Sub
 
     ''' <summary>

@@ -85,14 +85,8 @@ Public Class ClassSetDataPrint
         AddHandler printDoc.BeginPrint, AddressOf PrintDocumentSetData_BeginPrint
         AddHandler printDoc.PrintPage, AddressOf PrintDocumentSetData_PrintPage
 
-        Dim ppvSetup As New PrintPreviewDialog
         ClassRmLabelPrint.SetPrintPaperA4(enumPaperLandscape.TATE, printDoc)
-        ppvSetup.Document = printDoc
-        ppvSetup.StartPosition = FormStartPosition.CenterScreen
-        ppvSetup.Size = New Size(600, 480)
-        EnablePreviewPrint(ppvSetup)
-        ppvSetup.ShowDialog()
-        ppvSetup.Dispose()
+        ShowPrintPreview(printDoc)
     End Sub
 
     '--- システム構成図を作成する

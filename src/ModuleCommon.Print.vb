@@ -47,6 +47,20 @@ Partial Public Module ModuleCommon
             End If
         Next
     End Sub
+
+    ''' <summary>
+    ''' Shows the document in the modal print preview of both print-outs (RM label, set data), whose
+    ''' print button prints it (EnablePreviewPrint).
+    ''' </summary>
+    Public Sub ShowPrintPreview(ByVal doc As PrintDocument)
+        Dim ppvSetup As New PrintPreviewDialog
+        ppvSetup.Document = doc
+        ppvSetup.StartPosition = FormStartPosition.CenterScreen
+        ppvSetup.Size = New Size(600, 480)
+        EnablePreviewPrint(ppvSetup)
+        ppvSetup.ShowDialog()
+        ppvSetup.Dispose()
+    End Sub
 #End Region
 
 End Module

@@ -1073,7 +1073,7 @@ Public Class UserControlVM3000E
     Private Sub DeleteRm(ByVal rmNoIdx As Integer)
         ' A slot counts as filled here by its panel having a background image, not by RmKind.
         ' DispRm calls this for every slot whose kind is NONE, so a panel still showing an image
-        ' is cleared; the count, already that of the data, is lowered only for a set kind.
+        ' is cleared on the screen only: the data (kind and count) is already that of the set data.
         Dim deleteKey As Integer = GetStringNumber(Me.m_Rm(rmNoIdx).Name)
         Dim miniumRmNumber As Integer = 0
         Select Case Me.m_SetData.Configuration.Ve(Me.m_EIdx).RmKind(rmNoIdx)
@@ -1087,8 +1087,6 @@ Public Class UserControlVM3000E
         '背景が入っているかerror非表示設定
         If Me.m_Rm(rmNoIdx).BackgroundImage Is Nothing Then
         Else
-            '消し処理（背景画像消去･消去カウント更新（廃止）･ラックの設定消去）
-            If Me.m_SetData.Configuration.Ve(Me.m_EIdx).RmKind(rmNoIdx) <> enumDeviceKind.NONE Then Me.DeleteRmKind(rmNoIdx)
             '背景削除（消去）
             Me.m_Rm(rmNoIdx).BackgroundImage = Nothing
             '名前削除（消去）
