@@ -1,5 +1,4 @@
 Imports System.ComponentModel
-Imports System.Reflection
 
 ''' <summary>
 ''' The Naming screen (UserControlNaming): its name boxes and tone boxes write SetData.Naming
@@ -11,11 +10,11 @@ Public Class NamingTests
     ''' Raises Validating on a box and, when it is not cancelled, Validated, as WinForms does when
     ''' the focus leaves the box. Returns False when the box refused to let the focus go.
     ''' </summary>
-    Private Shared Function LeaveBox(ByVal box As TextBox) As Boolean
+    Friend Shared Function LeaveBox(ByVal box As TextBox) As Boolean
         Dim args As New CancelEventArgs()
-        GetType(Control).GetMethod("OnValidating", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(box, New Object() {args})
+        Raise(box, "OnValidating", args)
         If Not args.Cancel Then
-            GetType(Control).GetMethod("OnValidated", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(box, New Object() {EventArgs.Empty})
+            Raise(box, "OnValidated", EventArgs.Empty)
         End If
         Return Not args.Cancel
     End Function
@@ -101,8 +100,7 @@ Public Class NamingTests
             Application.DoEvents()
             Assert.True(mUserControlSystem1.Visible)
 
-            GetType(Control).GetMethod("OnMouseClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke( _
-                mUserControlSystem1.UserControlVM3000VA1.PanelVM3000VA, New Object() {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
+            Raise(mUserControlSystem1.UserControlVM3000VA1.PanelVM3000VA, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
             Application.DoEvents()
 
             Assert.False(mUserControlSystem1.Visible)

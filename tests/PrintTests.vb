@@ -23,30 +23,6 @@ Public Class PrintTests
     Private Shared Sub cupsSetServer(ByVal server As String)
     End Sub
 
-    ''' <summary>The program's RM box (its default instance).</summary>
-    Private Shared ReadOnly Property RmBox() As FormRmBox
-        Get
-            Return Global.VM3000.My.MyProject.Forms.FormRmBox
-        End Get
-    End Property
-
-    ' Raises a control's protected On... event method, so its handlers (the program's own code) run.
-    Private Shared Sub Raise(ByVal ctl As Control, ByVal method As String, ByVal e As EventArgs)
-        GetType(Control).GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(ctl, New Object() {e})
-    End Sub
-
-    ''' <summary>
-    ''' Places a module on a VA slot as the user's drag from the RM box does: press on the box's
-    ''' tile (the VA offers its free slots), drop the tile's data on the slot, release.
-    ''' </summary>
-    Private Shared Sub PlaceRm(ByVal tile As Panel, ByVal rmType As enumRmType, ByVal slot As Panel)
-        Raise(tile, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 10, 10, 0))
-        Dim data As New DataObject(DataFormats.Bitmap, New Bitmap(8, 8))
-        data.SetData(DataFormats.StringFormat, rmType)
-        Raise(slot, "OnDragDrop", New DragEventArgs(data, 0, 0, 0, DragDropEffects.All, DragDropEffects.Copy))
-        Raise(tile, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 10, 10, 0))
-    End Sub
-
     ''' <summary>
     ''' Runs open, which shows a modal form of type T. Once that form is up, inspect runs on it and
     ''' the form is closed, so open returns. Fails when no such form was shown; a modal form of
@@ -146,9 +122,9 @@ Public Class PrintTests
         Dim saved As ClassSetData = ProgramSetData.Save()
         Try
             ' RM-300MF on the first slot of both lines, RM-200M second on line 1.
-            PlaceRm(RmBox.PanelRM300MF, enumRmType.RM300MF, va.PanelRm11)
-            PlaceRm(RmBox.PanelRM300MF, enumRmType.RM300MF, va.PanelRm21)
-            PlaceRm(RmBox.PanelRM200M, enumRmType.RM200M, va.PanelRm12)
+            DropFromRmBox(RmBox.PanelRM300MF, enumRmType.RM300MF, va.PanelRm11)
+            DropFromRmBox(RmBox.PanelRM300MF, enumRmType.RM300MF, va.PanelRm21)
+            DropFromRmBox(RmBox.PanelRM200M, enumRmType.RM200M, va.PanelRm12)
             Assert.Equal(2, cnf.VaMfNumber)
             Assert.Equal(1, cnf.VaRmNumber)
 

@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' The Priority screen (UserControlPriority): its combo boxes write SetData.General.Priority and the
 ''' VE local-input priority, and its rows follow the units and modules of the configuration.
@@ -89,9 +87,9 @@ Public Class PriorityTests
                              Assert.Equal(6, ctl.ComboBoxGenPriority1.SelectedIndex)
 
                              ' LIFO/FIFO control
-                             GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(ctl.PictureBoxPriorityControl2, New Object() {EventArgs.Empty})
+                             Raise(ctl.PictureBoxPriorityControl2, "OnClick", EventArgs.Empty)
                              Assert.Equal(1, data.General.Priority.Control)
-                             GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(ctl.LabelPriorityControl1, New Object() {EventArgs.Empty})
+                             Raise(ctl.LabelPriorityControl1, "OnClick", EventArgs.Empty)
                              Assert.Equal(0, data.General.Priority.Control)
                          End Sub)
     End Sub

@@ -428,16 +428,16 @@ Public Class SetDataFileTests
                 mUserControlZoneTool1.TextBoxZoneName.Text = "Room"
                 mUserControlZoneTool1.TextBoxZoneName.Text = "Room,5"
                 Assert.Equal("Room", SetData(8).Name)
-                Assert.True(Validate(mUserControlZoneTool1.TextBoxZoneName))
+                Assert.False(NamingTests.LeaveBox(mUserControlZoneTool1.TextBoxZoneName))
 
                 mUserControlNaming1.TextBoxVaAOName1.Text = "Room,5"
                 Assert.Equal("", SetData.Naming.VaAOName(0).Name)
-                Assert.True(Validate(mUserControlNaming1.TextBoxVaAOName1))
+                Assert.False(NamingTests.LeaveBox(mUserControlNaming1.TextBoxVaAOName1))
 
                 JumpToSelectDisplay(enumSETDATA.OPERATION_GN_TERMINAL, 0, 0, 0, 0)
                 mUserControlOperation1.UserControlInputEvent1.TextBoxName1.Text = "Fire,Alarm"
                 Assert.Equal("", SetData.Naming.VaCIGenName(0).Name)
-                Assert.True(Validate(mUserControlOperation1.UserControlInputEvent1.TextBoxName1))
+                Assert.False(NamingTests.LeaveBox(mUserControlOperation1.UserControlInputEvent1.TextBoxName1))
                 Assert.Equal(Enumerable.Repeat(ClsLanguage.ErrorMessageInputOutOfRange, 3), answers.Messages)
             End Using
         Finally
@@ -457,13 +457,6 @@ Public Class SetDataFileTests
                 Assert.Equal("", SetData.Naming.VaAOName(2).Name)
             End Sub)
     End Sub
-
-    ''' <summary>The box's Validating as on leaving it; True when it keeps the focus.</summary>
-    Private Shared Function Validate(ByVal box As TextBox) As Boolean
-        Dim e As New System.ComponentModel.CancelEventArgs
-        Raise(box, "OnValidating", e)
-        Return e.Cancel
-    End Function
 
     <Fact>
     Public Sub MissingKeyIsReportedWithTheReadersCode()

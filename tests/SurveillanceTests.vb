@@ -27,7 +27,7 @@ Public Class SurveillanceTests
             ' cell, then raises CellContentClick.
             Dim grid As DataGridView = surv.UserControlSurvGrid1.DataGridView1
             grid.CurrentCell = grid(1, 0)
-            GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(grid, New Object() {New DataGridViewCellEventArgs(1, 0)})
+            Raise(grid, "OnCellContentClick", New DataGridViewCellEventArgs(1, 0))
             Dim grp As ClassSurvGroup = SetData.SurvGroup(1)
             Assert.Equal("Hall", grp.GroupName)
             Assert.Equal(255, grp.StatusOutput)

@@ -8,12 +8,6 @@ Imports System.Reflection
 ''' </summary>
 Public Class SystemTests
 
-    Private Shared ReadOnly Property RmBox() As FormRmBox
-        Get
-            Return Global.VM3000.My.MyProject.Forms.FormRmBox
-        End Get
-    End Property
-
     ' The slot's right-click menu, shown on the slot, and its (only) item clicked.
     Private Shared Sub RemoveByContextMenu(ByVal menu As ContextMenuStrip, ByVal slot As Panel)
         menu.Show(slot, New Point(2, 2))

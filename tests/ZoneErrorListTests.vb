@@ -89,11 +89,18 @@ Friend Module ProgramSetData
         Application.DoEvents()
     End Sub
 
+    ''' <summary>The program's RM box (its default instance).</summary>
+    Public ReadOnly Property RmBox() As FormRmBox
+        Get
+            Return Global.VM3000.My.MyProject.Forms.FormRmBox
+        End Get
+    End Property
+
     ''' <summary>
     ''' An RM-300MF dragged from the RM box onto the VA's first slot.
     ''' </summary>
     Public Sub DropRm300MF()
-        DropFromRmBox(Global.VM3000.My.MyProject.Forms.FormRmBox.PanelRM300MF, enumRmType.RM300MF, mUserControlSystem1.UserControlVM3000VA1.PanelRm11)
+        DropFromRmBox(RmBox.PanelRM300MF, enumRmType.RM300MF, mUserControlSystem1.UserControlVM3000VA1.PanelRm11)
     End Sub
 
     ''' <summary>
@@ -109,9 +116,9 @@ Friend Module ProgramSetData
         Raise(tile, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
     End Sub
 
-    ''' <summary>Raises a control's protected On... method, so its handlers run.</summary>
+    ''' <summary>Raises a control's protected On... method (a DataGridView's own too), so its handlers run.</summary>
     Public Sub Raise(ByVal ctl As Control, ByVal method As String, ByVal e As EventArgs)
-        GetType(Control).GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(ctl, New Object() {e})
+        ctl.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(ctl, New Object() {e})
     End Sub
 
 End Module
@@ -128,7 +135,7 @@ Public Class ZoneErrorListTests
     ''' </summary>
     Private Shared Sub ClickCell(ByVal grid As DataGridView, ByVal col As Integer, ByVal row As Integer)
         grid.CurrentCell = grid(col, row)
-        GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(grid, New Object() {New DataGridViewCellEventArgs(col, row)})
+        Raise(grid, "OnCellClick", New DataGridViewCellEventArgs(col, row))
         Application.DoEvents()
     End Sub
 
