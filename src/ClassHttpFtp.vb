@@ -141,10 +141,12 @@ Public Class ClassHttpFtp
         wc.Headers.Add("Content-Type", "application/x-www-form-urlencoded")
 
         'Postメソッドで、文字列を送信し、返答を読み取る
-        resText = wc.UploadString(url, postData)
-
-        ' WebClientを破棄しないとメモリリーク発生中の為
-        wc.Dispose()
+        Try
+            resText = wc.UploadString(url, postData)
+        Finally
+            ' WebClientを破棄しないとメモリリーク発生中の為
+            wc.Dispose()
+        End Try
 
         PostDataSend = resText
     End Function
@@ -382,8 +384,8 @@ Public Class ClassHttpFtp
         resStatusDescription = ""
         sleep = GetSleepTime(kind)
 
-        ' The size comes from a separate listing request. That size, not the end of the
-        ' stream, decides when the loop below stops.
+        ' The size comes from a separate listing request. That size, or the end of the
+        ' stream if it comes first, decides when the loop below stops.
         ret = GetFileSize(rFileName, fileSize)
         If ret <> 0 Then
             ret2 = EndConnect(GetFtpUrl(""))
@@ -416,8 +418,8 @@ Public Class ClassHttpFtp
             pd.Title = ClsLanguage.FormProgress
             pd.Minimum = 0
             ' Progress steps are 1024-byte records rounded up. For example, 2500 bytes gives
-            ' CInt(2.44) = 2, plus 1 for the remainder, for 3 steps.
-            pdMaximum = CInt(fileSize / BYTE_RECORD)
+            ' 2500 \ 1024 = 2, plus 1 for the remainder, for 3 steps.
+            pdMaximum = CInt(fileSize \ BYTE_RECORD)
             If (fileSize Mod BYTE_RECORD) <> 0 Then pdMaximum = pdMaximum + 1
             pd.Maximum = pdMaximum
             pd.Value = 0
@@ -428,6 +430,7 @@ Public Class ClassHttpFtp
             index = 1
             Do
                 bytesRead = stream.Read(buffer, 0, buffer.Length)
+                If bytesRead = 0 Then Exit Do
 
                 'progress bar
                 pd.Value = index
@@ -452,8 +455,8 @@ Public Class ClassHttpFtp
                 End If
 
                 pdValueResult = pdValueResult + bytesRead
-                ' Reaching the listed size ends the loop. Apart from cancel or an exception,
-                ' this is the only way out.
+                ' Reaching the listed size ends the loop. The end of the stream, cancel or an
+                ' exception also ends it.
                 If pdValueResult >= fileSize Then
                     'progress bar
                     pd.Value = pdMaximum
@@ -726,7 +729,7 @@ Public Class ClassHttpFtp
             sumFSize = 0
             For index = 1 To resFSizes.Count
                 resFSize = resFSizes(index.ToString)
-                resFSizeCross = CInt(resFSize / BYTE_RECORD)
+                resFSizeCross = CInt(resFSize \ BYTE_RECORD)
                 If (resFSize Mod BYTE_RECORD) <> 0 Then
                     resFSizeCross = resFSizeCross + 1
                 End If
@@ -765,7 +768,7 @@ Public Class ClassHttpFtp
 
                 ReDim buffer(BYTE_RECORD - 1)
                 resFSize = resFSizes.Item(index1.ToString)
-                resFSizeCross = CInt(resFSize / BYTE_RECORD)
+                resFSizeCross = CInt(resFSize \ BYTE_RECORD)
                 If (resFSize Mod BYTE_RECORD) <> 0 Then
                     resFSizeCross = resFSizeCross + 1
                 End If
@@ -775,6 +778,7 @@ Public Class ClassHttpFtp
 
                 Do
                     bytesRead = stream.Read(buffer, 0, buffer.Length)
+                    If bytesRead = 0 Then Exit Do
 
                     'progress bar
                     pd.Value = index + index2
@@ -814,13 +818,13 @@ Public Class ClassHttpFtp
             Next
             pd.Value = CInt(sumFSize)
         Catch ex As Exception
-            ' A failure on the last file skips this cleanup, because that request was sent
+            If Not writer Is Nothing Then
+                writer.Close()
+                My.Computer.FileSystem.DeleteFile(resFilePath, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently, FileIO.UICancelOption.DoNothing)
+            End If
+            ' A failure on the last file skips EndConnect, because that request was sent
             ' with KeepAlive off.
             If index1 <> resFNames.Count Then
-                If Not writer Is Nothing Then
-                    writer.Close()
-                    My.Computer.FileSystem.DeleteFile(resFilePath, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently, FileIO.UICancelOption.DoNothing)
-                End If
                 ret2 = EndConnect(GetFtpUrl(""))
             End If
             FtpDownloadSeveral = 17
@@ -910,7 +914,7 @@ Public Class ClassHttpFtp
 
             pd.Title = ClsLanguage.FormProgress
             pd.Minimum = 0
-            pdMaximum = CInt(fileSize / BYTE_RECORD)
+            pdMaximum = CInt(fileSize \ BYTE_RECORD)
             If (fileSize Mod BYTE_RECORD) <> 0 Then pdMaximum = pdMaximum + 1
             pd.Maximum = pdMaximum
             pd.Value = 0
@@ -1086,7 +1090,7 @@ Public Class ClassHttpFtp
                 upFileInfo = New System.IO.FileInfo(upFilePaths(index.ToString))
                 fileSize = upFileInfo.Length
 
-                fSizeCross = CInt(fileSize / BYTE_RECORD)
+                fSizeCross = CInt(fileSize \ BYTE_RECORD)
                 If (fileSize Mod BYTE_RECORD) <> 0 Then
                     fSizeCross = fSizeCross + 1
                 End If
@@ -1123,7 +1127,7 @@ Public Class ClassHttpFtp
                 ReDim buffer(BYTE_RECORD - 1)
                 upFileInfo = New System.IO.FileInfo(upFilePaths(index1.ToString))
                 fileSize = upFileInfo.Length
-                fSizeCross = CInt(fileSize / BYTE_RECORD)
+                fSizeCross = CInt(fileSize \ BYTE_RECORD)
                 If (fileSize Mod BYTE_RECORD) <> 0 Then
                     fSizeCross = fSizeCross + 1
                 End If
@@ -1172,6 +1176,7 @@ Public Class ClassHttpFtp
                 writer.Close()
                 stream.Close()
 
+                If Not resFtp Is Nothing Then resFtp.Close()
                 resFtp = CType(reqFtp.GetResponse, FtpWebResponse)
             Next
             pd.Value = CInt(fSizeCrossSum)
@@ -1267,6 +1272,7 @@ Public Class ClassHttpFtp
                     reqFtp.Method = WebRequestMethods.Ftp.DeleteFile
                     reqFtp.KeepAlive = True
 
+                    If Not resFtp Is Nothing Then resFtp.Close()
                     resFtp = CType(reqFtp.GetResponse, FtpWebResponse)
                 Next
             Catch ex As Exception
@@ -1984,6 +1990,9 @@ Public Class ClassHttpFtp
             ftpCredential = New NetworkCredential(FTP_USERNAME, FTP_PASSWORD)
             If (upFilePaths IsNot Nothing) AndAlso (0 < upFilePaths.Count) Then
                 ret = FtpUploadSeveral(7, upFilePaths)
+            Else
+                pd.Close()
+                pd = Nothing
             End If
         Catch ex As Exception
             ret = 12
@@ -2017,6 +2026,9 @@ Public Class ClassHttpFtp
                 ' added here.
                 filePath = wFilePath & Path.DirectorySeparatorChar
                 ret = FtpDownloadSeveral(8, fNames, filePath)
+            Else
+                pd.Close()
+                pd = Nothing
             End If
         Catch ex As Exception
             ret = 12
@@ -2117,6 +2129,7 @@ Public Class ClassHttpFtp
                         reqFtp.KeepAlive = True
                     End If
 
+                    If Not resFtp Is Nothing Then resFtp.Close()
                     resFtp = CType(reqFtp.GetResponse, FtpWebResponse)
                 Next
             Catch ex As Exception
