@@ -85,18 +85,18 @@ Imports System.IO
 
     Private Function GetInitTxt(ByVal TargetDir As String) As Hashtable
         Dim HT As New Hashtable()
-        Dim sr As New System.IO.StreamReader(TargetDir + InitTxt)
-        While sr.EndOfStream = False
-            ' Each line is split on '=' and only the first two parts are kept, so a value
-            ' containing '=' is cut there. Lines without '=' are skipped.
-            Dim fileList As String() = sr.ReadLine().Split(New Char() {"="c})
+        Using sr As New System.IO.StreamReader(TargetDir + InitTxt)
+            While sr.EndOfStream = False
+                ' Each line is split on '=' and only the first two parts are kept, so a value
+                ' containing '=' is cut there. Lines without '=' are skipped.
+                Dim fileList As String() = sr.ReadLine().Split(New Char() {"="c})
 
-            If 2 <= fileList.Length Then
-                ' A key repeated in Init.txt makes Hashtable.Add throw.
-                HT.Add(fileList(0).Trim(), fileList(1).Trim())
-            End If
-        End While
-        sr.Close()
+                If 2 <= fileList.Length Then
+                    ' A key repeated in Init.txt makes Hashtable.Add throw.
+                    HT.Add(fileList(0).Trim(), fileList(1).Trim())
+                End If
+            End While
+        End Using
         Return HT
     End Function
 
@@ -131,6 +131,7 @@ Imports System.IO
         ' The counts go into the state as 0 before any file work, so Commit and Rollback find them
         ' even when the install fails early.
         savedState.Add(KeyBackupNum, BackupFileNum)
+        savedState.Add(KeyInstallDir, TargetDir)
 
         ' The separator is added only after the directory is saved in the state. The saved backup
         ' file paths include it.
@@ -159,7 +160,6 @@ Imports System.IO
         NumberOfLanguages = Integer.Parse(CType(HT(KeyNumberOfLanguages), String))
 
         ''インストール先を状態に登録
-        savedState.Add(KeyInstallDir, TargetDir)
         savedState.Add(KeyInstallNum, InstallFileNum)
 
         '' 言語分ループ

@@ -106,6 +106,14 @@ Public Class InstallerTests
             Assert.Equal("old sum", File.ReadAllText(Path.Combine(target, "VM3000.sum")))
             Assert.Equal(3, Directory.GetFiles(target).Length)
             Assert.False(Directory.Exists(BackupDir))
+
+            ' Without Init.txt the install fails before any language file, and Rollback still
+            ' moves the sum file back into the target.
+            File.Delete(Path.Combine(target, "Init.txt"))
+            state = New Hashtable()
+            Assert.ThrowsAny(Of Exception)(Sub() inst.Install(state))
+            inst.Rollback(state)
+            Assert.Equal("old sum", File.ReadAllText(Path.Combine(target, "VM3000.sum")))
         Finally
             Directory.Delete(root, True)
         End Try
