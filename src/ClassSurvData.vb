@@ -76,6 +76,7 @@ Option Strict On
         Get
             ' An index outside 0-9 reads as 0, and writes to it are dropped.
             If idx >= 0 And idx <= 9 Then
+                If m_Name(idx) = "" Then Return 0
                 Return CInt(m_Name(idx))
             End If
             Return 0
