@@ -383,6 +383,7 @@ Partial Public Class FormEv
                         CloseWavFaile(fs, True)
                         Return False
                     End If
+                    fs.Seek(first_chank_size Mod 2, IO.SeekOrigin.Current)
                 End If
             Loop
 
@@ -432,9 +433,10 @@ Partial Public Class FormEv
                 Return False
             End If
             ' A PCM fmt chunk may be longer than the 16 bytes read above (18 with the cbSize
-            ' field); its rest is skipped so the next chunk header is read in step.
+            ' field); its rest and the pad byte of an odd size are skipped so the next chunk
+            ' header is read in step.
             If first_chank_size > 16 Then
-                ret_val = fs.Read(b, 0, first_chank_size - 16)
+                fs.Seek(first_chank_size - 16 + (first_chank_size Mod 2), IO.SeekOrigin.Current)
             End If
 
 
@@ -459,6 +461,7 @@ Partial Public Class FormEv
                         CloseWavFaile(fs, True)
                         Return False
                     End If
+                    fs.Seek(first_chank_size Mod 2, IO.SeekOrigin.Current)
 
                 End If
             Loop

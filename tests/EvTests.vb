@@ -120,6 +120,11 @@ Public Class EvTests
         ' a fmt chunk of 18 bytes (with cbSize) is still PCM
         Assert.True(Check(Wav("RIFF", "WAVE", 1, 1, 48000, 96000, 2, 16, "data", 18), warnings))
         Assert.Empty(warnings)
+        ' a chunk of odd size before the data is followed by its pad byte
+        Dim withList As New List(Of Byte)(GoodWav(480))
+        withList.InsertRange(36, Encoding.ASCII.GetBytes("LIST" & ChrW(3) & New String(ChrW(0), 3) & "abc" & ChrW(0)))
+        Assert.True(Check(withList.ToArray(), warnings))
+        Assert.Empty(warnings)
     End Sub
 
     <Theory>
