@@ -618,15 +618,16 @@ Partial Public Class FormEv
 
         For i = LBound(evEmgFile) To UBound(evEmgFile)
             srcFile = fromDir & IO.Path.DirectorySeparatorChar & evEmgFile(i).Name
-            My.Computer.FileSystem.DeleteFile(srcFile, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently, FileIO.UICancelOption.DoNothing)
+            total_size = total_size + GetEvFileSize(srcFile)
         Next
         For i = LBound(evMsgFile) To UBound(evMsgFile)
             srcFile = fromDir & IO.Path.DirectorySeparatorChar & evMsgFile(i).Name
-            My.Computer.FileSystem.DeleteFile(srcFile, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently, FileIO.UICancelOption.DoNothing)
+            total_size = total_size + GetEvFileSize(srcFile)
         Next
 
-        ' total_size is never added to here, so this comparison always sees 0.
+        ' total_size holds the summed size of all matching files in the folder.
         If total_size > 62914560 Then
+            ret = True
             LabelEvFileTotalValue.ForeColor = Color.Red
         Else
             LabelEvFileTotalValue.ForeColor = Color.Black
