@@ -292,7 +292,7 @@ Partial Public Module ModuleCommon
             Case Else
 
                 Select Case tdMax
-                    Case ModuleConst.MaxInputTd
+                    Case 0
                         For i = 0 To posMax - 1
                             If m_SetData.SurvGroup(ModuleConst.CN_CHARACTER_KIND_DEFAULT)(survItem).OnOff( _
                             survUnit, i) = ModuleConst.SURV_ON Then
@@ -647,8 +647,7 @@ Partial Public Module ModuleCommon
         Select Case SetDataKind
 
 
-            Case ModuleConst.ERR_IDX_GENERAL_ALL
-            Case ModuleConst.ERR_IDX_GENERAL_VE
+            Case ModuleConst.ERR_IDX_GENERAL_ALL, ModuleConst.ERR_IDX_GENERAL_VE
 
 
                 ' Unit 0 addresses the top-level list; Unit n addresses Ve(n - 1).
@@ -659,8 +658,7 @@ Partial Public Module ModuleCommon
                         m_SetData.General.Ve(Unit - 1)(PositionIdx).ZoneNameIdx = ModuleConst.ZERO
                 End Select
 
-            Case ModuleConst.ERR_IDX_EMERGENCY_ALL
-            Case ModuleConst.ERR_IDX_EMERGENCY_VE
+            Case ModuleConst.ERR_IDX_EMERGENCY_ALL, ModuleConst.ERR_IDX_EMERGENCY_VE
 
                 Select Case Unit
                     Case 0
@@ -781,8 +779,7 @@ Partial Public Module ModuleCommon
         Select Case SetDataKind
 
 
-            Case ModuleConst.ERR_IDX_GENERAL_ALL
-            Case ModuleConst.ERR_IDX_GENERAL_VE
+            Case ModuleConst.ERR_IDX_GENERAL_ALL, ModuleConst.ERR_IDX_GENERAL_VE
 
 
                 Select Case Unit
@@ -792,8 +789,7 @@ Partial Public Module ModuleCommon
                         m_SetData.General.Ve(Unit - 1)(PositionIdx).OutputTerminalNameIdx = ModuleConst.ZERO
                 End Select
 
-            Case ModuleConst.ERR_IDX_EMERGENCY_ALL
-            Case ModuleConst.ERR_IDX_EMERGENCY_VE
+            Case ModuleConst.ERR_IDX_EMERGENCY_ALL, ModuleConst.ERR_IDX_EMERGENCY_VE
 
                 Select Case Unit
                     Case 0

@@ -41,8 +41,8 @@ Public Module ModuleConst
     Public Const ERR_IDX_OPE_SWITCH_RM200 As Integer = enumSETDATA.OPERATION_RM_SW
     Public Const ERR_IDX_OPE_SWITCH_VAMF_RM320 As Integer = enumSETDATA.OPERATION_MF_SW
     Public Const ERR_IDX_SURV_SWITCH_VAMF_RM320 As Integer = enumSETDATA.OPERATION_MF_SW
-    ' Kinds no error of this program carries. They lie outside enumSETDATA, so their empty
-    ' Case bodies never take an error of the kinds above.
+    ' Kinds no error of this program carries. They lie outside enumSETDATA, so they never
+    ' stand for an error of the kinds above.
     Public Const ERR_IDX_GENERAL_ALL As Integer = 100
     Public Const ERR_IDX_EMERGENCY_ALL As Integer = 101
     Public Const ERR_IDX_OPE_SWITCH_RM110 As Integer = 102
