@@ -439,9 +439,19 @@ Partial Public Module ModuleCommon
 			Select Case id
 				Case 0
 					'時
+					If int_time < 0 OrElse 23 < int_time Then
+						Logging(TraceEventType.Error, "警告：設定データファイル（テキスト）：時 範囲外=" & int_time)
+						i_rtn = enumSetDataText.ERR
+						Exit For
+					End If
 					hour = int_time
 				Case 1
 					'分
+					If int_time < 0 OrElse 59 < int_time Then
+						Logging(TraceEventType.Error, "警告：設定データファイル（テキスト）：分 範囲外=" & int_time)
+						i_rtn = enumSetDataText.ERR
+						Exit For
+					End If
 					min = int_time
 				Case Else
 			End Select

@@ -485,7 +485,7 @@ Partial Public Module ModuleCommon
         End If
         If vals(0).Trim() <> SDF_VAL_SURV_TIME_NONE Then
             rtn = GetSurvTime(vals(0), hour, min)
-            If rtn <> enumSetDataText.OK OrElse hour < 0 OrElse hour > 23 OrElse min < 0 OrElse min > 59 Then
+            If rtn <> enumSetDataText.OK Then
                 Logging(TraceEventType.Error, "警告：設定データファイル（テキスト）：サーベランス 時刻" & (idx + 1) & " 範囲外=" & vals(0))
                 Return enumSetDataText.ERR
             End If
