@@ -141,7 +141,7 @@ Partial Public Module ModuleCommon
 
         Dim BinDataOut As String = ""
 
-        ' Each record takes 32 bytes, so this buffer holds at most 1024 records.
+        ' Each record takes 32 bytes; the buffer starts at 1024 records and grows as needed.
         Dim outBin(32767) As Byte
         Dim Cnt As Integer = 0
 
@@ -160,8 +160,14 @@ Partial Public Module ModuleCommon
 
         '=== Csv file select
         csvFilePath = ShowOpenDialog(ClsLanguage.FileFilterLogCSV, "")
+        If String.IsNullOrEmpty(csvFilePath) Then
+            Return False
+        End If
 
         ret_dr = ShowSaveDialog(ClsLanguage.FileFilterLog, "", "", FormMain, saveBinFilePath)
+        If ret_dr <> DialogResult.OK OrElse String.IsNullOrEmpty(saveBinFilePath) Then
+            Return False
+        End If
 
         Using parser As New Microsoft.VisualBasic.FileIO.TextFieldParser(csvFilePath, System.Text.Encoding.Default)
             parser.TextFieldType = FileIO.FieldType.Delimited
@@ -193,6 +199,10 @@ Partial Public Module ModuleCommon
                     If currentRow.Length <> STRING_LENGTH_MAX Then
                         Trace.WriteLine("Log Data number disagreement")
                         Return False
+                    End If
+
+                    If Cnt + 32 > outBin.Length Then
+                        ReDim Preserve outBin(outBin.Length * 2 - 1)
                     End If
 
                     ' 20,rm100/rm100ds,1,1,1,1,none,1,1,128,1,1,2012/09/20,18:24:33
@@ -291,7 +301,7 @@ Partial Public Module ModuleCommon
 
                 Catch exPaser As Microsoft.VisualBasic.FileIO.MalformedLineException
                     Trace.WriteLine("Line " & exPaser.Message & "is not valid and will be skipped.")
-                    Return True
+                    Return False
                 End Try
 
             End While
@@ -344,6 +354,7 @@ Partial Public Module ModuleCommon
             IFormatter.Serialize(SetStream, m_SetData)
         Catch ex As Exception
             FileError = 1
+            Throw
 
         Finally
             SetStream.Close()
@@ -536,15 +547,15 @@ Partial Public Module ModuleCommon
                 contentFile2 = sr.ReadToEnd()
             End Using
 
-            ' 両方のファイル長が異なれば、設定が異なる
-            If contentFile1.Length <> contentFile2.Length Then
-                Return False
-            End If
-
             contentFile1 = contentFile1.Replace(ControlChars.CrLf, ControlChars.Lf)
             contentFile2 = contentFile2.Replace(ControlChars.CrLf, ControlChars.Lf)
             lines1 = contentFile1.Split(ControlChars.Lf)
             lines2 = contentFile2.Split(ControlChars.Lf)
+
+            ' 両方のファイルの行数が異なれば、設定が異なる
+            If lines1.Length <> lines2.Length Then
+                Return False
+            End If
 
             '高速化のため以下、処理追加（end）
 
