@@ -215,6 +215,7 @@ Partial Public Class UserControlInputEvent
         LabelModeTitle.Font = ClsLanguage.Font9Bold
         LabelContents1Title.Font = ClsLanguage.Font9Bold
         LabelContents2Title.Font = ClsLanguage.Font9Bold
+        LabelContents3Title.Font = ClsLanguage.Font9Bold
 
         For i As Integer = 0 To INPUT_LINE_IDX_MAX
             m_Rows(i).No.Font = ClsLanguage.Font9Bold
@@ -273,7 +274,7 @@ Partial Public Class UserControlInputEvent
                 PictureBoxPoint4.Left = 537
                 LabelContents1Title.Left = 552
                 PictureBoxPoint7.Left = 675
-                LabelContents3Title.Left = 700
+                LabelContents3Title.Left = 690
                 PictureBoxPoint5.Left = 813
                 LabelContents2Title.Left = 828
                 LabelNoTitle.MaximumSize = New System.Drawing.Size(50, 15)
