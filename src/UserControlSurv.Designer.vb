@@ -426,7 +426,7 @@ Partial Class UserControlSurv
     Me.UserControlSurvGrid12.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
     Me.UserControlSurvGrid12.DataGridView1 = Nothing
     Me.UserControlSurvGrid12.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-    Me.UserControlSurvGrid12.Location = New System.Drawing.Point(3, 2853)
+    Me.UserControlSurvGrid12.Location = New System.Drawing.Point(3, 2863)
     Me.UserControlSurvGrid12.Name = "UserControlSurvGrid12"
     Me.UserControlSurvGrid12.SetData = Nothing
     Me.UserControlSurvGrid12.Size = New System.Drawing.Size(540, 260)
