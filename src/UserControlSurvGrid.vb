@@ -216,8 +216,12 @@ Public Class UserControlSurvGrid
         End Select
 
         For i = 0 To (rows - 1)
+            Dim unitIdx As Integer = i
+            If (SurvDispType = 1) OrElse (SurvDispType = 2) Then
+                unitIdx = ModuleCommon.GetStringNumber(CStr(DataGridView1(0, i).Value)) - 1
+            End If
             For j = 0 To (cols - 1)
-                If m_SetData.SurvGroup(m_GrpNo)(m_SurvItemNo).OnOff(j, i) = 0 Then
+                If m_SetData.SurvGroup(m_GrpNo)(m_SurvItemNo).OnOff(j, unitIdx) = 0 Then
                     ret = False
                 Else
                 End If
