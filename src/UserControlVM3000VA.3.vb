@@ -388,7 +388,11 @@ Partial Class UserControlVM3000VA
         pen_BgColor = New Pen(m_BackColor, penW)
 
         '' 背景画像となるBitmapオブジェクト作成
+        Dim oldCnctImage As Image = PictureBoxRmCnct.BackgroundImage
         PictureBoxRmCnct.BackgroundImage = New Bitmap(PictureBoxRmCnct.Width, PictureBoxRmCnct.Height)
+        If (oldCnctImage IsNot Nothing) Then
+            oldCnctImage.Dispose()
+        End If
         ' Drawing goes into the bitmap held as BackgroundImage, so unlike DrawRmRect the result
         ' survives repaints.
         myGraphic = Graphics.FromImage(PictureBoxRmCnct.BackgroundImage)
@@ -557,7 +561,11 @@ Partial Class UserControlVM3000VA
         pen_BgColor = New Pen(m_BackColor, penW)
 
         '' 背景画像となるBitmapオブジェクト作成
+        Dim oldCnctImage As Image = PictureBoxRmCnct.BackgroundImage
         PictureBoxRmCnct.BackgroundImage = New Bitmap(PictureBoxRmCnct.Width, PictureBoxRmCnct.Height)
+        If (oldCnctImage IsNot Nothing) Then
+            oldCnctImage.Dispose()
+        End If
         myGraphic = Graphics.FromImage(PictureBoxRmCnct.BackgroundImage)
 
         '' 選択されているＲＭのラインを設定
@@ -573,13 +581,16 @@ Partial Class UserControlVM3000VA
             End If
         Next
         '''' 選択されているラインを描画
-        ii = 0
         For ii_sl = LBound(selLine) To UBound(selLine)
-            ' Only a line with exactly one selected RM is drawn here, and the pass below handles
-            ' only lines with none. A line with two or more selections therefore gets no stroke on
-            ' the fresh bitmap and shows nothing.
-            If (1 = selLine(ii_sl)) Then
-                CvtRmIdxToRmArrIdx(selRmIdx(ii), rmLine, selRmIdx_addr)
+            ' A line with one or more selected RMs is drawn here, coloured by its first selected
+            ' slot, and the pass below handles only lines with none.
+            If (0 < selLine(ii_sl)) Then
+                For ii = 0 To selRmNum - 1
+                    CvtRmIdxToRmArrIdx(selRmIdx(ii), rmLine, selRmIdx_addr)
+                    If ((0 = rmLine) = (0 = ii_sl)) Then
+                        Exit For
+                    End If
+                Next
                 '''' 座標セット
                 Select Case ii_sl
                     Case 0                                                          'ＲＭ１ラインから拡張ユニットまで
@@ -632,7 +643,6 @@ Partial Class UserControlVM3000VA
                         End If
                 End Select
 
-                ii = ii + 1
             End If
         Next
 
@@ -739,7 +749,11 @@ Partial Class UserControlVM3000VA
         pen_DispM = New Pen(m_DispColor, penW)
         pen_BgColor = New Pen(m_BackColor, penW)
         '' 背景画像となるBitmapオブジェクト作成
+        Dim oldCnctImage As Image = PictureBoxRmCnct.BackgroundImage
         PictureBoxRmCnct.BackgroundImage = New Bitmap(PictureBoxRmCnct.Width, PictureBoxRmCnct.Height)
+        If (oldCnctImage IsNot Nothing) Then
+            oldCnctImage.Dispose()
+        End If
         myGraphic = Graphics.FromImage(PictureBoxRmCnct.BackgroundImage)
         For rmLine = 0 To 1
             '' ＲＭ接続ラインに対する座標をセット
@@ -995,6 +1009,9 @@ Partial Class UserControlVM3000VA
 
                 ''描画先の領域と関連付ける
                 m_RmLine(rmLine, rmNo).BackgroundImage = New Bitmap(m_RmLine(rmLine, rmNo).Width, m_RmLine(rmLine, rmNo).Height)
+                If (myGraphic IsNot Nothing) Then
+                    myGraphic.Dispose()
+                End If
                 myGraphic = Graphics.FromImage(m_RmLine(rmLine, rmNo).BackgroundImage)
 
                 lineLeft = rect.X
