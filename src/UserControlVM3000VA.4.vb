@@ -52,8 +52,8 @@ Partial Public Class UserControlVM3000VA
         m_SetData.Configuration.VaRmKind(cntlRm, lineIdx) = 0
         m_SetData.Configuration.VaRmId(cntlRm, lineIdx) = 0
 
-        ' Type 0 decrements the MF count and type 1 the RM count. Any other value, such as -1 from
-        ' DeleteRm, leaves both counts unchanged.
+        ' Type 0 decrements the MF count and type 1 the RM count. Any other value, such as -1 for a
+        ' kind outside both groups, leaves both counts unchanged.
         Select Case rmType
             Case 0
                 m_SetData.Configuration.VaMfNumber -= 1
@@ -817,6 +817,7 @@ Partial Public Class UserControlVM3000VA
             Case 1, 2, 3, 4  'MF
                 eRmKind = 0
             Case Else
+                eRmKind = -1
         End Select
 
         ' 背景色がある場合
