@@ -64,7 +64,7 @@ Friend Class DialogAnswers
 End Class
 
 ''' <summary>
-''' EV sound files (jobs J15-J17): the WAV check behind Reference, and FormEv's download, upload
+''' EV sound files: the WAV check behind Reference, and FormEv's download, upload
 ''' and delete against the stand-in main unit.
 ''' </summary>
 Public Class EvTests

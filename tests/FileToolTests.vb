@@ -1,5 +1,5 @@
 ''' <summary>
-''' The file tool (job J18, FormFileUpload) against the stand-in main unit: the list FtpList reads
+''' The file tool (FormFileUpload) against the stand-in main unit: the list FtpList reads
 ''' from the unit, an upload and a delete.
 ''' </summary>
 Public Class FileToolTests

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Device logs (.M3L) and the log CSV (jobs J30-J32): ReadLogFile on files in the converter's
+''' Device logs (.M3L) and the log CSV: ReadLogFile on files in the converter's
 ''' layout (tests/data, made as ConvertLogBinFileFromCsv writes them), on a broken one, and the CSV
 ''' round trip LogCsvOutput -> LogCsvInput. The rows are checked where the user sees them: the log
 ''' grid CreateDataGridView builds in mUserControlMatrix1.

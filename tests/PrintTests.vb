@@ -6,7 +6,7 @@ Imports System.Runtime.InteropServices
 
 ''' <summary>
 ''' File > RM Label (ClassRmLabelPrint) and File > Data Output > Print Setting Data
-''' (ClassSetDataPrint), issue 14. Both classes open a modal print preview from their
+''' (ClassSetDataPrint). Both classes open a modal print preview from their
 ''' constructor; the tests let that happen and look at the open preview from a timer: its
 ''' document is the class's own, with the class's own page handlers, so running it through a
 ''' PreviewPrintController renders the pages the preview shows.

@@ -1,8 +1,8 @@
 Imports System.Reflection
 
 ''' <summary>
-''' System screen, RM box (VA and VM-3000E), ATT menu and the zone / surveillance validity (issues
-''' 13, 20). Each test starts the program (TestSetup.StartProgram) and works on the program's own
+''' System screen, RM box (VA and VM-3000E), ATT menu and the zone / surveillance validity. Each
+''' test starts the program (TestSetup.StartProgram) and works on the program's own
 ''' set data and controls; the validity tests put a fresh ClassSetData in place and restore the
 ''' program's afterwards.
 ''' </summary>

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Where two vocabularies meet (issue 4): a value one screen writes is the value the set data
+''' Where two vocabularies meet: a value one screen writes is the value the set data
 ''' reader, the CSV output, the priority tables and the Event screen's items read. Each test works
 ''' in the program (StartProgram) and puts its set data back (ProgramSetData).
 ''' </summary>

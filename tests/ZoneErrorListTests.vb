@@ -124,7 +124,7 @@ Friend Module ProgramSetData
 End Module
 
 ''' <summary>
-''' The Zone screen (issue 9) and the error list (issue 10) in the program as FormMain joins them:
+''' The Zone screen and the error list in the program as FormMain joins them:
 ''' the program's SetData, mUserControlMatrix1 with mUserControlZoneTool1 or
 ''' mUserControlErrorListTool1, the screens shown with JumpToSelectDisplay.
 ''' </summary>
