@@ -489,9 +489,9 @@ Partial Public Class FormEv
 
         LabelEvFileTotalValue.Text = GetKbSize(file_size)
 
-        ' 62914560 bytes is 60 × 1024 × 1024 (60 MiB). Only a total above this turns the label
+        ' EV_TOTAL_SIZE_MAX is 60 × 1024 × 1024 bytes (60 MiB). Only a total above this turns the label
         ' red; exactly 60 MiB stays black.
-        If file_size > 62914560 Then
+        If file_size > EV_TOTAL_SIZE_MAX Then
             LabelEvFileTotalValue.ForeColor = Color.Red
         ElseIf file_size = 0 Then
             LabelEvFileTotalValue.ForeColor = Color.Black
@@ -626,7 +626,7 @@ Partial Public Class FormEv
         Next
 
         ' total_size holds the summed size of all matching files in the folder.
-        If total_size > 62914560 Then
+        If total_size > EV_TOTAL_SIZE_MAX Then
             ret = True
             LabelEvFileTotalValue.ForeColor = Color.Red
         Else

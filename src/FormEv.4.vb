@@ -19,8 +19,8 @@ Partial Public Class FormEv
         For i = LBound(genFileSize) To UBound(genFileSize)
             ' Rows with a blank name or a missing file are skipped and keep their previous state.
             If m_GenFileLabel(i).Text.CompareTo("") <> 0 AndAlso IO.File.Exists(m_GenFilePath(i)) Then
-                ' 62914560 is 60 * 1024 * 1024 bytes, so a file of exactly 60 MB stays uploadable.
-                If genFileSize(i) > 62914560L Then
+                ' EV_TOTAL_SIZE_MAX is 60 * 1024 * 1024 bytes, so a file of exactly 60 MB stays uploadable.
+                If genFileSize(i) > EV_TOTAL_SIZE_MAX Then
                     m_GenFileSizeLabel(i).ForeColor = Color.Red
                     m_GenUploadButton(i).Visible = False
                     count += 1
@@ -33,7 +33,7 @@ Partial Public Class FormEv
 
         For i = LBound(emgFileSize) To UBound(emgFileSize)
             If m_EmgFileLabel(i).Text.CompareTo("") <> 0 AndAlso IO.File.Exists(m_EmgFilePath(i)) Then
-                If emgFileSize(i) > 62914560L Then
+                If emgFileSize(i) > EV_TOTAL_SIZE_MAX Then
                     m_EmgFileSizeLabel(i).ForeColor = Color.Red
                     m_EmgUploadButton(i).Visible = False
                     count += 1
@@ -46,7 +46,7 @@ Partial Public Class FormEv
 
         ' This must follow both loops, because the hide below overrides the per-file buttons they
         ' just showed.
-        If totalSize > 62914560L Then
+        If totalSize > EV_TOTAL_SIZE_MAX Then
             ButtonAllUpload.Visible = False
             SetNonVisibleUploadButton()
         Else
