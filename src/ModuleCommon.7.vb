@@ -343,7 +343,6 @@ Partial Public Module ModuleCommon
     Public Sub WriteSetDataFileBin(ByVal filePath As String)
         Logger.Debug("")
 
-        Dim FileError = 0
         Dim IFormatter As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
 
         '----------------------------------------
@@ -352,19 +351,13 @@ Partial Public Module ModuleCommon
         Dim SetStream As New IO.FileStream(filePath, IO.FileMode.Create)
         Try
             IFormatter.Serialize(SetStream, m_SetData)
-        Catch ex As Exception
-            FileError = 1
-            Throw
-
         Finally
             SetStream.Close()
         End Try
 
         ' The checksum header is added only when serialization succeeded. A failed serialization
-        ' leaves the truncated or partial file without a header.
-        If FileError = 0 Then
-            Call WriteBinData(filePath)
-        End If
+        ' goes to the caller and leaves the truncated or partial file without a header.
+        Call WriteBinData(filePath)
     End Sub
 
     ''' <summary>
