@@ -165,10 +165,10 @@ Imports System.IO
         '' 言語分ループ
         ''インストール先にある言語ファイルを一時フォルダへ移動
         ''インストール対象の言語ファイルをコピー
-        Dim xx() As String
+        Dim sumEntries() As String
         ' The upper bound is NumberOfLanguages, so there are N+1 slots. Slot 0 stays unused to
         ' match the 1-based LanguageFile_n keys, e.g. 3 languages give slots 0 to 3.
-        xx = New String(NumberOfLanguages) {}
+        sumEntries = New String(NumberOfLanguages) {}
         '' 言語モジュールファイル処理
         For SaZono As Integer = 1 To NumberOfLanguages
             languageFile = CType(HT(KeyLanguageFile & SaZono.ToString()), String)
@@ -201,7 +201,7 @@ Imports System.IO
                 installFileInfo = String.Format("{0}, {1}", InstallFile.Length.ToString(), InstallFile.LastWriteTime.ToString(DateTimeFormat))
                 ''状態にインストールファイル情報登録
                 savedState.Add(KeyInstallFileInfo + InstallFileNum.ToString(), installFileInfo)
-                xx(SaZono) = String.Format("{0}, {1}", languageFile, installFileInfo)
+                sumEntries(SaZono) = String.Format("{0}, {1}", languageFile, installFileInfo)
             Else
                 'インストール中止
                 Throw New InstallException()
@@ -215,7 +215,7 @@ Imports System.IO
         sw.WriteLine(String.Format("{0} = {1}", KeyNumberOfLanguages, NumberOfLanguages))
 
         For SaZono As Integer = 1 To NumberOfLanguages
-            sw.WriteLine(String.Format("{0} = {1}", KeyLanguageFile & SaZono.ToString(), xx(SaZono)))
+            sw.WriteLine(String.Format("{0} = {1}", KeyLanguageFile & SaZono.ToString(), sumEntries(SaZono)))
         Next SaZono
 
         sw.Close()
