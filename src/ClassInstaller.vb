@@ -131,6 +131,7 @@ Imports System.IO
         ' The counts go into the state as 0 before any file work, so Commit and Rollback find them
         ' even when the install fails early.
         savedState.Add(KeyBackupNum, BackupFileNum)
+        ''インストール先を状態に登録
         savedState.Add(KeyInstallDir, TargetDir)
 
         ' The separator is added only after the directory is saved in the state. The saved backup
@@ -159,7 +160,6 @@ Imports System.IO
         ''言語数を取得
         NumberOfLanguages = Integer.Parse(CType(HT(KeyNumberOfLanguages), String))
 
-        ''インストール先を状態に登録
         savedState.Add(KeyInstallNum, InstallFileNum)
 
         '' 言語分ループ
