@@ -8,7 +8,7 @@ Partial Public Class ClassLanguage
         m_HashMsg = hashMsg
     End Sub
 
-    'パリティエラー (ModuleCommon.2.vb log contents 1-2-0-17 / 1-3-0-17)
+    'パリティエラー (ModuleCommon.LogConvert.vb log contents 1-2-0-17 / 1-3-0-17)
     Private m_LogDataContents1_2_0_17 As String = "Parity error"
     Private m_LogDataContents1_3_0_17 As String = "Parity error"
 
