@@ -1,5 +1,5 @@
 ''' <summary>
-''' Enumerations that UserControlVM3000VA.4.vb reads unqualified (Imports VM3000.LogParams).
+''' Enumerations that UserControlVM3000VA.RmAndAttEvents.vb reads unqualified (Imports VM3000.LogParams).
 ''' Each member is defined as the ModuleCommon enum member that holds the same code.
 ''' </summary>
 Public NotInheritable Class LogParams

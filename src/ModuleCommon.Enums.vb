@@ -3,7 +3,7 @@ Partial Public Module ModuleCommon
 #Region "Enumerations"
     '================================================================================
     '  Enumerations read by the screens for Configuration fields.
-    '  Where a field already has an enum in ModuleCommon.8.vb, the names here are defined
+    '  Where a field already has an enum in ModuleCommon.GeneralEnums.vb, the names here are defined
     '  as its members, so every screen, the set data reader and the CSV output read the
     '  same codes.
     '================================================================================

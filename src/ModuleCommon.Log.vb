@@ -12,7 +12,7 @@ Partial Public Module ModuleCommon
     ''' <returns>RET_RD_OK(0):成功 RET_RD_NG_FILE(1):読込エラー/サイズ不正 RET_RD_NOEXIST(5):ファイルなし
     ''' RET_RD_NG_HISTORY_ID_CODE(6):ヘッダ/トレーラ不一致</returns>
     ''' <remarks>
-    ''' Layout as ConvertLogBinFileFromCsv (ModuleCommon.7.vb) writes it: the 32-byte ID code
+    ''' Layout as ConvertLogBinFileFromCsv (ModuleCommon.RmBoxAndDataProcess.vb) writes it: the 32-byte ID code
     ''' "VM3000VA:&lt;file name&gt;" space-padded, 32-byte records, the ID code again as trailer.
     ''' The converter writes CSV fields 0, 10, 13 and 14 as 2 bytes (LE) and the other twelve as
     ''' 1 byte, then 12 zero bytes. Those widths fit ClassLogBinData's fields in declaration order:

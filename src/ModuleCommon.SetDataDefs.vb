@@ -2,7 +2,7 @@ Partial Public Module ModuleCommon
 
 #Region "Set data text: values and bounds"
     '================================================================================
-    '  Names used by the set data text reader (ModuleCommon.5.vb) and its writer.
+    '  Names used by the set data text reader (ModuleCommon.SetDataReader.vb) and its writer.
     '  Each one is defined as the constant or enum member that already holds the same
     '  quantity, so the file, the screens and the CSV output cannot disagree.
     '================================================================================

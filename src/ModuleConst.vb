@@ -1,5 +1,5 @@
 ''' <summary>
-''' Constants read by ModuleCommon.3.vb (surveillance check, error reset, RM/MF display index).
+''' Constants read by ModuleCommon.ErrorJumpAndHelpers.vb (surveillance check, error reset, RM/MF display index).
 ''' Where a code already has a name in ModuleCommon, the constant is defined as that name.
 ''' </summary>
 Public Module ModuleConst

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Constants read by ModuleCommon.7.vb (RM box, priority names, set data copy).
+''' Constants read by ModuleCommon.RmBoxAndDataProcess.vb (RM box, priority names, set data copy).
 ''' Where a quantity already has a name in ModuleCommon, the constant is defined as that name.
 ''' </summary>
 Public Module ModuleConstantCommon
