@@ -349,6 +349,17 @@ Partial Class UserControlVM3000VA
     End Function
 
     ''' <summary>
+    ''' Gives PictureBoxRmCnct a new, empty background bitmap and disposes the one it replaces.
+    ''' </summary>
+    Private Sub NewRmCnctImage()
+        Dim oldCnctImage As Image = PictureBoxRmCnct.BackgroundImage
+        PictureBoxRmCnct.BackgroundImage = New Bitmap(PictureBoxRmCnct.Width, PictureBoxRmCnct.Height)
+        If (oldCnctImage IsNot Nothing) Then
+            oldCnctImage.Dispose()
+        End If
+    End Sub
+
+    ''' <summary>
     ''' 拡張ユニットまでの配線を描画し直す
     ''' </summary>
     ''' <param name="penW">線の幅</param>
@@ -388,11 +399,7 @@ Partial Class UserControlVM3000VA
         pen_BgColor = New Pen(m_BackColor, penW)
 
         '' 背景画像となるBitmapオブジェクト作成
-        Dim oldCnctImage As Image = PictureBoxRmCnct.BackgroundImage
-        PictureBoxRmCnct.BackgroundImage = New Bitmap(PictureBoxRmCnct.Width, PictureBoxRmCnct.Height)
-        If (oldCnctImage IsNot Nothing) Then
-            oldCnctImage.Dispose()
-        End If
+        NewRmCnctImage()
         ' Drawing goes into the bitmap held as BackgroundImage, so unlike DrawRmRect the result
         ' survives repaints.
         myGraphic = Graphics.FromImage(PictureBoxRmCnct.BackgroundImage)
@@ -561,11 +568,7 @@ Partial Class UserControlVM3000VA
         pen_BgColor = New Pen(m_BackColor, penW)
 
         '' 背景画像となるBitmapオブジェクト作成
-        Dim oldCnctImage As Image = PictureBoxRmCnct.BackgroundImage
-        PictureBoxRmCnct.BackgroundImage = New Bitmap(PictureBoxRmCnct.Width, PictureBoxRmCnct.Height)
-        If (oldCnctImage IsNot Nothing) Then
-            oldCnctImage.Dispose()
-        End If
+        NewRmCnctImage()
         myGraphic = Graphics.FromImage(PictureBoxRmCnct.BackgroundImage)
 
         '' 選択されているＲＭのラインを設定
@@ -749,11 +752,7 @@ Partial Class UserControlVM3000VA
         pen_DispM = New Pen(m_DispColor, penW)
         pen_BgColor = New Pen(m_BackColor, penW)
         '' 背景画像となるBitmapオブジェクト作成
-        Dim oldCnctImage As Image = PictureBoxRmCnct.BackgroundImage
-        PictureBoxRmCnct.BackgroundImage = New Bitmap(PictureBoxRmCnct.Width, PictureBoxRmCnct.Height)
-        If (oldCnctImage IsNot Nothing) Then
-            oldCnctImage.Dispose()
-        End If
+        NewRmCnctImage()
         myGraphic = Graphics.FromImage(PictureBoxRmCnct.BackgroundImage)
         For rmLine = 0 To 1
             '' ＲＭ接続ラインに対する座標をセット
