@@ -688,9 +688,14 @@ Public Class ClassRmLabelPrint
                         Continue For
                 End Select
 
-                ' An overflow here marks the end of one skipped page.
+                ' An overflow here marks the end of one skipped page. The slot that overflowed
+                ' opens the next page, so while pages are still to be skipped it is counted there.
                 If (SetLabelColCount(e.PageSettings, colNum, nextX, colCount) = True) Then
                     startPage = startPage - 1
+                    If (startPage >= 1) Then
+                        colCount = colNum
+                        m_PrintingIndex += 1
+                    End If
                 Else
                     m_PrintingIndex += 1
                 End If

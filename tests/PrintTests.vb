@@ -189,6 +189,48 @@ Public Class PrintTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' A print of pages 3 to the end gives the whole print's page 3 first. Five columns fit a
+    ''' page: page 1 is RM-300MF 1 and its two RM-320 (1 + 2 + 2), the second RM-300MF opens page
+    ''' 2 with two of its three RM-320, and page 3 holds its third RM-320 and the RM-200M.
+    ''' </summary>
+    <Fact>
+    Public Sub RmLabelPageRangeFromPageThreeStartsWithTheThirdPage()
+        StartProgram()
+        MainForm.ButtonSystem.PerformClick()
+        Application.DoEvents()
+        Dim va As UserControlVM3000VA = mUserControlSystem1.UserControlVM3000VA1
+        Dim saved As ClassSetData = ProgramSetData.Save()
+        Try
+            DropFromRmBox(RmBox.PanelRM300MF, enumRmType.RM300MF, va.PanelRm11)
+            DropFromRmBox(RmBox.PanelRM300MF, enumRmType.RM300MF, va.PanelRm21)
+            DropFromRmBox(RmBox.PanelRM200M, enumRmType.RM200M, va.PanelRm12)
+            SetData.Configuration.VaMf(0).Rm320Number = 2
+            SetData.Configuration.VaMf(1).Rm320Number = 3
+
+            Dim all As PreviewPageInfo() = Nothing
+            Dim range As PreviewPageInfo() = Nothing
+            WhileModalOpen(Of PrintPreviewDialog)(
+                Sub() MainForm.RMLabelToolStripMenuItem.PerformClick(),
+                Sub(dlg)
+                    all = RenderPages(dlg.Document)
+                    dlg.Document.PrinterSettings.PrintRange = PrintRange.SomePages
+                    dlg.Document.PrinterSettings.FromPage = 3
+                    range = RenderPages(dlg.Document)
+                End Sub)
+
+            Assert.Equal(3, all.Length)
+            Assert.Equal(1, range.Length)
+            Using a As New IO.MemoryStream(), r As New IO.MemoryStream()
+                all(2).Image.Save(a, Imaging.ImageFormat.Bmp)
+                range(0).Image.Save(r, Imaging.ImageFormat.Bmp)
+                Assert.Equal(a.ToArray(), r.ToArray())
+            End Using
+        Finally
+            ProgramSetData.Restore(saved)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub SetDataPrintPreviewsTitlePageThenNamingAndSurveillanceTables()
         StartProgram()
