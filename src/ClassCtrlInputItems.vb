@@ -298,8 +298,10 @@ Optional ByVal unitno As Integer = 0)
     End Function
     Public Function GetFuncName(ByVal func As Integer) As String
         GetFuncName = ""
+        If m_FuncItems Is Nothing Then Exit Function
+        ' IndexOfFuncItems gives 0 for a number it does not find, so the entry's No is compared.
         Dim index As Integer = IndexOfFuncItems(func)
-        If index <> -1 Then GetFuncName = m_FuncItems(index).Name
+        If m_FuncItems(index).No = func Then GetFuncName = m_FuncItems(index).Name
     End Function
     ''' <summary>
     ''' Returns "" when func has no list or cont1 is not in it.
