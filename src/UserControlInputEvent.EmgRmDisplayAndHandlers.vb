@@ -535,10 +535,10 @@ Partial Public Class UserControlInputEvent
         Select Case m_DispType
             Case UserControlInputEvent.DispType.EmergencyVA
                 m_Rows(idx).Cont3.SelectedIndex = _
-                    m_InputItems.IndexOfModeItems(item.No, m_SetData.Emergency.Input(idx).BreakFuncIdx)
+                    m_InputItems.IndexOfCont3Items(item.No, m_SetData.Emergency.Input(idx).BreakFuncIdx)
             Case UserControlInputEvent.DispType.EmergencyE
                 m_Rows(idx).Cont3.SelectedIndex = _
-                    m_InputItems.IndexOfModeItems(item.No, m_SetData.Emergency.Ve(m_UnitNo)(idx).BreakFuncIdx)
+                    m_InputItems.IndexOfCont3Items(item.No, m_SetData.Emergency.Ve(m_UnitNo)(idx).BreakFuncIdx)
         End Select
 
         m_Rows(idx).Cont3.EndUpdate()
