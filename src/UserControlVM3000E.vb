@@ -946,9 +946,9 @@ Public Class UserControlVM3000E
 
         Select Case rmType
             Case 0
-                ' The first ID not yet in use, counting from 1, is written to the slot at the loop
-                ' index, not to rmIdx. With slot 0 holding an RM200M with ID 1 and rmType 1, slot
-                ' 1 gets ID 2 and its name and ID labels are set to match.
+                ' The first ID not yet in use, counting from 1, is written to slot rmIdx. With slot
+                ' 0 holding an RM200M with ID 1 and rmType 1, slot 1 gets ID 2 and its name and ID
+                ' labels are set to match.
                 For loopCnt = 0 To 3
                     rmInfoIdx = (loopCnt + 1).ToString
                     setKey = False
@@ -959,10 +959,10 @@ Public Class UserControlVM3000E
                     If Not setKey Then
                         '空欄を見つかった場合(Rm1から順に捜している為)
                         '適当なRmIdに対して、左側から入れていく。
-                        Me.m_SetData.Configuration.Ve(Me.m_EIdx).RmId(loopCnt) = loopCnt + 1
+                        Me.m_SetData.Configuration.Ve(Me.m_EIdx).RmId(rmIdx) = loopCnt + 1
                         'Rm300MF時
-                        Me.m_RmId(loopCnt).Text = String.Format(RM_ID, m_SetData.Configuration.Ve(m_EIdx).RmId(loopCnt))
-                        Me.m_RmName(loopCnt).Text = ClsLanguage.LabelRM300MF & m_SetData.Configuration.Ve(m_EIdx).RmId(loopCnt)
+                        Me.m_RmId(rmIdx).Text = String.Format(RM_ID, m_SetData.Configuration.Ve(m_EIdx).RmId(rmIdx))
+                        Me.m_RmName(rmIdx).Text = ClsLanguage.LabelRM300MF & m_SetData.Configuration.Ve(m_EIdx).RmId(rmIdx)
                         Exit For
                     End If
                 Next
@@ -977,11 +977,11 @@ Public Class UserControlVM3000E
                     If Not setKey Then
                         '空欄を見つかった場合(Rm1から順に捜している為)
                         '適当なRmIdに対して、左側から入れていく。
-                        Me.m_SetData.Configuration.Ve(Me.m_EIdx).RmId(loopCnt) = loopCnt + 1
+                        Me.m_SetData.Configuration.Ve(Me.m_EIdx).RmId(rmIdx) = loopCnt + 1
                         'Rm200M時
-                        Me.m_RmId(loopCnt).Text = String.Format(RM_ID, m_SetData.Configuration.Ve(m_EIdx).RmId(loopCnt))
-                        Me.m_RmName(loopCnt).Text = ClsLanguage.LabelRM200M & m_SetData.Configuration.Ve(m_EIdx).RmId(loopCnt)
-                        m_SetData.Configuration.Ve(m_EIdx).RmName(loopCnt) = Me.m_RmName(loopCnt).Text
+                        Me.m_RmId(rmIdx).Text = String.Format(RM_ID, m_SetData.Configuration.Ve(m_EIdx).RmId(rmIdx))
+                        Me.m_RmName(rmIdx).Text = ClsLanguage.LabelRM200M & m_SetData.Configuration.Ve(m_EIdx).RmId(rmIdx)
+                        m_SetData.Configuration.Ve(m_EIdx).RmName(rmIdx) = Me.m_RmName(rmIdx).Text
                         Exit For
                     End If
                 Next
