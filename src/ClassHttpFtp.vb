@@ -758,7 +758,7 @@ Public Class ClassHttpFtp
                 Else
                     reqFtp.KeepAlive = True
                 End If
-                reqFtp.UseBinary = False
+                reqFtp.UseBinary = True
                 reqFtp.UsePassive = True
 
                 resFtp = CType(reqFtp.GetResponse, FtpWebResponse)
